@@ -1,0 +1,3 @@
+Partial Class NormalizationForm
+
+End Class

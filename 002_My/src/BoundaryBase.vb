@@ -1,0 +1,34 @@
+Partial Public MustInherit Class BoundaryBase
+    Inherits AnalysisBase
+
+    Friend _first As SolverBase2
+    Friend _second As SolverBase2
+    Friend _third As SolverBase2
+    Friend _fourth As SolverBase2
+
+    Protected _hasFlow As Boolean
+    Protected _hasLevel As Boolean
+    Protected _scale As Double
+    Protected _isFixed As Boolean
+    Protected _label As String
+
+    Public Overrides ReadOnly Property Locations As ResultVariable()
+
+    ''' <summary>
+    ''' Every boundary reports "WaterSurface" unless it overrides Kind, as NamedBoundary and
+    ''' TimedBoundary do.
+    ''' </summary>
+    Public Overrides ReadOnly Property Kind As String
+        Get
+            Return "WaterSurface"
+        End Get
+    End Property
+
+    Public Overrides ReadOnly Property Description As String
+        Get
+            ' Nothing while _label is unset, not an empty string.
+            Return _label
+        End Get
+    End Property
+
+End Class

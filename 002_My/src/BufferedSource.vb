@@ -1,0 +1,44 @@
+Partial Public MustInherit Class BufferedSource
+    Implements IDisposable, ILookupTable
+
+    ''' <summary>
+    ''' Lock for changes to _position and _usage.
+    ''' </summary>
+    Private ReadOnly _syncRoot As New Object
+    Private ReadOnly _cache As Dictionary(Of Integer, Single())
+    Private ReadOnly _usage As LinkedList(Of Integer)
+    Private _buffer As Single()
+    Private _disposed As Boolean
+
+    Private _position As Long
+    Private ReadOnly _pool As Queue(Of Single())
+
+    Public MustOverride ReadOnly Property SourceName() As String
+    Public Property Position() As Long
+        Get
+            Return _position
+        End Get
+        Set(ByVal value As Long)
+            SyncLock _syncRoot
+                _position = value
+                ' Drops blocks from the last end of _usage, subtracting each one's byte size
+                ' (length * 4), until the position is 0 or below or one block is left. Every key
+                ' in _usage must be in _cache, or the lookup throws.
+                Do While _position > 0 AndAlso _usage.Count > 1
+                    _position -= _cache(_usage.Last.Value).LongLength * 4L
+                    _usage.RemoveLast()
+                Loop
+            End SyncLock
+        End Set
+    End Property
+
+    Public MustOverride Function GetValue(ByVal index As Integer) As Double Implements ILookupTable.GetValue
+    Protected MustOverride Function LoadBlock(ByVal blockIndex As Integer) As Single()
+    Protected MustOverride Function AllocateBuffer() As Single()
+    Public ReadOnly Property IsOpen() As Boolean
+        Get
+            ' Open only while a buffer is allocated.
+            Return _buffer IsNot Nothing
+        End Get
+    End Property
+End Class

@@ -1,0 +1,94 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class ChartDashboardForm
+    Inherits System.Windows.Forms.Form
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    Friend WithEvents ParametersGroup As System.Windows.Forms.GroupBox
+    Friend WithEvents RunButton As System.Windows.Forms.Button
+    Friend WithEvents DatasetSelector As System.Windows.Forms.ComboBox
+    Friend WithEvents DatasetNoteLabel As System.Windows.Forms.Label
+    Friend WithEvents HeaderLabel As System.Windows.Forms.Label
+    Friend WithEvents MainTabs As System.Windows.Forms.TabControl
+    Friend WithEvents FirstTab As System.Windows.Forms.TabPage
+    Friend WithEvents TofGroup As System.Windows.Forms.GroupBox
+    Friend WithEvents TofValueLabel As System.Windows.Forms.Label
+    Friend WithEvents TofChart As System.Windows.Forms.DataVisualization.Charting.Chart
+    Friend WithEvents SamGroup As System.Windows.Forms.GroupBox
+    Friend WithEvents SamValueLabel As System.Windows.Forms.Label
+    Friend WithEvents SamChart As System.Windows.Forms.DataVisualization.Charting.Chart
+    Friend WithEvents ChangGroup As System.Windows.Forms.GroupBox
+    Friend WithEvents ChangValueLabel As System.Windows.Forms.Label
+    Friend WithEvents ChangChart As System.Windows.Forms.DataVisualization.Charting.Chart
+    Friend WithEvents VanGroup As System.Windows.Forms.GroupBox
+    Friend WithEvents VanValueLabel As System.Windows.Forms.Label
+    Friend WithEvents VanChart As System.Windows.Forms.DataVisualization.Charting.Chart
+    Friend WithEvents BagnGroup As System.Windows.Forms.GroupBox
+    Friend WithEvents BagnValueLabel As System.Windows.Forms.Label
+    Friend WithEvents BagnChart As System.Windows.Forms.DataVisualization.Charting.Chart
+    Friend WithEvents EinGroup As System.Windows.Forms.GroupBox
+    Friend WithEvents EinTabs As System.Windows.Forms.TabControl
+    Friend WithEvents EinMainTab As System.Windows.Forms.TabPage
+    Friend WithEvents EinMainValueLabel As System.Windows.Forms.Label
+    Friend WithEvents EinMainChart As System.Windows.Forms.DataVisualization.Charting.Chart
+    Friend WithEvents EinTab As System.Windows.Forms.TabPage
+    Friend WithEvents EinValueLabel As System.Windows.Forms.Label
+    Friend WithEvents EinChart As System.Windows.Forms.DataVisualization.Charting.Chart
+    Friend WithEvents EinSemepTab As System.Windows.Forms.TabPage
+    Friend WithEvents EinSemepValueLabel As System.Windows.Forms.Label
+    Friend WithEvents EinSemepChart As System.Windows.Forms.DataVisualization.Charting.Chart
+    Friend WithEvents SecondTab As System.Windows.Forms.TabPage
+    Friend WithEvents YangGroup As System.Windows.Forms.GroupBox
+    Friend WithEvents YangValueLabel As System.Windows.Forms.Label
+    Friend WithEvents YangChart As System.Windows.Forms.DataVisualization.Charting.Chart
+    Friend WithEvents HansenGroup As System.Windows.Forms.GroupBox
+    Friend WithEvents HansenValueLabel As System.Windows.Forms.Label
+    Friend WithEvents HansenChart As System.Windows.Forms.DataVisualization.Charting.Chart
+    Friend WithEvents GrafGroup As System.Windows.Forms.GroupBox
+    Friend WithEvents GrafValueLabel As System.Windows.Forms.Label
+    Friend WithEvents GrafChart As System.Windows.Forms.DataVisualization.Charting.Chart
+    Friend WithEvents BishopGroup As System.Windows.Forms.GroupBox
+    Friend WithEvents BishopValueLabel As System.Windows.Forms.Label
+    Friend WithEvents BishopChart As System.Windows.Forms.DataVisualization.Charting.Chart
+    Friend WithEvents LaursenGroup As System.Windows.Forms.GroupBox
+    Friend WithEvents LaursenValueLabel As System.Windows.Forms.Label
+    Friend WithEvents LaursenChart As System.Windows.Forms.DataVisualization.Charting.Chart
+    Friend WithEvents AckGroup As System.Windows.Forms.GroupBox
+    Friend WithEvents AckValueLabel As System.Windows.Forms.Label
+    Friend WithEvents AckChart As System.Windows.Forms.DataVisualization.Charting.Chart
+    Friend WithEvents ThirdTab As System.Windows.Forms.TabPage
+    Friend WithEvents BrownlieGroup As System.Windows.Forms.GroupBox
+    Friend WithEvents BrownlieValueLabel As System.Windows.Forms.Label
+    Friend WithEvents BrownlieChart As System.Windows.Forms.DataVisualization.Charting.Chart
+    Friend WithEvents SimoesGroup As System.Windows.Forms.GroupBox
+    Friend WithEvents SimoesValueLabel As System.Windows.Forms.Label
+    Friend WithEvents SimoesChart As System.Windows.Forms.DataVisualization.Charting.Chart
+    Friend WithEvents SinaGroup As System.Windows.Forms.GroupBox
+    Friend WithEvents SinaValueLabel As System.Windows.Forms.Label
+    Friend WithEvents SinaChart As System.Windows.Forms.DataVisualization.Charting.Chart
+    Friend WithEvents LimGroup As System.Windows.Forms.GroupBox
+    Friend WithEvents LimValueLabel As System.Windows.Forms.Label
+    Friend WithEvents LimChart As System.Windows.Forms.DataVisualization.Charting.Chart
+    Friend WithEvents WuGroup As System.Windows.Forms.GroupBox
+    Friend WithEvents WuValueLabel As System.Windows.Forms.Label
+    Friend WithEvents WuChart As System.Windows.Forms.DataVisualization.Charting.Chart
+    Friend WithEvents FourthTab As System.Windows.Forms.TabPage
+    Friend WithEvents HabibiGroup As System.Windows.Forms.GroupBox
+    Friend WithEvents HabibiValueLabel As System.Windows.Forms.Label
+    Friend WithEvents HabibiChart As System.Windows.Forms.DataVisualization.Charting.Chart
+    Friend WithEvents StatusStrip As System.Windows.Forms.StatusStrip
+    Friend WithEvents ProgressBar As System.Windows.Forms.ToolStripProgressBar
+    Friend WithEvents ProgressLabel As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents StatusLabel As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents ProgressLabel2 As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents LoadDataWorker As System.ComponentModel.BackgroundWorker
+    Friend WithEvents KarimGroup As System.Windows.Forms.GroupBox
+    Friend WithEvents KarimTabs As System.Windows.Forms.TabControl
+    Friend WithEvents SeventhTab As System.Windows.Forms.TabPage
+    Friend WithEvents KarimKennedyValueLabel As System.Windows.Forms.Label
+    Friend WithEvents KarimKennedyChart As System.Windows.Forms.DataVisualization.Charting.Chart
+    Friend WithEvents EighthTab As System.Windows.Forms.TabPage
+    Friend WithEvents KarimValueLabel As System.Windows.Forms.Label
+    Friend WithEvents KarimChart As System.Windows.Forms.DataVisualization.Charting.Chart
+End Class

@@ -1,0 +1,3 @@
+Partial Class ConfigurationForm2
+
+End Class

@@ -1,0 +1,5 @@
+''' <summary>
+''' This module declares no members.
+''' </summary>
+Public Module ConfigurationValues
+End Module

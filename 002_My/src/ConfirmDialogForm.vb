@@ -1,0 +1,5 @@
+''' <summary>
+''' Its buttons and layout come entirely from the designer partial.
+''' </summary>
+Public Class ConfirmDialogForm
+End Class

@@ -1,0 +1,3 @@
+Partial Class DataConverterForm
+
+End Class

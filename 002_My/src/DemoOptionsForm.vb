@@ -1,0 +1,6 @@
+''' <summary>
+''' A public field: other code writes it directly, and no change notification is raised.
+''' </summary>
+Public Class DemoOptionsForm
+    Public _materialOptions As ModelBuilder.ShapeElement
+End Class

@@ -1,0 +1,4 @@
+Partial Public Class ErrorAnalysisForm
+    Private tol As Double
+
+End Class

@@ -1,0 +1,5 @@
+Option Infer Off
+
+Partial Public Class GridForm
+
+End Class

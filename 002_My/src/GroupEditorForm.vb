@@ -1,0 +1,3 @@
+Public Class GroupEditorForm
+
+End Class

@@ -1,0 +1,6 @@
+''' <summary>
+''' Keep handler code here, since the designer regenerates the other partial file.
+''' </summary>
+Public Class InputSettingsForm
+
+End Class

@@ -1,0 +1,27 @@
+Partial Public Class LabelStyleEditor
+    Private styleValue As ConfigStore
+
+    Private isLoading As Boolean = False
+    Private isUpdating As Boolean = False
+    Private sampleTextValue As String = ""
+    Private previewOffset As Integer = 0
+    Public Event StyleChanged As EventHandler
+
+    Public Property SampleText As String
+        Get
+            Return sampleTextValue
+        End Get
+        Set
+            sampleTextValue = Value
+            ' New text always puts the preview offset back to zero before the preview is redrawn.
+            previewOffset = 0
+            RedrawPreview()
+        End Set
+    End Property
+
+    Public ReadOnly Property Style As ConfigStore
+        Get
+            Return styleValue
+        End Get
+    End Property
+End Class

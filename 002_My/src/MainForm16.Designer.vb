@@ -1,0 +1,83 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()>
+Partial Class MainForm16
+    Inherits System.Windows.Forms.Form
+
+    Private components As System.ComponentModel.IContainer
+
+    Friend WithEvents StationComboBox As ComboBox
+    Friend WithEvents ValueLabel As Label
+    Friend WithEvents CrossSectionComboBox As ComboBox
+    Friend WithEvents StationGrid As DataGridView
+    Friend WithEvents ProfileChart As System.Windows.Forms.DataVisualization.Charting.Chart
+    Friend WithEvents GridContextMenu As ContextMenuStrip
+    Friend WithEvents EditStationsMenuItem As ToolStripMenuItem
+    Friend WithEvents AddStationMenuItem As ToolStripMenuItem
+    Friend WithEvents AtSpecificPointMenuItem As ToolStripMenuItem
+    Friend WithEvents Between2PointsMenuItem As ToolStripMenuItem
+    Friend WithEvents RemoveStationMenuItem As ToolStripMenuItem
+    Friend WithEvents CopyMenuItem As ToolStripMenuItem
+    Friend WithEvents PasteMenuItem As ToolStripMenuItem
+    Friend WithEvents EraseSelectedValuesMenuItem As ToolStripMenuItem
+    Friend WithEvents Separator3 As ToolStripSeparator
+    Friend WithEvents SetValuesMenuItem As ToolStripMenuItem
+    Friend WithEvents MultiplyMenuItem As ToolStripMenuItem
+    Friend WithEvents IncreaseDecreaseMenuItem As ToolStripMenuItem
+    Friend WithEvents Separator2 As ToolStripSeparator
+    Friend WithEvents InterpolateMissingValuesMenuItem As ToolStripMenuItem
+    Friend WithEvents InterpolateDataMenuItem As ToolStripMenuItem
+    Friend WithEvents Separator4 As ToolStripSeparator
+    Friend WithEvents ElevationFromDemMenuItem As ToolStripMenuItem
+    Friend WithEvents JustThisCrossSectionMenuItem As ToolStripMenuItem
+    Friend WithEvents AllCrossSectionsMenuItem As ToolStripMenuItem
+    Friend WithEvents SplitContainer As System.Windows.Forms.SplitContainer
+    Friend WithEvents Separator5 As ToolStripSeparator
+    Friend WithEvents MenuItem4 As ToolStripMenuItem
+    Friend WithEvents MenuItem5 As ToolStripMenuItem
+    Friend WithEvents Worker1 As System.ComponentModel.BackgroundWorker
+    Friend WithEvents ElevationFromShapefileMenuItem As ToolStripMenuItem
+    Friend WithEvents MenuItem6 As ToolStripMenuItem
+    Friend WithEvents MenuItem8 As ToolStripMenuItem
+    Friend WithEvents MainToolStrip As ToolStrip
+    Friend WithEvents ToolButton1 As ToolStripButton
+    Friend WithEvents ToolButton2 As ToolStripButton
+    Friend WithEvents Separator6 As ToolStripSeparator
+    Friend WithEvents ToolButton3 As ToolStripButton
+    Friend WithEvents ToolButton4 As ToolStripButton
+    Friend WithEvents CoordinatesLabel As Label
+    Friend WithEvents LayoutPanel As TableLayoutPanel
+    Friend WithEvents Panel3 As Panel
+    Friend WithEvents ComboBox3 As ComboBox
+    Friend WithEvents Label1 As Label
+    Friend WithEvents Panel2 As Panel
+    Friend WithEvents ComboBox2 As ComboBox
+    Friend WithEvents Label3 As Label
+    Friend WithEvents SetupStationsMenuItem As ToolStripMenuItem
+    Friend WithEvents StationColumn As DataGridViewTextBoxColumn
+    Friend WithEvents Column3 As DataGridViewTextBoxColumn
+    Friend WithEvents Column4 As DataGridViewTextBoxColumn
+    Friend WithEvents Column5 As DataGridViewTextBoxColumn
+    Friend WithEvents Column6 As DataGridViewTextBoxColumn
+    Friend WithEvents Column2 As DataGridViewTextBoxColumn
+    Friend WithEvents Column7 As DataGridViewTextBoxColumn
+    Friend WithEvents Column8 As DataGridViewTextBoxColumn
+    Friend WithEvents ManningFromRasterMenuItem As ToolStripMenuItem
+    Friend WithEvents MenuItem2 As ToolStripMenuItem
+    Friend WithEvents MenuItem3 As ToolStripMenuItem
+    Friend WithEvents Separator8 As ToolStripSeparator
+    Friend WithEvents ToolButton6 As ToolStripButton
+    Friend WithEvents ToolButton7 As ToolStripButton
+    Friend WithEvents ResetMenuItem As ToolStripMenuItem
+    Friend WithEvents OnlyThisCrossSectionMenuItem As ToolStripMenuItem
+    Friend WithEvents RemoveRedundantStationsMenuItem As ToolStripMenuItem
+    Friend WithEvents OnlyThisCrossSectionMenuItem1 As ToolStripMenuItem
+    Friend WithEvents StationsMenuItem As ToolStripMenuItem
+    Friend WithEvents GetDataMenuItem As ToolStripMenuItem
+    Friend WithEvents Separator1 As ToolStripSeparator
+    Friend WithEvents AllCrossSectionsMenuItem1 As ToolStripMenuItem
+    Friend WithEvents AllCrossSectionsMenuItem2 As ToolStripMenuItem
+    Friend WithEvents Worker2 As System.ComponentModel.BackgroundWorker
+    Friend WithEvents Worker3 As System.ComponentModel.BackgroundWorker
+    Friend WithEvents ZoomToSelectedMenuItem As ToolStripMenuItem
+    Friend WithEvents Separator9 As ToolStripSeparator
+    Friend WithEvents SmoothMenuItem As ToolStripMenuItem
+End Class

@@ -1,0 +1,9 @@
+Public Class ModelSelectionForm
+    Public NC_ptr As Integer
+    ''' <summary>
+    ''' Nothing until assigned, so check it before indexing or reading Length.
+    ''' </summary>
+    Public ModelNames() As String
+
+
+End Class

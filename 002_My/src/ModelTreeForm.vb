@@ -1,0 +1,2 @@
+Partial Class ModelTreeForm
+End Class

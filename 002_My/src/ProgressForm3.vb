@@ -1,0 +1,5 @@
+Option Infer Off
+
+Partial Public Class ProgressForm3
+
+End Class

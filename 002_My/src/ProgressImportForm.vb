@@ -1,0 +1,2 @@
+Partial Class ProgressImportForm
+End Class

@@ -1,0 +1,39 @@
+Public NotInheritable Partial Class RasterLayer
+    Implements IRasterProcessor, IDisposable
+
+#Region "Fields"
+
+    Private ReadOnly _decoder As RasterDecoder
+
+    Private _values() As Single
+
+    Private _isLoaded As Boolean
+
+    Private _minValue As Double
+
+    Private _maxValue As Double
+
+    Private _noData As Double
+
+    Private _width As Integer
+
+    Private _height As Integer
+
+    Private _band As Integer
+
+    ''' <summary>
+    ''' Boolean default is False, so a new instance counts as not disposed.
+    ''' </summary>
+    Private _disposed As Boolean
+
+#End Region '"Fields"
+
+#Region "Properties"
+
+    Public ReadOnly Property DisplayName As String
+
+    Public ReadOnly Property Raster As RasterFile
+
+#End Region '"Properties"
+
+End Class

@@ -1,0 +1,94 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()>
+Partial Class SedimentTransportForm
+    Inherits System.Windows.Forms.Form
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    Friend WithEvents Button9 As Button
+    Friend WithEvents Button6 As Button
+    Friend WithEvents CheckBox1 As CheckBox
+    Friend WithEvents GroupBox1 As GroupBox
+    Friend WithEvents Label1 As Label
+    Friend WithEvents Label4 As Label
+    Friend WithEvents ListBox1 As ListBox
+    Friend WithEvents ListBox2 As ListBox
+    Friend WithEvents Button7 As Button
+    Friend WithEvents Button8 As Button
+    Friend WithEvents Button5 As Button
+    Friend WithEvents Button3 As Button
+    Friend WithEvents PictureBox2 As PictureBox
+    Friend WithEvents MenuStrip1 As MenuStrip
+    Friend WithEvents ToolStripMenuItem1 As ToolStripMenuItem
+    Friend WithEvents CalibrationsMenuItem As ToolStripMenuItem
+    Friend WithEvents ModifySettingsMenuItem As ToolStripMenuItem
+    Friend WithEvents AccuracySettingsMenuItem As ToolStripMenuItem
+    Friend WithEvents GaSettingsMenuItem As ToolStripMenuItem
+    Friend WithEvents HelpMenuItem As ToolStripMenuItem
+    Friend WithEvents ViewHelpMenuItem As ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator1 As ToolStripSeparator
+    Friend WithEvents AboutMenuItem As ToolStripMenuItem
+    Friend WithEvents DataGridView2 As DataGridView
+    Friend WithEvents Column2 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewComboBoxColumn1 As DataGridViewComboBoxColumn
+    Friend WithEvents Column1 As DataGridViewTextBoxColumn
+    Friend WithEvents DataGridView1 As DataGridView
+    Friend WithEvents GroupBox2 As GroupBox
+    Friend WithEvents Button2 As Button
+    Friend WithEvents ComboBox3 As ComboBox
+    Friend WithEvents ComboBox4 As ComboBox
+    Friend WithEvents Label3 As Label
+    Friend WithEvents Button4 As Button
+    Friend WithEvents Label8 As Label
+    Friend WithEvents ComboBox2 As ComboBox
+    Friend WithEvents Label2 As Label
+    Friend WithEvents ComboBox1 As ComboBox
+    Friend WithEvents Button1 As Button
+    Friend WithEvents Label11 As Label
+    Friend WithEvents StatusStrip1 As StatusStrip
+    Friend WithEvents ToolStripStatusLabel1 As ToolStripStatusLabel
+    Friend WithEvents ProgressBar As ToolStripProgressBar
+    Friend WithEvents ProgressLabel As ToolStripStatusLabel
+    Friend WithEvents ToolStripStatusLabel2 As ToolStripStatusLabel
+    Friend WithEvents ToolStripStatusLabel3 As ToolStripStatusLabel
+    Friend WithEvents ProgressBar2 As ToolStripProgressBar
+    Friend WithEvents ProgressLabel2 As ToolStripStatusLabel
+    Friend WithEvents ProgressLabel3 As ToolStripStatusLabel
+    Friend WithEvents ToolStripStatusLabel6 As ToolStripStatusLabel
+    Friend WithEvents ReportGaLabel As ToolStripStatusLabel
+    Friend WithEvents Label6 As Label
+    Friend WithEvents BackgroundWorker1 As System.ComponentModel.BackgroundWorker
+    Friend WithEvents CheckInputsWorker As System.ComponentModel.BackgroundWorker
+    Friend WithEvents SkmChart As System.Windows.Forms.DataVisualization.Charting.Chart
+    Friend WithEvents ComboBox5 As ComboBox
+    Friend WithEvents Label9 As Label
+    Friend WithEvents SedimentsGroup As GroupBox
+    Friend WithEvents ComboPart As ComboBox
+    Friend WithEvents Label5 As Label
+    Friend WithEvents ComboSeries As ComboBox
+    Friend WithEvents Label7 As Label
+    Friend WithEvents ComboDiameter As ComboBox
+    Friend WithEvents Label10 As Label
+    Friend WithEvents ToolStripSplitButton1 As ToolStripSplitButton
+    Friend WithEvents ToolStripStatusLabel4 As ToolStripStatusLabel
+    Friend WithEvents CustomParametersMenuItem As ToolStripMenuItem
+    Friend WithEvents Label12 As Label
+    Friend WithEvents ListBox3 As ListBox
+    Friend WithEvents Button10 As Button
+    Friend WithEvents Button11 As Button
+    Friend WithEvents ToolStripSeparator2 As ToolStripSeparator
+    Friend WithEvents PreferencesMenuItem As ToolStripMenuItem
+    Friend WithEvents Label13 As Label
+    Friend WithEvents VTxtComboBox As ComboBox
+    Friend WithEvents Column3 As DataGridViewTextBoxColumn
+    Friend WithEvents ParametersColumn As DataGridViewComboBoxColumn
+    Friend WithEvents Column4 As DataGridViewTextBoxColumn
+    Friend WithEvents Column5 As DataGridViewComboBoxColumn
+    Friend WithEvents ComboBox6 As ComboBox
+    Friend WithEvents Label14 As Label
+    Friend WithEvents ToolStripMenuItem2 As ToolStripMenuItem
+    Friend WithEvents Label15 As Label
+    Friend WithEvents Label17 As Label
+    Friend WithEvents Label16 As Label
+    Friend WithEvents Button12 As Button
+End Class

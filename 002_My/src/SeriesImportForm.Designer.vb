@@ -1,0 +1,30 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class SeriesImportForm
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+    Friend WithEvents FirstLabel As System.Windows.Forms.Label
+    Friend WithEvents FirstComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents EleventhLabel As System.Windows.Forms.Label
+    Friend WithEvents SecondLabel As System.Windows.Forms.Label
+    Friend WithEvents SeriesNameTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents FirstButton As System.Windows.Forms.Button
+    Friend WithEvents SecondButton As System.Windows.Forms.Button
+    Friend WithEvents Worker As System.ComponentModel.BackgroundWorker
+    Friend WithEvents ProgressBar As System.Windows.Forms.ProgressBar
+    Friend WithEvents SecondComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents ThirdLabel As System.Windows.Forms.Label
+End Class

@@ -1,0 +1,157 @@
+Public Partial Class ShapeDocument
+
+#Region "Fields"
+
+    Public _xs() As Double
+
+    Public _ys() As Double
+
+    Public _zs() As Double
+
+    Public _partStarts() As Integer
+
+    Public _maxX As Double
+
+    Public _maxY As Double
+
+    Public _minZ As Double
+
+    Public _maxZ As Double
+
+    Private _isHole() As Boolean
+
+    Private _area As Double
+
+    Private _header As ShapeHeader
+
+    ''' <summary>
+    ''' Not created inline and ReadOnly, so a constructor must set it. SyncLock on Nothing throws.
+    ''' </summary>
+    Private ReadOnly _syncRoot As Object
+
+    Private _isOpen As Boolean
+
+    Private _bufferX() As Double
+
+    Private _bufferY() As Double
+
+    Private _bufferZ() As Double
+
+    Private _bufferM() As Double
+
+    Private _boxMinX As Double
+
+    Private _boxMinY As Double
+
+    Private _boxMaxX As Double
+
+    Private _boxMaxY As Double
+
+    Private _pointCount As Integer
+
+    Private _offset As Double
+
+    Private _recordOffsets() As Integer
+
+    Private _recordLengths() As Integer
+
+#End Region '"Fields"
+
+#Region "Constants"
+
+    Private Const Divisor As Double = 2.0
+
+    ''' <summary>
+    ''' Same value as ShapeExporter.LargeBufferSize, but the two are separate constants: changing
+    ''' one does not change the other.
+    ''' </summary>
+    Private Const MaxFileSize As Long = 16000000L
+
+    Private Const PageSize As Long = 4096L
+
+    Private Const FileTag As String = "STETIN"
+
+    ''' <summary>
+    ''' Version is an Integer and FormatVersion is a Byte, so the two are set independently even
+    ''' though both are 1 now.
+    ''' </summary>
+    Private Const Version As Integer = 1
+
+    Private Const FormatVersion As Byte = 1
+
+    ''' <summary>
+    ''' DefaultTolerance is ten times MinTolerance: 0.001 = 10 × 0.0001.
+    ''' </summary>
+    Public Const DefaultTolerance As Double = 0.001
+
+    Public Const MinTolerance As Double = 0.0001
+
+    ''' <summary>
+    ''' 4.0E+18 is below Long.MaxValue, which is about 9.22E+18, so a value within this bound
+    ''' converts to Long without overflow.
+    ''' </summary>
+    Private Const MaxCoordinate As Double = 4.0E+18
+
+    Private Const ChecksumSeed As ULong = 1UL
+
+#End Region '"Constants"
+
+#Region "Properties"
+
+    Public Property FileName As String
+
+    Public Property Name As String
+
+    Public Property Tolerance As Double
+
+    Public Property Scale As Double
+
+    Public ReadOnly Property RecordTotal As Integer
+
+    Public ReadOnly Property Length As Double
+
+    Public ReadOnly Property IsOpenState As Boolean
+
+    Friend ReadOnly Property IsValid As Boolean
+
+#End Region '"Properties"
+
+#Region "Nested Types"
+
+    Private NotInheritable Class ByteReader
+        Private ReadOnly _stream As System.IO.Stream
+        Private ReadOnly _buffer() As Byte
+        Private _position As Integer
+        Private _length As Integer
+    End Class
+
+    ''' <summary>
+    ''' ReadOnly fixes the array references after construction, but their elements can still be
+    ''' changed.
+    ''' </summary>
+    Friend NotInheritable Class ShapeHeader
+        Public ReadOnly _originX As Double
+        Public ReadOnly _originY As Double
+        Public ReadOnly _cellSize As Double
+        Public ReadOnly _shapeType As Integer
+        Public ReadOnly _recordCount As Integer
+        Public ReadOnly _partStarts() As Integer
+        Public ReadOnly _partTypes() As Integer
+        Public ReadOnly _pointCounts() As Integer
+    End Class
+
+    Private NotInheritable Partial Class RecordReader
+        Implements IDisposable
+
+        ''' <summary>
+        ''' RecordReader carries the same stream, buffer and position fields as ByteReader but also
+        ''' implements IDisposable.
+        ''' </summary>
+        Private ReadOnly _stream As System.IO.Stream
+        Private ReadOnly _buffer() As Byte
+        Private _position As Integer
+    End Class
+
+#End Region '"Nested Types"
+
+End Class

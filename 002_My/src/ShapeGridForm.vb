@@ -1,0 +1,5 @@
+''' <summary>
+''' Its grid and copy menu come from the designer half.
+''' </summary>
+Public Class ShapeGridForm
+End Class

@@ -1,0 +1,235 @@
+Imports STePS.Data_Storage.read_project_data_v3__open
+Imports STePS.Data_Storage.write_project_data_v3__save
+
+Public Class ShapeProcessingForm
+    ''' <summary>
+    ''' This flag is needed to avoid the endless rotation of this methode.
+    ''' </summary>
+    ''' <remarks></remarks>
+    Dim flag As Boolean = False
+
+    ''' <summary>
+    ''' This string storages the path of the file.
+    ''' </summary>
+    ''' <remarks></remarks>
+    Dim path As String
+
+    ''' <summary>
+    ''' This is the polylayer. The chainage lable are all stored in it.
+    ''' </summary>
+    ''' <remarks></remarks>
+    Dim pShp0 As MapWinGIS.Shape
+
+    ''' <summary>
+    ''' This is the pointlayer. All points are stored in this pointlayer.
+    ''' </summary>
+    ''' <remarks></remarks>
+    Dim pShp1 As MapWinGIS.Shape
+
+    ''' <summary>
+    ''' This is a local copy of the pointlayer. It is used to load and store puropse.
+    ''' If any user defined changes where done, they are written into the pShp1 layer.
+    ''' </summary>
+    ''' <remarks></remarks>
+    Dim pShp2 As MapWinGIS.Shape
+
+    ''' <summary>
+    ''' This float value storages the minimum chainage value
+    ''' </summary>
+    ''' <remarks></remarks>
+    Dim minchainage As Double
+
+    ''' <summary>
+    ''' This float value storages the maximal chainage.
+    ''' </summary>
+    ''' <remarks></remarks>
+    Dim maxchainage As Double
+
+    ''' <summary>
+    ''' This flag is needed to avoid the closing process. If this true, closing process was done by the user.
+    ''' </summary>
+    ''' <remarks></remarks>
+    Dim finished As Boolean
+
+    Dim ziele As Boolean
+
+    Dim arraysize As Integer
+
+    Dim shpArray() As MapWinGIS.Shape = Nothing
+
+    Dim LoadProjectName As String
+
+    Dim busy As Boolean
+
+    Dim counter As Integer
+
+    ''' <summary>
+    ''' Puts the profile window back into the state saved in ansi before this form opened. The
+    ''' vegetation and muddiness rows are removed through the menu items' click handlers, not edited
+    ''' directly.
+    ''' </summary>
+    Private Sub ShapeProcessingForm_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
+        cbo.bje = True
+
+        frmprof.bout.GroupBox3.Visible = ansi.bol
+        frmprof.bout.RadioButton1.Checked = ansi.bom
+        frmprof.bout.RadioButton2.Checked = ansi.bon
+        frmprof.bout.RadioButton1.Enabled = ansi.boo
+        frmprof.bout.RadioButton2.Enabled = ansi.bop
+        frmprof.bout.GroupBox1.Visible = ansi.boq
+        frmprof.bout.NumericUpDownBV.Value = ansi.bor
+
+        If ansi.bol = True Then
+            frmprof.bout.RemoveVegetationRowToolStripMenuItem.PerformClick()
+        End If
+
+        If ansi.bos = True Then
+            frmprof.bout.RemoveMuddinessRowToolStripMenuItem.PerformClick()
+        End If
+
+        LoadProjectName = Nothing
+
+        cbo.boq = Me.CheckBox2.Checked
+
+        cbg.bmz.aeg = ""
+
+        cbg.bmz.ada = 0
+
+    End Sub
+
+    Private Sub BackgroundWorker1_DoWork(sender As System.Object, e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker1.DoWork
+        cbo.ajr = Me
+        cbo.nbo = LoadProjectName
+        Threading.Thread.Sleep(100)
+
+        cbp.bjj = New Project_Files.frmLoad2("Loading process of the selected shapefiles!")
+        ' The bar counts single steps: every point of both shapes plus four more. Shapes with 10
+        ' and 20 points give a maximum of 34.
+        cbp.bjj.CircularProgressBar1.Maximum = Me.pShp0.NumPoints + Me.pShp1.NumPoints + 2 + 2
+        cbp.bjj.CircularProgressBar1.Value = 0
+        cbp.bjj.CircularProgressBar1.Update()
+        ' ShowDialog is modal, so DoWork does not return while the loading dialog stays open.
+        cbp.bjj.ShowDialog()
+    End Sub
+
+    Private Sub BackgroundWorker1_ProgressChanged(sender As System.Object, e As System.ComponentModel.ProgressChangedEventArgs) Handles BackgroundWorker1.ProgressChanged
+        ' ProgressPercentage holds an absolute step count measured against the maximum set in
+        ' DoWork, not a percentage.
+        cbp.bjj.CircularProgressBar1.Value = e.ProgressPercentage
+        cbp.bjj.CircularProgressBar1.Update()
+    End Sub
+
+    Private Sub BackgroundWorker1_RunWorkerCompleted(sender As System.Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
+    End Sub
+
+    ''' <summary>
+    ''' When cbo.nbm is set, shape must hold an array of shapes and arraysize is its length.
+    ''' Otherwise shpArray holds the one shape and arraysize stays 0.
+    ''' </summary>
+    Public Sub New(shape As MapWinGIS.Shape)
+        InitializeComponent()
+
+        Me.arraysize = 0
+
+
+        aaz.ab = NumericUpDown3.Value
+
+
+        If cbo.nbm = True Then
+            Me.shpArray = CType(shape, Object)
+            Me.arraysize = Me.shpArray.Length
+        Else
+            Me.arraysize = 0
+            ReDim Me.shpArray(0)
+            Me.shpArray(0) = shape
+        End If
+
+        Me.ziele = True
+
+    End Sub
+
+
+    Private Sub mittikopf_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+
+        frmprof.bout.GroupBox3.Visible = False
+        frmprof.bout.RadioButton1.Checked = True
+        frmprof.bout.RadioButton2.Checked = False
+        frmprof.bout.RadioButton1.Enabled = True
+        frmprof.bout.RadioButton2.Enabled = False
+
+        Me.CheckBox1.Checked = True
+
+        ' Setting Value outside the control's Minimum and Maximum throws
+        ' ArgumentOutOfRangeException.
+        Me.NumericUpDown5.Value = dui.dom.gtj / dui.dom.gtn
+
+        Me.Panel2.Enabled = Me.CheckBox1.Checked
+        ' This repeats the ValueChanged handler, because that handler does not fire if the
+        ' assigned value equals the current one. Label9 and Panel3 are disabled only at exactly
+        ' 100.
+        Me.Label9.Enabled = Not Me.NumericUpDown5.Value = 100
+        Me.Panel3.Enabled = Not Me.NumericUpDown5.Value = 100
+
+        Me.CheckBox3.Enabled = Me.CheckBox1.Checked
+
+        Me.NumericUpDown5.Enabled = Me.CheckBox1.Checked
+
+        Me.InitializeView()
+
+
+    End Sub
+
+    Private Sub InitializeView()
+
+
+    End Sub
+
+
+    ''' <summary>
+    ''' cbo.nbm picks the single-shape or multi-shape loader. PrepareTables runs after either one.
+    ''' </summary>
+    Private Sub LoadShapeArrays()
+
+        If Not cbo.nbm = True Then
+            Call Me.aor()
+        Else
+            Call Me.LoadMultiplePolylines()
+        End If
+
+        Me.PrepareTables()
+
+    End Sub
+
+
+    Private Sub NumericUpDown1_ValueChanged(sender As Object, e As EventArgs)
+    End Sub
+
+
+    Private Sub NumericUpDown2_ValueChanged(sender As Object, e As EventArgs)
+    End Sub
+
+
+    Private Sub LoadMultiplePolylines()
+
+        If Not cbo.nbm = True Then
+            Call Me.aor()
+        Else
+            Call Me.LoadMultiplePolylines()
+        End If
+
+    End Sub
+
+
+    Private Sub PrepareTables()
+
+
+    End Sub
+
+
+    Private Sub NumericUpDown5_ValueChanged(sender As Object, e As EventArgs) Handles NumericUpDown5.ValueChanged
+        Me.Panel2.Enabled = Me.CheckBox1.Checked
+        Me.Label9.Enabled = Not Me.NumericUpDown5.Value = 100
+        Me.Panel3.Enabled = Not Me.NumericUpDown5.Value = 100
+    End Sub
+
+End Class

@@ -1,0 +1,94 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()>
+Partial Class ShapeStyleEditor
+    Inherits System.Windows.Forms.UserControl
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    Friend WithEvents SymbolTabs As TabControl
+    Friend WithEvents SymbolPage As TabPage
+    Friend WithEvents FillPage As TabPage
+    Friend WithEvents LinePage As TabPage
+    Friend WithEvents VerticesPage As TabPage
+    Friend WithEvents PointTypeLabel As Label
+    Friend WithEvents PointTypeCombo As ComboBox
+    Friend WithEvents SizeLabel As Label
+    Friend WithEvents SizeNumeric As NumericUpDown
+    Friend WithEvents RotationLabel As Label
+    Friend WithEvents RotationNumeric As NumericUpDown
+    Friend WithEvents ReflectLabel As Label
+    Friend WithEvents ReflectCombo As ComboBox
+    Friend WithEvents StandardGroup As GroupBox
+    Friend WithEvents ShapeLabel As Label
+    Friend WithEvents ShapeCombo As ComboBox
+    Friend WithEvents PointPresetsButton As Button
+    Friend WithEvents SidesLabel As Label
+    Friend WithEvents SidesNumeric As NumericUpDown
+    Friend WithEvents RatioLabel As Label
+    Friend WithEvents RatioNumeric As NumericUpDown
+    Friend WithEvents StandardHintLabel As Label
+    Friend WithEvents FontGroup As GroupBox
+    Friend WithEvents FontLabel As Label
+    Friend WithEvents FontCombo As ComboBox
+    Friend WithEvents CharLabel As Label
+    Friend WithEvents CharNumeric As NumericUpDown
+    Friend WithEvents CharHintLabel As Label
+    Friend WithEvents GlyphLabel As Label
+    Friend WithEvents PictureGroup As GroupBox
+    Friend WithEvents PictureButton As Button
+    Friend WithEvents PictureLabel As Label
+    Friend WithEvents PictureScaleLabel As Label
+    Friend WithEvents PictureScaleNumeric As NumericUpDown
+    Friend WithEvents AlignBottomCheck As CheckBox
+    Friend WithEvents FillCheck As CheckBox
+    Friend WithEvents FillPanel As Panel
+    Friend WithEvents FillTypeLabel As Label
+    Friend WithEvents FillTypeCombo As ComboBox
+    Friend WithEvents FillColorLabel As Label
+    Friend WithEvents FillColorSwatch As Label
+    Friend WithEvents FillColor2Label As Label
+    Friend WithEvents FillColor2Swatch As Label
+    Friend WithEvents FillOpacityLabel As Label
+    Friend WithEvents FillOpacityTrack As TrackBar
+    Friend WithEvents FillOpacityValueLabel As Label
+    Friend WithEvents HatchLabel As Label
+    Friend WithEvents HatchCombo As ComboBox
+    Friend WithEvents HatchBackgroundCheck As CheckBox
+    Friend WithEvents HatchBackgroundSwatch As Label
+    Friend WithEvents GradientTypeLabel As Label
+    Friend WithEvents GradientTypeCombo As ComboBox
+    Friend WithEvents GradientRotationLabel As Label
+    Friend WithEvents GradientRotationNumeric As NumericUpDown
+    Friend WithEvents GradientBoundsLabel As Label
+    Friend WithEvents GradientBoundsCombo As ComboBox
+    Friend WithEvents FillPictureButton As Button
+    Friend WithEvents FillPictureLabel As Label
+    Friend WithEvents LineCheck As CheckBox
+    Friend WithEvents LinePanel As Panel
+    Friend WithEvents LineColorLabel As Label
+    Friend WithEvents LineColorSwatch As Label
+    Friend WithEvents LineWidthLabel As Label
+    Friend WithEvents LineWidthNumeric As NumericUpDown
+    Friend WithEvents DashLabel As Label
+    Friend WithEvents DashCombo As ComboBox
+    Friend WithEvents LineOpacityLabel As Label
+    Friend WithEvents LineOpacityTrack As TrackBar
+    Friend WithEvents LineOpacityValueLabel As Label
+    Friend WithEvents PatternCheck As CheckBox
+    Friend WithEvents PatternButton As Button
+    Friend WithEvents PatternLabel As Label
+    Friend WithEvents VerticesCheck As CheckBox
+    Friend WithEvents VerticesPanel As Panel
+    Friend WithEvents VerticesTypeLabel As Label
+    Friend WithEvents VerticesTypeCombo As ComboBox
+    Friend WithEvents VerticesSizeLabel As Label
+    Friend WithEvents VerticesSizeNumeric As NumericUpDown
+    Friend WithEvents VerticesColorLabel As Label
+    Friend WithEvents VerticesColorSwatch As Label
+    Friend WithEvents VerticesFillCheck As CheckBox
+    Friend WithEvents PreviewGroup As GroupBox
+    Friend WithEvents PreviewPicture As PictureBox
+    Friend WithEvents FillColorDialog As ColorDialog
+    Friend WithEvents PointPresetsMenu As ContextMenuStrip
+    Friend WithEvents OpenImageDialog As OpenFileDialog
+End Class

@@ -1,0 +1,75 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()>
+Partial Class SimulationForm2
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Button1 As Button
+    Friend WithEvents ComboBox0 As ComboBox
+    Friend WithEvents Label6 As Label
+    Private components As System.ComponentModel.IContainer
+    Friend WithEvents BackgroundWorker1 As System.ComponentModel.BackgroundWorker
+    Friend WithEvents ProgressBar1 As ProgressBar
+    Friend WithEvents GroupBox4 As GroupBox
+    Friend WithEvents Label7 As Label
+    Friend WithEvents NumericUpDown2 As NumericUpDown
+    Friend WithEvents Button5 As Button
+    Friend WithEvents Button4 As Button
+    Friend WithEvents DataGridView1 As DataGridView
+    Friend WithEvents ComboBox1 As ComboBox
+    Friend WithEvents Label1 As Label
+    Friend WithEvents GroupBox5 As GroupBox
+    Friend WithEvents CheckBox6 As CheckBox
+    Friend WithEvents Button3 As Button
+    Friend WithEvents TextBox1 As TextBox
+    Friend WithEvents ComboBox3 As ComboBox
+    Friend WithEvents Label3 As Label
+    Friend WithEvents TabControl1 As TabControl
+    Friend WithEvents TabPage1 As TabPage
+    Friend WithEvents TabPage3 As TabPage
+    Friend WithEvents Label2 As Label
+    Friend WithEvents ComboBox2 As ComboBox
+    Friend WithEvents Chart1 As DataVisualization.Charting.Chart
+    Friend WithEvents TextBox7 As TextBox
+    Friend WithEvents Label8 As Label
+    Friend WithEvents Label11 As Label
+    Friend WithEvents TextBox9 As TextBox
+    Friend WithEvents TextBox21 As TextBox
+    Friend WithEvents Label19 As Label
+    Friend WithEvents Label46 As Label
+    Friend WithEvents Button9 As Button
+    Friend WithEvents Button17 As Button
+    Friend WithEvents ContextMenuStrip1 As ContextMenuStrip
+    Friend WithEvents NewSimulationToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents LoadRunfileToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents Label45 As Label
+    Friend WithEvents TextBox20 As TextBox
+    Friend WithEvents TabPage5 As TabPage
+    Friend WithEvents ComboBox4 As ComboBox
+    Friend WithEvents GroupBox6 As GroupBox
+    Friend WithEvents TextBox2 As TextBox
+    Friend WithEvents Label4 As Label
+    Friend WithEvents Label9 As Label
+    Friend WithEvents CheckBox2 As CheckBox
+    Friend WithEvents ComboBox11 As ComboBox
+    Friend WithEvents Button2 As Button
+    Friend WithEvents Label41 As Label
+    Friend WithEvents Label17 As Label
+    Friend WithEvents TextBox3 As TextBox
+    Friend WithEvents CheckBox1 As CheckBox
+    Friend WithEvents Button6 As Button
+    Friend WithEvents VistaFolderBrowserDialog1 As Ookii.Dialogs.WinForms.VistaFolderBrowserDialog
+    Friend WithEvents Column1 As DataGridViewTextBoxColumn
+    Friend WithEvents Column10 As DataGridViewComboBoxColumn
+    Friend WithEvents Column11 As DataGridViewButtonColumn
+    Friend WithEvents Column2 As DataGridViewComboBoxColumn
+    Friend WithEvents Column3 As DataGridViewComboBoxColumn
+    Friend WithEvents Column4 As DataGridViewButtonColumn
+    Friend WithEvents Column5 As DataGridViewTextBoxColumn
+    Friend WithEvents Column6 As DataGridViewComboBoxColumn
+    Friend WithEvents Column7 As DataGridViewButtonColumn
+    Friend WithEvents Column8 As DataGridViewTextBoxColumn
+    Friend WithEvents Column9 As DataGridViewButtonColumn
+    Friend WithEvents ComboBox5 As ComboBox
+    Friend WithEvents Label5 As Label
+    Friend WithEvents ComboBox6 As ComboBox
+    Friend WithEvents Label10 As Label
+End Class

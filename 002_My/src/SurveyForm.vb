@@ -1,0 +1,3 @@
+Partial Class SurveyForm
+
+End Class

@@ -1,0 +1,8 @@
+Option Explicit On
+
+''' <summary>
+''' Form
+''' </summary>
+Public Class TableEditorForm
+
+End Class
