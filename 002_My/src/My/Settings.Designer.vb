@@ -20,7 +20,7 @@ Namespace My
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), Global.System.ComponentModel.EditorBrowsableAttribute(Global.System.ComponentModel.EditorBrowsableState.Advanced)> _
     Private Shared Sub AutoSaveSettings(ByVal sender As Global.System.Object, ByVal e As Global.System.EventArgs)
         If My.Application.SaveMySettingsOnExit Then
-            Global.AppSettingsAccess.AppSettings.Save()
+            My.Settings.Save()
         End If
     End Sub
 #End If
@@ -56,15 +56,17 @@ Namespace My
     End Class
 End Namespace
 
+Namespace My
 <Global.Microsoft.VisualBasic.HideModuleNameAttribute(),  _
  Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
  Global.System.Runtime.CompilerServices.CompilerGeneratedAttribute()>  _
 Friend Module AppSettingsAccess
     
     <Global.System.ComponentModel.Design.HelpKeywordAttribute("My.Settings")>  _
-    Friend ReadOnly Property AppSettings() As Global.My.MySettings
+    Friend ReadOnly Property Settings() As Global.My.MySettings
         Get
             Return Global.My.MySettings.Default
         End Get
     End Property
 End Module
+End Namespace
