@@ -5,6 +5,37 @@ Partial Class AddLayerForm
     'Required by the Windows Form Designer
     Private components As System.ComponentModel.IContainer
 
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()>
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Me.ComboAsset = New System.Windows.Forms.ComboBox()
+        Me.SuspendLayout()
+        '
+        'ComboAsset
+        '
+        Me.ComboAsset.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.ComboAsset.FormattingEnabled = True
+        Me.ComboAsset.Location = New System.Drawing.Point(12, 12)
+        Me.ComboAsset.Name = "ComboAsset"
+        Me.ComboAsset.Size = New System.Drawing.Size(360, 21)
+        Me.ComboAsset.TabIndex = 0
+        '
+        'AddLayerForm
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(384, 45)
+        Me.Controls.Add(Me.ComboAsset)
+        Me.Name = "AddLayerForm"
+        Me.Text = "AddLayerForm"
+        Me.ResumeLayout(False)
+
+    End Sub
+
+
     Friend WithEvents TabControl1 As TabControl
     Friend WithEvents TabPageXyz As TabPage
     Friend WithEvents TabPageGee As TabPage

@@ -17,6 +17,39 @@ Partial Class LabelStyleEditor
     'Required by the Windows Form Designer
     Private components As System.ComponentModel.IContainer
 
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()>
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Me.PicLsePreview = New System.Windows.Forms.PictureBox()
+        CType(Me.PicLsePreview, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'PicLsePreview
+        '
+        Me.PicLsePreview.BackColor = System.Drawing.Color.White
+        Me.PicLsePreview.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.PicLsePreview.Location = New System.Drawing.Point(0, 0)
+        Me.PicLsePreview.Name = "PicLsePreview"
+        Me.PicLsePreview.Size = New System.Drawing.Size(300, 60)
+        Me.PicLsePreview.TabIndex = 0
+        Me.PicLsePreview.TabStop = False
+        '
+        'LabelStyleEditor
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.Controls.Add(Me.PicLsePreview)
+        Me.Name = "LabelStyleEditor"
+        Me.Size = New System.Drawing.Size(300, 60)
+        CType(Me.PicLsePreview, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+
+    End Sub
+
+
     Friend WithEvents TabLse As System.Windows.Forms.TabControl
     Friend WithEvents PageFont As System.Windows.Forms.TabPage
     Friend WithEvents PageEffects As System.Windows.Forms.TabPage

@@ -24,4 +24,16 @@ Partial Public Class LabelStyleEditor
             Return styleValue
         End Get
     End Property
+
+    ''' <summary>
+    ''' Draws the sample text into the preview, shifted right by the preview offset.
+    ''' </summary>
+    Private Sub RedrawPreview()
+        Dim preview As New Bitmap(Math.Max(1, PicLsePreview.Width), Math.Max(1, PicLsePreview.Height))
+        Using g As Graphics = Graphics.FromImage(preview)
+            g.Clear(PicLsePreview.BackColor)
+            g.DrawString(sampleTextValue, Font, Brushes.Black, previewOffset, 0)
+        End Using
+        PicLsePreview.Image = preview
+    End Sub
 End Class

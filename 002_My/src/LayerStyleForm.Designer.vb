@@ -4,6 +4,36 @@ Partial Class LayerStyleForm
 
     Private components As System.ComponentModel.IContainer
 
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()>
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Me.LblStyleEd = New LabelStyleEditor()
+        Me.SuspendLayout()
+        '
+        'LblStyleEd
+        '
+        Me.LblStyleEd.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.LblStyleEd.Location = New System.Drawing.Point(0, 0)
+        Me.LblStyleEd.Name = "LblStyleEd"
+        Me.LblStyleEd.Size = New System.Drawing.Size(300, 60)
+        Me.LblStyleEd.TabIndex = 0
+        '
+        'LayerStyleForm
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(300, 60)
+        Me.Controls.Add(Me.LblStyleEd)
+        Me.Name = "LayerStyleForm"
+        Me.Text = "LayerStyleForm"
+        Me.ResumeLayout(False)
+
+    End Sub
+
+
     Friend WithEvents LblLayer As Label
     Friend WithEvents LblGeom As Label
     Friend WithEvents TabMain As TabControl

@@ -24,4 +24,12 @@ Public Class PictureListForm
         End If
 
     End Sub
+
+    ''' <summary>
+    ''' Shows the list as busy while Worker runs.
+    ''' </summary>
+    Private Sub Loading()
+        PictureListBox.Enabled = False
+        FileProgressBar.Style = ProgressBarStyle.Marquee
+    End Sub
 End Class

@@ -5,6 +5,26 @@ Partial Class SedimentTransportForm3
     'Required by the Windows Form Designer
     Private components As System.ComponentModel.IContainer
 
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()>
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Me.SuspendLayout()
+        '
+        'SedimentTransportForm3
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(284, 261)
+        Me.Name = "SedimentTransportForm3"
+        Me.Text = "SedimentTransportForm3"
+        Me.ResumeLayout(False)
+
+    End Sub
+
+
     Friend WithEvents Label1 As Label
     Friend WithEvents MethodsGroup As GroupBox
     Friend WithEvents GroupBox2 As GroupBox

@@ -60,7 +60,7 @@ Partial Public Class SedimentTransportForm3
         InitializeComponent()
 
         ' Runs after InitializeComponent, so controls already exist by this point.
-        numofgeneration = 100
+        maxgens = 100
         ' Shared flag reset each time this form is constructed, turning understanding mode off for
         ' all readers.
         GlobalDeclarations.understandingmode = False

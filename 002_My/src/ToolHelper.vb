@@ -1,6 +1,6 @@
 Module ToolHelper
     'Neu 27.10.2022
-    Public ReadOnly Groups As List(Of ModelGroup)
+    Public ReadOnly Groups As New List(Of ModelGroup)
     Private toolPanel As Panel
     Private opacityTrackBar As TrackBar
     Private opacityLabel As Label
