@@ -107,7 +107,7 @@ Partial Public Class MainForm20
     ''' Selecting the first project there already runs Read_Ini_FileSelection_sediment once through
     ''' ComboBox0_SelectedIndexChanged, before the final call.
     ''' </summary>
-    Private Sub Button_SetupProject_Click(sender As Object, e As EventArgs)
+    Private Sub Button_SetupProject_Click(sender As Object, e As EventArgs) Handles Button1.Click
 
 
         'Initialize Grid
@@ -406,6 +406,51 @@ Partial Public Class MainForm20
 
 
         End Try
+
+    End Sub
+
+    ''' <summary>
+    ''' Loads the saved settings in place of the defaults Clear_form sets. The file named by project_settings
+    ''' holds key=value lines keyed by the field names; a key it lacks keeps the default.
+    ''' </summary>
+    Private Sub Read_Project_Settings()
+
+        'Defaults first
+        Clear_form()
+
+        Dim ini As New IniFile(My.Computer.FileSystem.CurrentDirectory + "\ftp_setup.ini")
+        Dim settings As New IniFile(ini.Read("project_settings"))
+        Dim saved = Function(key As String, current As Object) If(settings.Read(key) = "", current, settings.Read(key))
+
+        'Control Section
+        Dflt_JDAY_start = saved("Dflt_JDAY_start", Dflt_JDAY_start)
+        Dflt_HR_JDAY_start = saved("Dflt_HR_JDAY_start", Dflt_HR_JDAY_start)
+        Dflt_JDAY_end = saved("Dflt_JDAY_end", Dflt_JDAY_end)
+        Dflt_HR_JDAY_end = saved("Dflt_HR_JDAY_end", Dflt_HR_JDAY_end)
+        Dflt_timeSeriesIntervalVal = saved("Dflt_timeSeriesIntervalVal", Dflt_timeSeriesIntervalVal)
+        Dflt_timeSeriesInterval = saved("Dflt_timeSeriesInterval", Dflt_timeSeriesInterval)
+        Dflt_timeSeriesIntervalHR = saved("Dflt_timeSeriesIntervalHR", Dflt_timeSeriesIntervalHR)
+        Dflt_Precision_Num = saved("Dflt_Precision_Num", Dflt_Precision_Num)
+        Dflt_Precision_Num_d = saved("Dflt_Precision_Num_d", Dflt_Precision_Num_d)
+        Dflt_Dt_def = saved("Dflt_Dt_def", Dflt_Dt_def)
+        Dflt_Dt_val = saved("Dflt_Dt_val", Dflt_Dt_val)
+        Dflt_Interim_val = saved("Dflt_Interim_val", Dflt_Interim_val)
+        Dflt_Interpolates = saved("Dflt_Interpolates", Dflt_Interpolates)
+        Dflt_NPS_val = saved("Dflt_NPS_val", Dflt_NPS_val)
+        Dflt_Control_FileSize = saved("Dflt_Control_FileSize", Dflt_Control_FileSize)
+
+        'Geometry Section
+        Dflt_scalelinkLength = saved("Dflt_scalelinkLength", Dflt_scalelinkLength)
+        Dflt_scaleWidth = saved("Dflt_scaleWidth", Dflt_scaleWidth)
+        Dflt_timestepCFL = saved("Dflt_timestepCFL", Dflt_timestepCFL)
+
+        'Switches
+        bSwitch_Lateral_Flow = saved("bSwitch_Lateral_Flow", bSwitch_Lateral_Flow)
+        bSwitch_Transport = saved("bSwitch_Transport", bSwitch_Transport)
+        bSwitch_EQDispersion = saved("bSwitch_EQDispersion", bSwitch_EQDispersion)
+        bSwitch_UnsedimentsWQ = saved("bSwitch_UnsedimentsWQ", bSwitch_UnsedimentsWQ)
+        bSwitch_ApplySedimentSourcesWQ = saved("bSwitch_ApplySedimentSourcesWQ", bSwitch_ApplySedimentSourcesWQ)
+        Dflt_Iteration = saved("Dflt_Iteration", Dflt_Iteration)
 
     End Sub
 

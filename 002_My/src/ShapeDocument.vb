@@ -94,6 +94,11 @@ Public Partial Class ShapeDocument
 
     Private Const ChecksumSeed As ULong = 1UL
 
+    ''' <summary>
+    ''' The point count of a document that holds no points; gvxj is compared with it.
+    ''' </summary>
+    Public Const agj As Integer = 0
+
 #End Region '"Constants"
 
 #Region "Properties"
@@ -113,6 +118,32 @@ Public Partial Class ShapeDocument
     Public ReadOnly Property IsOpenState As Boolean
 
     Friend ReadOnly Property IsValid As Boolean
+
+    ''' <summary>
+    ''' The number of points held: the length of _xs, 0 while it is Nothing.
+    ''' </summary>
+    Public ReadOnly Property gvxj As Integer
+        Get
+            Return If(_xs Is Nothing, 0, _xs.Length)
+        End Get
+    End Property
+
+    Public Property adip As ShapeDocument
+
+    Public Property adiu As ShapeDocument
+
+    Public ReadOnly Property adgr As String
+        Get
+            Return FileName
+        End Get
+    End Property
+
+    ''' <summary>
+    ''' The top of the document's elevations (_maxZ) when surface is True, else the bottom (_minZ).
+    ''' </summary>
+    Public Function ade(surface As Boolean) As Double
+        Return If(surface, _maxZ, _minZ)
+    End Function
 
 #End Region '"Properties"
 

@@ -53,6 +53,18 @@ Namespace My
                 Me("UpgradeSnoozeUntil") = value
             End Set
         End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("")>  _
+        Public Property FTP_MAF_Folder() As String
+            Get
+                Return CType(Me("FTP_MAF_Folder"),String)
+            End Get
+            Set
+                Me("FTP_MAF_Folder") = value
+            End Set
+        End Property
     End Class
 End Namespace
 
