@@ -65,6 +65,21 @@ Public NotInheritable Class GridStitcher
 
     Private _bandCount As Integer
 
+    ''' <summary>
+    ''' The pixel buffer as one layer. A stitched grid holds no shape document.
+    ''' </summary>
+    Public ReadOnly Property ghqm As Single()() Implements IRasterProcessor.ghqm
+        Get
+            Return {_pixels}
+        End Get
+    End Property
+
+    Public ReadOnly Property adiu As ShapeDocument Implements IRasterProcessor.adiu
+        Get
+            Return Nothing
+        End Get
+    End Property
+
     Private Const MaxKernelSize As Integer = 64
     Public Const ReservedByteHigh As Byte = 254
 

@@ -34,6 +34,21 @@ Public NotInheritable Partial Class RasterLayer
 
     Public ReadOnly Property Raster As RasterFile
 
+    ''' <summary>
+    ''' One band: its values. A raster layer holds no shape document.
+    ''' </summary>
+    Public ReadOnly Property ghqm As Single()() Implements IRasterProcessor.ghqm
+        Get
+            Return {_values}
+        End Get
+    End Property
+
+    Public ReadOnly Property adiu As ShapeDocument Implements IRasterProcessor.adiu
+        Get
+            Return Nothing
+        End Get
+    End Property
+
 #End Region '"Properties"
 
 End Class

@@ -331,6 +331,16 @@ Partial Public Class SignalProcessor
     Public Property Timestamps As Double()
     Public Property RetryCount As Integer
     Public ReadOnly Property RmsValue As Double
+    Public ReadOnly Property ghqm As Single()() Implements IRasterProcessor.ghqm
+        Get
+            Return phChannelData
+        End Get
+    End Property
+    Public ReadOnly Property adiu As ShapeDocument Implements IRasterProcessor.adiu
+        Get
+            Return phDocument
+        End Get
+    End Property
 
 #End Region ' Property
 
