@@ -1,6 +1,193 @@
 ' Stand-in for System.Windows.Forms.DataVisualization.Charting (Mono's assembly throws NotImplementedException).
+' A Chart holds chart areas, series (found by name) with their points, legends and titles, and draws
+' its series plainly: lines or dots scaled into the client area.
+Imports System.Collections.ObjectModel
+Imports System.Drawing.Drawing2D
+Imports System.Windows.Forms
+
 Namespace System.Windows.Forms.DataVisualization.Charting
     Public Class Chart
         Inherits Global.System.Windows.Forms.Control
+
+        Private Shared ReadOnly Palette As Color() = {Color.SteelBlue, Color.OrangeRed, Color.ForestGreen, Color.DarkViolet, Color.Goldenrod, Color.Teal}
+
+        Public ReadOnly Property ChartAreas As New ChartNamedElementCollection(Of ChartArea)(Me)
+        Public ReadOnly Property Series As New ChartNamedElementCollection(Of Series)(Me)
+        Public ReadOnly Property Legends As New ChartNamedElementCollection(Of Legend)(Me)
+        Public ReadOnly Property Titles As New ChartNamedElementCollection(Of Title)(Me)
+
+        Public Sub New()
+            BackColor = Color.White
+            DoubleBuffered = True
+            ResizeRedraw = True
+        End Sub
+
+        Private Shared Function IsDrawn(p As DataPoint) As Boolean
+            Return p.YValues.Length > 0 AndAlso Not Double.IsNaN(p.XValue) AndAlso Not Double.IsNaN(p.YValues(0)) AndAlso
+                Not Double.IsInfinity(p.XValue) AndAlso Not Double.IsInfinity(p.YValues(0))
+        End Function
+
+        Protected Overrides Sub OnPaint(e As PaintEventArgs)
+            MyBase.OnPaint(e)
+            Dim g = e.Graphics
+            Dim top As Integer = 4
+            For Each t In Titles
+                g.DrawString(t.Text, Font, Brushes.Black, 4, top)
+                top += Font.Height
+            Next
+            Dim plot As New Rectangle(50, top + 4, Width - 60, Height - top - 28)
+            If plot.Width <= 0 OrElse plot.Height <= 0 Then Return
+            g.DrawRectangle(Pens.Gray, plot)
+            Dim all = Series.SelectMany(Function(s) s.Points).Where(AddressOf IsDrawn).ToList()
+            If all.Count = 0 Then Return
+            Dim x0 = all.Min(Function(p) p.XValue), x1 = all.Max(Function(p) p.XValue)
+            Dim y0 = all.Min(Function(p) p.YValues(0)), y1 = all.Max(Function(p) p.YValues(0))
+            If x1 = x0 Then x1 = x0 + 1
+            If y1 = y0 Then y1 = y0 + 1
+            g.DrawString(y1.ToString("G4"), Font, Brushes.Black, 2, plot.Top)
+            g.DrawString(y0.ToString("G4"), Font, Brushes.Black, 2, plot.Bottom - Font.Height)
+            g.DrawString(x0.ToString("G4"), Font, Brushes.Black, plot.Left, plot.Bottom + 2)
+            g.DrawString(x1.ToString("G4"), Font, Brushes.Black, plot.Right - 40, plot.Bottom + 2)
+            For i = 0 To Series.Count - 1
+                Dim s = Series(i)
+                Dim c = If(s.Color.IsEmpty, Palette(i Mod Palette.Length), s.Color)
+                Dim pts = s.Points.Where(AddressOf IsDrawn).Select(Function(p) New PointF(
+                    plot.Left + CSng((p.XValue - x0) / (x1 - x0) * plot.Width),
+                    plot.Bottom - CSng((p.YValues(0) - y0) / (y1 - y0) * plot.Height))).ToArray()
+                Using pen As New Pen(c, Math.Max(1, s.BorderWidth)), brush As New SolidBrush(c)
+                    If s.BorderDashStyle <> ChartDashStyle.NotSet Then pen.DashStyle = CType(s.BorderDashStyle - 1, DashStyle)
+                    If s.ChartType = SeriesChartType.Point OrElse pts.Length = 1 Then
+                        For Each p In pts
+                            g.FillEllipse(brush, p.X - 3, p.Y - 3, 6, 6)
+                        Next
+                    ElseIf pts.Length > 1 Then
+                        g.DrawLines(pen, pts)
+                    End If
+                    If Legends.Count > 0 Then g.DrawString(s.Name, Font, brush, plot.Right - 120, plot.Top + 4 + i * Font.Height)
+                End Using
+            Next
+        End Sub
     End Class
+
+    Public MustInherit Class ChartNamedElement
+        Public Property Name As String = ""
+        Friend Chart As Chart
+    End Class
+
+    ''' <summary>Elements of a chart, also found by name; adding one redraws the chart.</summary>
+    Public Class ChartNamedElementCollection(Of T As ChartNamedElement)
+        Inherits Collection(Of T)
+
+        Private ReadOnly _chart As Chart
+
+        Friend Sub New(chart As Chart)
+            _chart = chart
+        End Sub
+
+        Default Public Overloads ReadOnly Property Item(name As String) As T
+            Get
+                Return Me.First(Function(e) e.Name = name)
+            End Get
+        End Property
+
+        Protected Overrides Sub InsertItem(index As Integer, item As T)
+            item.Chart = _chart
+            MyBase.InsertItem(index, item)
+            _chart.Invalidate()
+        End Sub
+    End Class
+
+    Public Class ChartArea
+        Inherits ChartNamedElement
+    End Class
+
+    Public Class Legend
+        Inherits ChartNamedElement
+    End Class
+
+    Public Class Title
+        Inherits ChartNamedElement
+        Public Property Text As String = ""
+    End Class
+
+    Public Class Series
+        Inherits ChartNamedElement
+        Public ReadOnly Property Points As New DataPointCollection(Me)
+        Public Property ChartType As SeriesChartType = SeriesChartType.Line
+        Public Property ChartArea As String = ""
+        Public Property Legend As String = ""
+        Public Property Color As Color = Color.Empty
+        Public Property BorderWidth As Integer = 1
+        Public Property BorderDashStyle As ChartDashStyle = ChartDashStyle.Solid
+    End Class
+
+    ''' <summary>The points of a series; a change redraws the chart that holds the series.</summary>
+    Public Class DataPointCollection
+        Inherits Collection(Of DataPoint)
+
+        Private ReadOnly _series As Series
+
+        Friend Sub New(series As Series)
+            _series = series
+        End Sub
+
+        Public Function AddXY(xValue As Double, yValue As Double) As Integer
+            Add(New DataPoint(xValue, yValue))
+            Return Count - 1
+        End Function
+
+        Protected Overrides Sub InsertItem(index As Integer, item As DataPoint)
+            MyBase.InsertItem(index, item)
+            _series.Chart?.Invalidate()
+        End Sub
+
+        Protected Overrides Sub ClearItems()
+            MyBase.ClearItems()
+            _series.Chart?.Invalidate()
+        End Sub
+    End Class
+
+    Public Class DataPoint
+        Public Property XValue As Double
+        Public Property YValues As Double() = {}
+
+        Public Sub New()
+        End Sub
+
+        Public Sub New(xValue As Double, yValue As Double)
+            Me.XValue = xValue
+            YValues = {yValue}
+        End Sub
+    End Class
+
+    Public Class StripLine
+    End Class
+
+    Public Class LegendItem
+    End Class
+
+    Public Class VerticalLineAnnotation
+    End Class
+
+    Public Enum SeriesChartType
+        Point
+        Line
+        Area
+    End Enum
+
+    ''' <summary>After NotSet, the members follow System.Drawing.Drawing2D.DashStyle in order.</summary>
+    Public Enum ChartDashStyle
+        NotSet
+        Solid
+        Dash
+        Dot
+        DashDot
+        DashDotDot
+    End Enum
+
+    Public Enum MarkerStyle
+        None
+        Square
+        Circle
+    End Enum
 End Namespace

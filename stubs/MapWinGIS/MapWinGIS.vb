@@ -1,0 +1,102 @@
+' Stand-in for the MapWinGIS ActiveX library (namespace MapWinGIS) and its map control wrapper
+' AxMapWinGIS.AxMap. A Shapefile keeps its shapes and drawing options in memory; AxMap is a plain
+' control that holds the layers it is given and draws nothing.
+Namespace MapWinGIS
+    Public Class Shapefile
+        Private ReadOnly _shapes As New List(Of Shape)
+
+        Public ReadOnly Property DefaultDrawingOptions As New ShapeDrawingOptions
+
+        ''' <summary>Adds the shape at the end and returns its index.</summary>
+        Public Function EditInsertFeature(shape As Shape) As Integer
+            _shapes.Add(shape)
+            Return _shapes.Count - 1
+        End Function
+    End Class
+
+    Public Class Shape
+        Private ReadOnly _points As New List(Of Point)
+
+        Public ReadOnly Property NumPoints As Integer
+            Get
+                Return _points.Count
+            End Get
+        End Property
+
+        ''' <summary>Adds a vertex at the end and returns its index.</summary>
+        Public Function AddPoint(x As Double, y As Double) As Integer
+            _points.Add(New Point With {.x = x, .y = y})
+            Return _points.Count - 1
+        End Function
+    End Class
+
+    Public Class Point
+        Public Property x As Double
+        Public Property y As Double
+    End Class
+
+    ''' <summary>Colours are OLE colours (0x00BBGGRR).</summary>
+    Public Class ShapeDrawingOptions
+        Public Property FillColor As UInteger
+        Public Property FillType As tkFillType
+        Public Property FillTransparency As Single
+        Public Property LineOrHatchColor As UInteger
+        Public Property LineWidth As Single
+    End Class
+
+    Public Class Image
+    End Class
+
+    Public Class GeoProjection
+    End Class
+
+    Public Class GlobalSettings
+    End Class
+
+    Public Class LinePattern
+    End Class
+
+    Public Class GridColorScheme
+    End Class
+
+    Public Enum tkFillType
+        ftSolid
+    End Enum
+
+    Public Enum tkRedrawType
+        RedrawAll
+    End Enum
+
+    Public Enum tkInterpolationMode
+        imNone
+    End Enum
+
+    Public Enum ShpfileType
+        SHP_NULLSHAPE = 0
+        SHP_POINT = 1
+        SHP_POLYLINE = 3
+        SHP_POLYGON = 5
+    End Enum
+
+    Public Enum tkPointSymbolType
+        ptSymbolStandard
+    End Enum
+
+    Public Enum PredefinedColorScheme
+        FallLeaves
+    End Enum
+End Namespace
+
+Namespace AxMapWinGIS
+    Public Class AxMap
+        Inherits Global.System.Windows.Forms.Control
+
+        Private ReadOnly _layers As New List(Of Object)
+
+        ''' <summary>Keeps the layer (a Shapefile or Image) and returns its handle.</summary>
+        Public Function AddLayer(layer As Object, visible As Boolean) As Integer
+            _layers.Add(layer)
+            Return _layers.Count - 1
+        End Function
+    End Class
+End Namespace
