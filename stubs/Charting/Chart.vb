@@ -8,6 +8,7 @@ Imports System.Windows.Forms
 Namespace System.Windows.Forms.DataVisualization.Charting
     Public Class Chart
         Inherits Global.System.Windows.Forms.Control
+        Implements Global.System.ComponentModel.ISupportInitialize
 
         Private Shared ReadOnly Palette As Color() = {Color.SteelBlue, Color.OrangeRed, Color.ForestGreen, Color.DarkViolet, Color.Goldenrod, Color.Teal}
 
@@ -20,6 +21,13 @@ Namespace System.Windows.Forms.DataVisualization.Charting
             BackColor = Color.White
             DoubleBuffered = True
             ResizeRedraw = True
+        End Sub
+
+        ''' <summary>The designer calls these around its settings; nothing needs to wait for them.</summary>
+        Public Sub BeginInit() Implements Global.System.ComponentModel.ISupportInitialize.BeginInit
+        End Sub
+
+        Public Sub EndInit() Implements Global.System.ComponentModel.ISupportInitialize.EndInit
         End Sub
 
         Private Shared Function IsDrawn(p As DataPoint) As Boolean
@@ -172,7 +180,6 @@ Namespace System.Windows.Forms.DataVisualization.Charting
     Public Enum SeriesChartType
         Point
         Line
-        Area
     End Enum
 
     ''' <summary>After NotSet, the members follow System.Drawing.Drawing2D.DashStyle in order.</summary>
@@ -187,7 +194,5 @@ Namespace System.Windows.Forms.DataVisualization.Charting
 
     Public Enum MarkerStyle
         None
-        Square
-        Circle
     End Enum
 End Namespace

@@ -90,6 +90,7 @@ End Namespace
 Namespace AxMapWinGIS
     Public Class AxMap
         Inherits Global.System.Windows.Forms.Control
+        Implements Global.System.ComponentModel.ISupportInitialize
 
         Private ReadOnly _layers As New List(Of Object)
 
@@ -98,5 +99,12 @@ Namespace AxMapWinGIS
             _layers.Add(layer)
             Return _layers.Count - 1
         End Function
+
+        ''' <summary>The designer calls these around its settings; nothing needs to wait for them.</summary>
+        Public Sub BeginInit() Implements Global.System.ComponentModel.ISupportInitialize.BeginInit
+        End Sub
+
+        Public Sub EndInit() Implements Global.System.ComponentModel.ISupportInitialize.EndInit
+        End Sub
     End Class
 End Namespace
