@@ -8,7 +8,7 @@ Partial Public NotInheritable Class AnalysisSeries
     Private Const Tolerance As Double = 0.0001
 
     Private ReadOnly _analysis As AnalysisBase
-    Private ReadOnly _series As SeriesData
+    Private ReadOnly _series As StatisticsHelpers.DataSeries
     Private ReadOnly _mode As AggregationMode
     Private ReadOnly _setting As Setting
 

@@ -29,6 +29,6 @@ Public Class BatchRunForm3
     Private gridMenu As ContextMenuStrip
     Private menuRowIndex As Integer
 
-    Private documents As List(Of ProjectDocument2)
+    Private documents As List(Of ProjectDocument)
 
 End Class

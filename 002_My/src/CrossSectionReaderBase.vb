@@ -55,7 +55,7 @@ Public MustInherit Class CrossSectionReaderBase
 
 #Region "Private Fields for DB"
 
-    Private _meshData As MeshData2
+    Private _meshData As MeshData
     Private ReadOnly _lockObject As Object
     Private _floatBuffer1 As Single()
     Private _floatBuffer2 As Single()

@@ -27,7 +27,7 @@ Public Class FilterEditorForm
 
     Private ReadOnly thirdButton As Button
 
-    Private ReadOnly configStore As ConfigStore
+    Private ReadOnly configStore As KeyValueStore
 
     Private ReadOnly sourceName As String
 
@@ -49,5 +49,5 @@ Public Class FilterEditorForm
     ''' Callers cannot assign a different ConfigStore here, though the object it refers to can still
     ''' change.
     ''' </summary>
-    Public ReadOnly Property Filter As ConfigStore
+    Public ReadOnly Property Filter As KeyValueStore
 End Class

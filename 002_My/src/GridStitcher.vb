@@ -38,7 +38,7 @@ Public NotInheritable Class GridStitcher
 
     Public Const SurfaceFileName As String = "surface.gridtin"
 
-    Private ReadOnly _patches As List(Of SurfaceLayer)
+    Private ReadOnly _patches As List(Of LayerSurface)
     Private ReadOnly _entries As List(Of PatchEntry)
     Private _stitchEntries() As PatchEntry
     Private _fillEntries() As PatchEntry

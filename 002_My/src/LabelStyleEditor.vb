@@ -1,5 +1,5 @@
 Partial Public Class LabelStyleEditor
-    Private styleValue As ConfigStore
+    Private styleValue As KeyValueStore
 
     Private isLoading As Boolean = False
     Private isUpdating As Boolean = False
@@ -19,7 +19,7 @@ Partial Public Class LabelStyleEditor
         End Set
     End Property
 
-    Public ReadOnly Property Style As ConfigStore
+    Public ReadOnly Property Style As KeyValueStore
         Get
             Return styleValue
         End Get

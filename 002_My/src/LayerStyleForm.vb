@@ -22,7 +22,7 @@ Public Class LayerStyleForm
     Private Const PreviewSize As Integer = 52
     Private Const MenuIconSize As Integer = 22
     Private ReadOnly _labelClasses As List(Of LabelClass)
-    Private _labelConfig As ConfigStore
+    Private _labelConfig As KeyValueStore
     Private _labelsChanged As Boolean
     Private _symbolType As Type
     Private _editorType As Type
@@ -39,7 +39,7 @@ Public Class LayerStyleForm
     Private Class LabelClass
         Public Name As String
         Public Expression As String
-        Public Style As ConfigStore
+        Public Style As KeyValueStore
         Public Show As Boolean
     End Class
 

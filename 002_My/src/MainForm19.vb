@@ -26,7 +26,7 @@ Public Class MainForm19
     ''' <summary>
     ''' Nothing until an array is assigned.
     ''' </summary>
-    Dim fil As NamedValue()
+    Dim fil As NamedValue2()
     Dim wshedDone As Boolean
     ''' <summary>
     ''' Starts as an empty string, unlike the other String fields, which stay Nothing until

@@ -8,6 +8,6 @@ Public Class PipeSettingsForm
     Public _isConfirmed As Boolean
     Public _pipeName As String
     Private _layerName As String
-    Private _layer As MapLayer3
+    Private _layer As MapLayer2
 
 End Class

@@ -65,7 +65,7 @@ Public Module PointCloudLoader
         Public ReadOnly Name As String
         Public ReadOnly Index As Integer
         Friend ReadOnly Nodes As List(Of TileNode)
-        Friend ReadOnly Source As TileSource2
+        Friend ReadOnly Source As TileSource
         Friend Palette As RenderSettings
         Friend FilePath As String
         Friend Progress As Double

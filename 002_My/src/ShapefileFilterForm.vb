@@ -13,7 +13,7 @@ Public Class ShapefileFilterForm
     Public Property IsBusy As Boolean
     Public Property IsEnabled As Boolean
     Public Property FilterText As String
-    Public Property SelectedLayer As MapLayer3
-    Public ReadOnly Property TargetLayer As MapLayer3
+    Public Property SelectedLayer As MapLayer2
+    Public ReadOnly Property TargetLayer As MapLayer2
 
 End Class

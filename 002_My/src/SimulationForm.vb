@@ -7,7 +7,7 @@ Partial Public Class SimulationForm
     Public _vectorArrays As GeometryStructs.VectorArrays
     Private _folderPath As String = ""
     Private _stepCount As Integer
-    Public _results As GeometryStructs.IndexPairs
+    Public _results As TerrainModel.IndexPair
     Public _inputRows As List(Of ScenarioRow)
     Public _outputRows As List(Of ScenarioRow)
     Public _timeValues As List(Of Double)

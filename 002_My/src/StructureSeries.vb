@@ -2,7 +2,7 @@ Partial Public NotInheritable Class StructureSeries
     Inherits SeriesSource
 
     Private ReadOnly _resultsFile As UnsteadyResultsFile
-    Private ReadOnly _series As SeriesData
+    Private ReadOnly _series As StatisticsHelpers.DataSeries
     ''' <summary>
     ''' Uses UnsteadyResultsFile.SectionData; it is set after construction, along with _loaded.
     ''' </summary>

@@ -3,7 +3,7 @@ Partial Public NotInheritable Class TableSeries
 
     Private ReadOnly _reader As FlowAreaReader
     Private ReadOnly _useCache As Boolean
-    Private ReadOnly _series As SeriesData
+    Private ReadOnly _series As StatisticsHelpers.DataSeries
     ''' <summary>
     ''' The only field that is not ReadOnly, so the cache can be replaced after construction.
     ''' </summary>

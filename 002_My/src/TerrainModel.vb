@@ -115,7 +115,7 @@ Public Module TerrainModel
     ''' <summary>
     ''' Row and column indices held as two separate arrays, each Nothing until assigned.
     ''' </summary>
-    Friend Class IndexPair
+    Public Class IndexPair
         Public RowIndices() As Integer
         Public ColumnIndices() As Integer
     End Class

@@ -1,0 +1,4 @@
+Public Module ContourConstants
+    Public Class ContourLayerInfo
+    End Class
+End Module

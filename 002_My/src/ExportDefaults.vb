@@ -1,0 +1,4 @@
+Public Module ExportDefaults
+    Public Class ExportBlock
+    End Class
+End Module

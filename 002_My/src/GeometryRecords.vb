@@ -1,0 +1,4 @@
+Public Module GeometryRecords
+    Public Class FaceRecord
+    End Class
+End Module

@@ -1,0 +1,4 @@
+Public Module SurfaceFileConstants
+    Public Class SurfaceProject
+    End Class
+End Module

@@ -1,0 +1,4 @@
+Public Module TerrainDefaults
+    Public Class TerrainOptions
+    End Class
+End Module

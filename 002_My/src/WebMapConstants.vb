@@ -1,0 +1,4 @@
+Public Module WebMapConstants
+    Public Class WebMapSource
+    End Class
+End Module

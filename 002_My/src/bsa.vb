@@ -1,0 +1,4 @@
+Public Module bsa
+    Public Class CellPoint
+    End Class
+End Module
