@@ -2,5 +2,5 @@
 ''' A public field: other code writes it directly, and no change notification is raised.
 ''' </summary>
 Public Class DemoOptionsForm
-    Public _materialOptions As ModelBuilder.ShapeElement
+    Friend _materialOptions As ModelBuilder.ShapeElement
 End Class

@@ -71,6 +71,21 @@ Partial Public MustInherit Class ModelElement
     ''' subclass override.
     ''' </summary>
     Public MustOverride Function GetValue(sender As Integer) As Double Implements ILookupTable.GetValue
-    Public MustOverride Function ReadName(sender As Integer) As String
+    Public MustOverride Function ReadName(sender As Integer) As String Implements ILookupTable.GetName
     Public MustOverride Function ReadCount(sender As Integer) As Integer
+    Public MustOverride Function FindIndex(value As Double) As Integer Implements ILookupTable.FindIndex
+    ''' <summary>
+    ''' Releases every cached raster and empties the cache, so the element is no longer ready.
+    ''' </summary>
+    Public Sub Dispose() Implements IDisposable.Dispose
+        SyncLock cacheLock
+            For Each entry In entryCache.Values
+                entry.Raster.Dispose()
+            Next
+            entryCache.Clear()
+            loadedKeys.Clear()
+            cacheSize = 0
+            ready = False
+        End SyncLock
+    End Sub
 End Class

@@ -12,17 +12,8 @@ Friend NotInheritable Class RasterDecoder
     Friend Shared _useNullFill As Boolean
 
     Private _isLoaded As Boolean
-    Private _width As Integer
-    Private _height As Integer
-    Private _minX As Double
-    Private _minY As Double
-    Private _maxX As Double
-    Private _maxY As Double
     Private _hasData As Boolean
-    Private _samples As Single()
     Private _buffer As Single()
-    Private _isReady As Boolean
-    Private _tileOffsets As Integer()
     Private _rawBytes As Byte()
     Private _maskBytes As Byte()
     Private _rowBuffer As Single()
@@ -86,8 +77,6 @@ Friend NotInheritable Class RasterDecoder
     Private _isCompressed As Boolean
 
     Private _isSmoothed As Boolean
-
-    Private _gamma As Double
 
     Private _scale As Double
 
