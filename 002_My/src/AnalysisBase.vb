@@ -79,6 +79,12 @@ Partial Public MustInherit Class AnalysisBase
 
 #End Region 'Abstract
 
+    ''' <summary>
+    ''' The base holds only a name and a location, so there is nothing to release here.
+    ''' </summary>
+    Public Overridable Sub Dispose() Implements IDisposable.Dispose
+    End Sub
+
 #End Region 'Class Methods
 
 End Class

@@ -14,6 +14,32 @@ Partial Public MustInherit Class BufferedSource
     Private ReadOnly _pool As Queue(Of Single())
 
     Public MustOverride ReadOnly Property SourceName() As String
+
+    ''' <summary>
+    ''' Empties the block cache, the pool and the usage list and drops the buffer, so IsOpen turns
+    ''' False. A second call does nothing.
+    ''' </summary>
+    Public Sub Dispose() Implements IDisposable.Dispose
+        SyncLock _syncRoot
+            If _disposed Then Return
+            _cache.Clear()
+            _usage.Clear()
+            _pool.Clear()
+            _buffer = Nothing
+            _disposed = True
+        End SyncLock
+    End Sub
+
+    ''' <summary>
+    ''' The index of value in the current buffer, or -1 when it is not there or no buffer is open.
+    ''' </summary>
+    Public Function FindIndex(ByVal value As Double) As Integer Implements ILookupTable.FindIndex
+        Return If(_buffer Is Nothing, -1, Array.IndexOf(_buffer, CSng(value)))
+    End Function
+
+    Public Function GetName(ByVal index As Integer) As String Implements ILookupTable.GetName
+        Return SourceName & "(" & index & ")"
+    End Function
     Public Property Position() As Long
         Get
             Return _position

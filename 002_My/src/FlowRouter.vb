@@ -16,4 +16,11 @@ Partial Public Class FlowRouter
     ''' </summary>
     Private ReadOnly disposables As List(Of IDisposable)
     Private ReadOnly stepLength As Double
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For Each item In disposables
+            item.Dispose()
+        Next
+        disposables.Clear()
+    End Sub
 End Class

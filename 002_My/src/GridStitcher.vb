@@ -73,4 +73,19 @@ Public NotInheritable Class GridStitcher
     ''' </summary>
     Public Const ReservedByteMax As Byte = 255
 
+    ''' <summary>
+    ''' Drops the pixel buffer and the patch lists; a second call does nothing.
+    ''' </summary>
+    Public Sub Dispose() Implements IDisposable.Dispose
+        SyncLock _syncRoot
+            If _disposed Then Return
+            _pixels = Nothing
+            _pixelsLoaded = False
+            _patches.Clear()
+            _entries.Clear()
+            _isReady = False
+            _disposed = True
+        End SyncLock
+    End Sub
+
 End Class

@@ -15,6 +15,11 @@ Partial Public Class Integrator
     Private ReadOnly blend As Func(Of Double, Double, Double)
     Private subscription As IDisposable
 
+    Public Sub Dispose() Implements IDisposable.Dispose
+        subscription?.Dispose()
+        subscription = Nothing
+    End Sub
+
     Private Class SampleBuffer
         Public Xs As Single()
         Public Ys As Single()

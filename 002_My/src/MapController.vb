@@ -79,4 +79,17 @@ Public Class MapController
     Private _fillLayer As RenderSettings
     Private _displayLayer As RenderSettings
 
+    ''' <summary>
+    ''' Disposes the current, previous and pending stitchers and drops the buffer. The shared
+    ''' DibSection belongs to every controller and stays.
+    ''' </summary>
+    Public Sub Dispose() Implements IDisposable.Dispose
+        _stitcher?.Dispose()
+        _previousStitcher?.Dispose()
+        _pendingStitcher?.Dispose()
+        _buffer = Nothing
+        _hasBuffer = False
+        _isLoaded = False
+    End Sub
+
 End Class

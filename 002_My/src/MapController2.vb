@@ -161,4 +161,15 @@ Public Partial Class MapController2
 
 #End Region '"Properties"
 
+    ''' <summary>
+    ''' Closes the slope, flow and depth rasters. The shared DibSection belongs to every controller
+    ''' and stays.
+    ''' </summary>
+    Public Sub Dispose() Implements IDisposable.Dispose
+        _slopeRaster?.Dispose()
+        _flowRaster?.Dispose()
+        _depthRaster?.Dispose()
+        _isLoaded = False
+    End Sub
+
 End Class

@@ -65,6 +65,16 @@ Partial Public Class MapLayer : Implements IDisposable, IMapLayer
     End Property
 
     ''' <summary>
+    ''' Releases the layer's own DibSection and its tiles; a second call does nothing.
+    ''' </summary>
+    Public Sub Dispose() Implements IDisposable.Dispose
+        If _disposed Then Return
+        _dib.Dispose()
+        _tiles.Clear()
+        _disposed = True
+    End Sub
+
+    ''' <summary>
     ''' A mutable per-tile record with public fields. Grouped names share the trailing type, so
     ''' _width, _height and _stride are all Integer.
     ''' </summary>

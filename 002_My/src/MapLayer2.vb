@@ -64,6 +64,24 @@ Public NotInheritable Class MapLayer2
     Private retryCount As Integer
     Private layerKey As String
 
+    Private ReadOnly Property Catalog As ExportSettings Implements IFeatureSource.Catalog
+        Get
+            Return Settings
+        End Get
+    End Property
+
+    ''' <summary>
+    ''' Stops the refresh timer and releases the transformation and the DibSection; a second call
+    ''' does nothing.
+    ''' </summary>
+    Public Sub Dispose() Implements IDisposable.Dispose
+        If disposed Then Return
+        refreshTimer?.Dispose()
+        transform?.Dispose()
+        dib.Dispose()
+        disposed = True
+    End Sub
+
     Private NotInheritable Class TileBounds
         Public Key As String
         Public Levels() As Integer

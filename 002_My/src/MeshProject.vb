@@ -29,6 +29,20 @@ Partial Public Class MeshProject : Implements IDisposable, IDataSource
     Private ReadOnly _syncLock As New Object
     Private _sourceValues As Single(), _targetValues As Single()
 
+    ''' <summary>
+    ''' Releases the map view and the bounds the project holds; a second call does nothing.
+    ''' </summary>
+    Public Sub Dispose() Implements IDisposable.Dispose
+        SyncLock _syncLock
+            If _disposed Then Return
+            _mapView?.Dispose()
+            _bounds?.Dispose()
+            _sourceValues = Nothing
+            _targetValues = Nothing
+            _disposed = True
+        End SyncLock
+    End Sub
+
     Public Property FilePath() As String
         Get
             Return _filePath

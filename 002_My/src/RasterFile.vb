@@ -82,4 +82,17 @@ Public NotInheritable Partial Class RasterFile : Implements IDisposable
 
 #End Region '"Properties"
 
+    ''' <summary>
+    ''' Releases both GDAL datasets and closes the file.
+    ''' </summary>
+    Public Sub Dispose() Implements IDisposable.Dispose
+        SyncLock _syncRoot
+            _dataset?.Dispose()
+            _outputDataset?.Dispose()
+            _dataset = Nothing
+            _outputDataset = Nothing
+            _isOpen = False
+        End SyncLock
+    End Sub
+
 End Class

@@ -36,4 +36,15 @@ Public NotInheritable Partial Class RasterLayer
 
 #End Region '"Properties"
 
+    ''' <summary>
+    ''' Closes the raster and drops the loaded values; a second call does nothing.
+    ''' </summary>
+    Public Sub Dispose() Implements IDisposable.Dispose
+        If _disposed Then Return
+        Raster?.Dispose()
+        _values = Nothing
+        _isLoaded = False
+        _disposed = True
+    End Sub
+
 End Class

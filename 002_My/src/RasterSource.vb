@@ -12,5 +12,10 @@ Partial Public Class RasterSource
     Private ReadOnly rasterWidth As Integer
     Private ReadOnly rasterHeight As Integer
 
+    Public Sub Dispose() Implements IDisposable.Dispose
+        gdalDataset?.Dispose()
+        gdalDataset = Nothing
+    End Sub
+
     'Neu 27.10.2022
 End Class

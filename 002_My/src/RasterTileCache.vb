@@ -19,4 +19,18 @@ Partial Public Class RasterTileCache
     Private ReadOnly tileList As LinkedList(Of KeyValuePair(Of Long, Single()))
     Private ReadOnly cacheLock As Object
 
+    ''' <summary>
+    ''' Empties the tile cache and releases the GDAL band and dataset.
+    ''' </summary>
+    Public Sub Dispose() Implements IDisposable.Dispose
+        SyncLock cacheLock
+            tileIndex.Clear()
+            tileList.Clear()
+            band?.Dispose()
+            dataset?.Dispose()
+            band = Nothing
+            dataset = Nothing
+        End SyncLock
+    End Sub
+
 End Class

@@ -33,6 +33,12 @@ Partial Public MustInherit Class SeriesSource
 
     Public Overridable ReadOnly Property IsCumulative As Boolean
 
+    ''' <summary>
+    ''' The base holds nothing to release.
+    ''' </summary>
+    Public Overridable Sub Dispose() Implements System.IDisposable.Dispose
+    End Sub
+
 #End Region
 
 #End Region 'class methods

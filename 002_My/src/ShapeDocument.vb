@@ -150,6 +150,10 @@ Public Partial Class ShapeDocument
         Private ReadOnly _stream As System.IO.Stream
         Private ReadOnly _buffer() As Byte
         Private _position As Integer
+
+        Public Sub Dispose() Implements IDisposable.Dispose
+            _stream.Dispose()
+        End Sub
     End Class
 
 #End Region '"Nested Types"

@@ -12,4 +12,10 @@ Partial Friend MustInherit Class SolverBase2
 
     Public Overridable ReadOnly Property Title As String
 
+    ''' <summary>
+    ''' The base holds nothing to release.
+    ''' </summary>
+    Public Overridable Sub Dispose() Implements IDisposable.Dispose
+    End Sub
+
 End Class

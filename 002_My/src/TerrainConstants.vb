@@ -57,6 +57,12 @@ Partial Public Module TerrainConstants
         ''' </summary>
         Public MustOverride Function ReadCell(row As Integer, column As Integer, buffer As Single()) As Boolean
 
+        ''' <summary>
+        ''' The base holds only its origin and cell size; GdalRasterSource releases its GDAL objects.
+        ''' </summary>
+        Public Overridable Sub Dispose() Implements IDisposable.Dispose
+        End Sub
+
     End Class
 
     Partial Public NotInheritable Class ThresholdSource

@@ -105,6 +105,22 @@ Partial Public Class UnsteadyResultsFile
 
 #End Region 'Class Properties
 
+    ''' <summary>
+    ''' Releases the depth and velocity results and empties the cached blocks and series.
+    ''' </summary>
+    Public Sub Dispose() Implements IDisposable.Dispose
+        _depthResult?.Dispose()
+        _velocityResult?.Dispose()
+        SyncLock _blockLock
+            _cellBlocks.Clear()
+            _faceBlocks.Clear()
+        End SyncLock
+        SyncLock _seriesLock
+            _seriesCache.Clear()
+        End SyncLock
+        _isOpen = False
+    End Sub
+
 #Region "private classes"
 
     ''' <summary>

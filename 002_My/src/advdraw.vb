@@ -43,6 +43,17 @@ Partial Friend NotInheritable Class DibSection
     ''' </summary>
     Private backBufferPixels As Byte() 'バックバッファ画像
 
+    ''' <summary>バックバッファのビットマップとデバイスコンテキストを解放します</summary>
+    Public Sub Dispose() Implements IDisposable.Dispose
+        If bufferDC = IntPtr.Zero Then Return
+        SelectObject(bufferDC, oldBitmap)
+        DeleteObject(bitmapHandle)
+        DeleteDC(bufferDC)
+        bufferDC = IntPtr.Zero
+        bitmapHandle = IntPtr.Zero
+        backBufferPixels = Nothing
+    End Sub
+
     ''' <summary>デバイスコンテキストを作成する</summary>
     ''' <param name="hDC">既存のデバイスコンテキスト。 null 参照の場合、関数は、プライマリ ディスプレイに対して互換性のあるデバイスコンテキストを作成します。</param>
     ''' <returns>関数が成功すると、新しいデバイスコンテキストへのハンドルが返されます</returns>
