@@ -23,6 +23,21 @@ Partial Public Class AdaptiveIntegrator
     Private errorEstimate As Double
     Private previousError As Double
 
+    ''' <summary>
+    ''' Inside where the point converts within the integrator's bounds.
+    ''' </summary>
+    Public Function IsInside(x As Double, y As Double) As Boolean Implements IBoundsCheck.IsInside
+        Dim u, v As Double
+        Return TryConvert(x, y, u, v)
+    End Function
+
+    ''' <summary>
+    ''' Inside when all four corners of the box are.
+    ''' </summary>
+    Public Function IsInsideBox(x1 As Double, y1 As Double, x2 As Double, y2 As Double) As Boolean Implements IBoundsCheck.IsInsideBox
+        Return IsInside(x1, y1) AndAlso IsInside(x2, y1) AndAlso IsInside(x1, y2) AndAlso IsInside(x2, y2)
+    End Function
+
     Private Class StepState
         Public Indices As Integer()
         Public Times As Double()

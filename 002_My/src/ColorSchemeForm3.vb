@@ -5,6 +5,12 @@ Partial Public Class ColorSchemeForm3
         ''' Set only at construction, so the wrapper always reports the same window handle.
         ''' </summary>
         Private ReadOnly _handle As IntPtr
+
+        Public ReadOnly Property Handle As IntPtr Implements IWin32Window.Handle
+            Get
+                Return _handle
+            End Get
+        End Property
     End Class
     Private Class SchemeEntry
         Public Method As FlowMethod

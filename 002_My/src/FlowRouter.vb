@@ -17,6 +17,27 @@ Partial Public Class FlowRouter
     Private ReadOnly disposables As List(Of IDisposable)
     Private ReadOnly stepLength As Double
 
+    ''' <summary>
+    ''' Gives the water surface and the bed level at (x, y); False where the point is dry, the
+    ''' surface lying no more than the tolerance above the bed.
+    ''' </summary>
+    Public Function TryConvert(x As Double, y As Double, ByRef resultX As Double, ByRef resultY As Double) As Boolean Implements IPointConverter.TryConvert
+        resultX = surfaceFunction(x, y)
+        resultY = bedFunction(x, y)
+        Return resultX - resultY > tolerance
+    End Function
+
+    ''' <summary>
+    ''' The blend of the water surface at both points.
+    ''' </summary>
+    Public Function Interpolate(x1 As Double, y1 As Double, x2 As Double, y2 As Double) As Double Implements IPointConverter.Interpolate
+        Return Blend(surfaceFunction(x1, y1), surfaceFunction(x2, y2))
+    End Function
+
+    Public Function Blend(first As Double, second As Double) As Double Implements IValueBlender.Blend
+        Return blendFunction(first, second)
+    End Function
+
     Public Sub Dispose() Implements IDisposable.Dispose
         For Each item In disposables
             item.Dispose()

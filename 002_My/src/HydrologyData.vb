@@ -95,6 +95,23 @@ Public Module HydrologyData
         Friend Alphas As Single()
         Friend Scales As Single()
         Friend Cells As CellData
+
+        ''' <summary>
+        ''' Rebuilds the surface at the value of its current state.
+        ''' </summary>
+        Public Sub Refresh() Implements IRefreshable.Refresh
+            CreateWorkItem(BuildModel(Context.State.Value, False)).Execute()
+            Context.IsDirty = False
+        End Sub
+
+        Friend Function BuildModel(value As Double, reportSedimentData As Boolean) As StepState Implements IModelFactory.BuildModel
+            Return New StepState With {.Name = Title, .Value = value, .IsValid = Count > 0, .IsFinal = Not reportSedimentData}
+        End Function
+
+        Friend Function CreateWorkItem(state As StepState) As WorkItem Implements IModelFactory.CreateWorkItem
+            Context.State = state
+            Return New LayerWorkItem With {.Surface = Me}
+        End Function
     End Class
 
     Public NotInheritable Class LayerItem
@@ -158,6 +175,23 @@ Public Module HydrologyData
         Friend MinValue As Double
         Friend MaxValue As Double
         Friend Header As ChunkHeader
+
+        ''' <summary>
+        ''' Rebuilds the mesh at the value of its current state.
+        ''' </summary>
+        Public Sub Refresh() Implements IRefreshable.Refresh
+            CreateWorkItem(BuildModel(Context.State.Value, False)).Execute()
+            Context.IsDirty = False
+        End Sub
+
+        Friend Function BuildModel(value As Double, reportSedimentData As Boolean) As StepState Implements IModelFactory.BuildModel
+            Return New StepState With {.Name = Label, .Value = value, .IsValid = Xs IsNot Nothing, .IsFinal = Not reportSedimentData}
+        End Function
+
+        Friend Function CreateWorkItem(state As StepState) As WorkItem Implements IModelFactory.CreateWorkItem
+            Context.State = state
+            Return New SurfaceWorkItem With {.Mesh = Me}
+        End Function
     End Class
 
     Friend NotInheritable Class ChunkHeader
@@ -270,6 +304,13 @@ Public Module HydrologyData
         Public Mesh As SurfaceMesh
         Public Buffers As MeshBuffers
         Public Textures As HelixToolkit.SharpDX.TextureModel()
+
+        ''' <summary>
+        ''' Fills Buffers with one part holding the mesh's vertices and triangles.
+        ''' </summary>
+        Public Overrides Sub Execute()
+            Buffers = BuildBuffers(Mesh.Xs, Mesh.Ys, Mesh.Heights, Mesh.Indices)
+        End Sub
     End Class
 
     Partial Private NotInheritable Class GraphWorkItem
@@ -277,7 +318,25 @@ Public Module HydrologyData
 
         Public Graph As GraphLayer
         Public Entries As List(Of RainSimulation.RainDrop.Particle)
+
+        ''' <summary>
+        ''' Takes a copy of the graph's particles, so the graph can go on changing its own list.
+        ''' </summary>
+        Public Overrides Sub Execute()
+            Entries = New List(Of RainSimulation.RainDrop.Particle)(Graph.Particles)
+        End Sub
     End Class
+
+    ''' <summary>
+    ''' One buffer part from vertex coordinates and triangle indices; 12 bytes a vertex, 4 an index.
+    ''' </summary>
+    Private Function BuildBuffers(xs As IList, ys As IList, zs As IList, triangles As Integer()) As MeshBuffers
+        Dim positions(xs.Count - 1) As Numerics.Vector3
+        For i = 0 To positions.Length - 1
+            positions(i) = New Numerics.Vector3(CSng(xs(i)), CSng(ys(i)), CSng(zs(i)))
+        Next
+        Return New MeshBuffers With {.Positions = {positions}, .Triangles = {triangles}, .ByteCount = positions.Length * 12L + triangles.Length * 4L}
+    End Function
 
     ''' <summary>
     ''' In these jagged arrays, each inner array is allocated and sized on its own. ByteCount is
@@ -345,6 +404,13 @@ Public Module HydrologyData
         Public Surface As LayerSurface
         Public Buffers As MeshBuffers
         Public Textures As HelixToolkit.SharpDX.TextureModel()
+
+        ''' <summary>
+        ''' Fills Buffers with one part holding the surface's vertices and triangles.
+        ''' </summary>
+        Public Overrides Sub Execute()
+            Buffers = BuildBuffers(Surface.Xs, Surface.Ys, Surface.Elevations, Surface.Indices)
+        End Sub
     End Class
 
     Private NotInheritable Class TextureBuffer
@@ -395,6 +461,23 @@ Public Module HydrologyData
         Friend Width As Integer
         Friend Height2 As Integer
         Friend Indices As Integer()
+
+        ''' <summary>
+        ''' Takes a fresh copy of the particles at the value of the current state.
+        ''' </summary>
+        Public Sub Refresh() Implements IRefreshable.Refresh
+            CreateWorkItem(BuildModel(Context.State.Value, False)).Execute()
+            Context.IsDirty = False
+        End Sub
+
+        Friend Function BuildModel(value As Double, reportSedimentData As Boolean) As StepState Implements IModelFactory.BuildModel
+            Return New StepState With {.Name = Title, .Value = value, .IsValid = Particles IsNot Nothing, .IsFinal = Not reportSedimentData}
+        End Function
+
+        Friend Function CreateWorkItem(state As StepState) As WorkItem Implements IModelFactory.CreateWorkItem
+            Context.State = state
+            Return New GraphWorkItem With {.Graph = Me}
+        End Function
     End Class
 
 End Module

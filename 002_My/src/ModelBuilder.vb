@@ -68,6 +68,24 @@ Module ModelBuilder
         Private ReadOnly _context As HydrologyData.LayerContext
         Public _parentNode As LayerNode
         Public _name As String
+
+        Public Sub Refresh() Implements HydrologyData.IRefreshable.Refresh
+            CreateWorkItem(BuildModel(_context.State.Value, False)).Execute()
+            _context.IsDirty = False
+        End Sub
+
+        Friend Function BuildModel(value As Double, reportSedimentData As Boolean) As HydrologyData.StepState Implements HydrologyData.IModelFactory.BuildModel
+            Return New HydrologyData.StepState With {.Name = _name, .Value = value, .IsValid = xValues IsNot Nothing, .IsFinal = Not reportSedimentData}
+        End Function
+
+        ''' <summary>
+        ''' A leaf has no mesh work of its own; its work is that of the surface of the project its
+        ''' parent node shows.
+        ''' </summary>
+        Friend Function CreateWorkItem(state As HydrologyData.StepState) As HydrologyData.WorkItem Implements HydrologyData.IModelFactory.CreateWorkItem
+            _context.State = state
+            Return _parentNode._layer.Surface.CreateWorkItem(state)
+        End Function
     End Class
 
     ''' <summary>
