@@ -18,4 +18,20 @@ Partial Public NotInheritable Class AnalysisSeries
 
     Public Overrides ReadOnly Property Length As Integer
 
+    Public Overrides Function GetValue(ByVal index As Integer) As Double
+        Return _series._yValues(index)
+    End Function
+
+    ''' <summary>
+    ''' Runs the analysis with this series' setting.
+    ''' </summary>
+    Public Overrides Sub Prepare(ByVal token As System.Threading.CancellationToken)
+        _analysis.Run(Nothing, _setting, token)
+    End Sub
+
+    Public Overrides Function GetValueAsync(ByVal index As Integer, ByVal token As System.Threading.CancellationToken) As Double
+        token.ThrowIfCancellationRequested()
+        Return GetValue(index)
+    End Function
+
 End Class

@@ -117,6 +117,27 @@ Public Class WaterFlowResult
     End Property
 
     ''' <summary>
+    ''' The values of this kind's dataset; the kind's number is its place in the file's dataset list.
+    ''' </summary>
+    Private ReadOnly Property Values As Single()
+        Get
+            Return _resultsFile._datasetInfos(_kind)._data
+        End Get
+    End Property
+
+    Public Overrides Function GetValue(ByVal index As Integer) As Double
+        Return Values(index)
+    End Function
+
+    Protected Overrides Function LoadBlock(ByVal blockIndex As Integer) As Single()
+        Return Slice(Values, blockIndex, _resultsFile.BlockLength)
+    End Function
+
+    Protected Overrides Function AllocateBuffer() As Single()
+        Return New Single(_resultsFile.BlockLength - 1) {}
+    End Function
+
+    ''' <summary>
     ''' Members carry explicit values, so reordering them does not change the integer each kind
     ''' stands for.
     ''' </summary>
@@ -146,5 +167,17 @@ Friend Class FlowSeries
             Return "BurialRateError"
         End Get
     End Property
+
+    Public Overrides Function GetValue(ByVal index As Integer) As Double
+        Return _values(index)
+    End Function
+
+    Protected Overrides Function LoadBlock(ByVal blockIndex As Integer) As Single()
+        Return Slice(_values, blockIndex, _resultsFile.BlockLength)
+    End Function
+
+    Protected Overrides Function AllocateBuffer() As Single()
+        Return New Single(_resultsFile.BlockLength - 1) {}
+    End Function
 
 End Class

@@ -31,4 +31,24 @@ Partial Public MustInherit Class BoundaryBase
         End Get
     End Property
 
+    ''' <summary>
+    ''' Runs each solver the boundary has, first to fourth.
+    ''' </summary>
+    Public Overrides Sub Run(ByVal dataHolderConditions As ModelData, _
+                             ByVal inputConditions As Setting, _
+                             ByVal token As System.Threading.CancellationToken)
+        For Each solver In {_first, _second, _third, _fourth}
+            token.ThrowIfCancellationRequested()
+            solver?.Run(dataHolderConditions, inputConditions, token)
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' The boundary's result is that of its first solver.
+    ''' </summary>
+    Public Overrides Function Evaluate(ByVal timeIndex As Double, _
+                                       ByVal token As System.Threading.CancellationToken) As FlowResult
+        Return _first.Calculate(token)
+    End Function
+
 End Class

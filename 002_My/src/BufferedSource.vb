@@ -40,6 +40,16 @@ Partial Public MustInherit Class BufferedSource
     Public Function GetName(ByVal index As Integer) As String Implements ILookupTable.GetName
         Return SourceName & "(" & index & ")"
     End Function
+
+    ''' <summary>
+    ''' Copies block blockIndex of the given length out of values; the last block may be shorter.
+    ''' </summary>
+    Protected Shared Function Slice(ByVal values As Single(), ByVal blockIndex As Integer, ByVal length As Integer) As Single()
+        Dim start = blockIndex * length
+        Dim block(Math.Min(length, values.Length - start) - 1) As Single
+        Array.Copy(values, start, block, 0, block.Length)
+        Return block
+    End Function
     Public Property Position() As Long
         Get
             Return _position

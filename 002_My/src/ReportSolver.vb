@@ -26,6 +26,21 @@ Partial Friend NotInheritable Class ReportSolver
 
     Public Overrides ReadOnly Property Title As String
 
+    ''' <summary>
+    ''' Takes the data's levels, converted by the conversion factor, and its flows as the result.
+    ''' </summary>
+    Public Overrides Sub Run(ByVal data As ModelData, _
+                             ByVal options As Setting, _
+                             ByVal token As System.Threading.CancellationToken)
+        token.ThrowIfCancellationRequested()
+        _result = New FlowResult With {._levels = data._zValues.Select(Function(v) v * _conversionFactor).ToArray(), ._flows = data._yValues}
+    End Sub
+
+    Public Overrides Function Calculate(ByVal token As System.Threading.CancellationToken) As FlowResult
+        token.ThrowIfCancellationRequested()
+        Return _result
+    End Function
+
     Private NotInheritable Class ReportState
         Public _values As Dictionary(Of String, Object)
         Public _count As Integer

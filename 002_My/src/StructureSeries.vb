@@ -17,4 +17,23 @@ Partial Public NotInheritable Class StructureSeries
 
     Public Overrides ReadOnly Property HasTimes As Boolean
 
+    Public Overrides Function GetValue(ByVal index As Integer) As Double
+        Return _series._yValues(index)
+    End Function
+
+    ''' <summary>
+    ''' Starts the section list once; later calls keep it.
+    ''' </summary>
+    Public Overrides Sub Prepare(ByVal token As System.Threading.CancellationToken)
+        If _loaded Then Return
+        token.ThrowIfCancellationRequested()
+        _sections = New List(Of UnsteadyResultsFile.SectionData)
+        _loaded = True
+    End Sub
+
+    Public Overrides Function GetValueAsync(ByVal index As Integer, ByVal token As System.Threading.CancellationToken) As Double
+        token.ThrowIfCancellationRequested()
+        Return GetValue(index)
+    End Function
+
 End Class

@@ -19,4 +19,21 @@ Partial Public NotInheritable Class TableSeries
 
     Public Overrides ReadOnly Property IsCumulative As Boolean
 
+    Public Overrides Function GetValue(ByVal index As Integer) As Double
+        Return _series._yValues(index)
+    End Function
+
+    ''' <summary>
+    ''' Starts an empty cache when this series caches.
+    ''' </summary>
+    Public Overrides Sub Prepare(ByVal token As System.Threading.CancellationToken)
+        token.ThrowIfCancellationRequested()
+        If _useCache Then _cache = New Dictionary(Of Integer, Double())
+    End Sub
+
+    Public Overrides Function GetValueAsync(ByVal index As Integer, ByVal token As System.Threading.CancellationToken) As Double
+        token.ThrowIfCancellationRequested()
+        Return GetValue(index)
+    End Function
+
 End Class

@@ -19,6 +19,22 @@ Partial Friend NotInheritable Class TimeSeriesSolver
 
     Public Overrides ReadOnly Property Title As String
 
+    ''' <summary>
+    ''' Takes the data's levels and flows as the result and marks the run completed.
+    ''' </summary>
+    Public Overrides Sub Run(ByVal data As ModelData, _
+                             ByVal options As Setting, _
+                             ByVal token As System.Threading.CancellationToken)
+        token.ThrowIfCancellationRequested()
+        _result = New FlowResult With {._levels = data._zValues, ._flows = data._yValues}
+        _completed = True
+    End Sub
+
+    Public Overrides Function Calculate(ByVal token As System.Threading.CancellationToken) As FlowResult
+        token.ThrowIfCancellationRequested()
+        Return _result
+    End Function
+
     Private NotInheritable Class Buffer
         ''' <summary>
         ''' Single values use 4 bytes each, half the size of Double.

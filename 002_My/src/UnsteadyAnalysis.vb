@@ -37,4 +37,25 @@ Partial Public NotInheritable Class UnsteadyAnalysis
 
     Public Overrides ReadOnly Property IsEnabled As Boolean
 
+    ''' <summary>
+    ''' Keeps the model data and setting, runs the solver and stores its result.
+    ''' </summary>
+    Public Overrides Sub Run(ByVal dataHolderConditions As ModelData, _
+                             ByVal inputConditions As Setting, _
+                             ByVal token As System.Threading.CancellationToken)
+        _modelData = dataHolderConditions
+        _setting = inputConditions
+        _solver.Run(dataHolderConditions, inputConditions, token)
+        _result = _solver.Calculate(token)
+    End Sub
+
+    ''' <summary>
+    ''' The result of the last run.
+    ''' </summary>
+    Public Overrides Function Evaluate(ByVal timeIndex As Double, _
+                                       ByVal token As System.Threading.CancellationToken) As FlowResult
+        token.ThrowIfCancellationRequested()
+        Return _result
+    End Function
+
 End Class
