@@ -9,4 +9,24 @@ Partial Public Class CompositeProvider
     Public ReadOnly Clock As MapController
     Public ReadOnly Palette As LayerInfo
 
+    Public Overrides ReadOnly Property DisplayName As String
+        Get
+            Return Tiles.DisplayName
+        End Get
+    End Property
+
+    Public Overrides ReadOnly Property Key As String
+        Get
+            Return Tiles.FilePath
+        End Get
+    End Property
+
+    ''' <summary>
+    ''' None of the parts converts points, so there is no converter to return.
+    ''' </summary>
+    Public Overrides Function Resolve(ByRef message As String) As IPointConverter
+        message = DisplayName & ": no point converter"
+        Return Nothing
+    End Function
+
 End Class

@@ -11,4 +11,25 @@ Partial Public Class ConfigProvider
     Private Shared sharedPath As String
     Private Shared sharedInterpolator As GridInterpolator
 
+    Public Overrides ReadOnly Property DisplayName As String
+        Get
+            Return layerName
+        End Get
+    End Property
+
+    Public Overrides ReadOnly Property Key As String
+        Get
+            Return fileName & "|" & fieldName
+        End Get
+    End Property
+
+    ''' <summary>
+    ''' The shared interpolator serves only the file it was loaded from.
+    ''' </summary>
+    Public Overrides Function Resolve(ByRef message As String) As IPointConverter
+        If sharedPath = fileName Then Return sharedInterpolator
+        message = fileName & ": not loaded"
+        Return Nothing
+    End Function
+
 End Class

@@ -7,4 +7,24 @@ Partial Public Class ModelProvider
     Public ReadOnly Options As ModelGroup
     Private settingsNode As ProjectNode2
 
+    Public Overrides ReadOnly Property DisplayName As String
+        Get
+            Return Options.GroupCaption
+        End Get
+    End Property
+
+    Public Overrides ReadOnly Property Key As String
+        Get
+            Return Options.GroupKey
+        End Get
+    End Property
+
+    ''' <summary>
+    ''' A model group converts no points, so there is no converter to return.
+    ''' </summary>
+    Public Overrides Function Resolve(ByRef message As String) As IPointConverter
+        message = DisplayName & ": no point converter"
+        Return Nothing
+    End Function
+
 End Class

@@ -86,6 +86,19 @@ Public Module RenderHelper
     Public NotInheritable Class DefaultProvider
         Inherits ModelProvider
         Implements IRenderProvider
+
+        ''' <summary>
+        ''' The weight is the blend of the converter, which also blends values.
+        ''' </summary>
+        Public Function GetWeight(converter As IPointConverter) As Func(Of Double, Double, Double) Implements IRenderProvider.GetWeight
+            Return AddressOf DirectCast(converter, IValueBlender).Blend
+        End Function
+
+        ''' <summary>
+        ''' Holds no cached state, so there is nothing to reset.
+        ''' </summary>
+        Public Sub Reset() Implements IRenderProvider.Reset
+        End Sub
     End Class
 
     Public NotInheritable Class MaterialProvider
@@ -98,6 +111,34 @@ Public Module RenderHelper
         ''' </summary>
         Private Shared _cachedItem As ModelData2.ModelItem
         Private Shared _integrator As Integrator
+
+        Public Overrides ReadOnly Property DisplayName As String
+            Get
+                Return _sourceShader._name
+            End Get
+        End Property
+
+        Public Overrides ReadOnly Property Key As String
+            Get
+                Return _sourceLayout._name
+            End Get
+        End Property
+
+        ''' <summary>
+        ''' The shared integrator is the converter.
+        ''' </summary>
+        Public Overrides Function Resolve(ByRef message As String) As IPointConverter
+            If _integrator Is Nothing Then message = DisplayName & ": no integrator"
+            Return _integrator
+        End Function
+
+        Public Function GetWeight(converter As IPointConverter) As Func(Of Double, Double, Double) Implements IRenderProvider.GetWeight
+            Return AddressOf DirectCast(converter, IValueBlender).Blend
+        End Function
+
+        Public Sub Reset() Implements IRenderProvider.Reset
+            _cachedItem = Nothing
+        End Sub
     End Class
 
     Public NotInheritable Class FileMaterialProvider
@@ -113,6 +154,41 @@ Public Module RenderHelper
         ''' </summary>
         Private Shared _lastKey As String
         Private Shared _converter As IPointConverter
+
+        Public Overrides ReadOnly Property DisplayName As String
+            Get
+                Return _sourceName
+            End Get
+        End Property
+
+        Public Overrides ReadOnly Property Key As String
+            Get
+                Return _sourcePath
+            End Get
+        End Property
+
+        ''' <summary>
+        ''' The shared converter serves only the file it was made for.
+        ''' </summary>
+        Public Overrides Function Resolve(ByRef message As String) As IPointConverter
+            If _lastKey = Key Then Return _converter
+            message = _sourcePath & ": not loaded"
+            Return Nothing
+        End Function
+
+        Public Function GetWeight(converter As IPointConverter) As Func(Of Double, Double, Double) Implements IRenderProvider.GetWeight
+            Return AddressOf DirectCast(converter, IValueBlender).Blend
+        End Function
+
+        ''' <summary>
+        ''' Releases the resource and forgets the shared converter.
+        ''' </summary>
+        Public Sub Reset() Implements IRenderProvider.Reset
+            _resource?.Dispose()
+            _resource = Nothing
+            _lastKey = Nothing
+            _converter = Nothing
+        End Sub
     End Class
 
     Private NotInheritable Class RenderJob

@@ -77,6 +77,24 @@ Partial Public Module TerrainConstants
         ''' </summary>
         Private ReadOnly _maskTiles As Dictionary(Of Integer, Boolean())
 
+        ''' <summary>
+        ''' Reads the cell from the wrapped source where its centre is inside; False elsewhere. The
+        ''' inside test is worked out once for each tile of _tileSize by _tileSize cells.
+        ''' </summary>
+        Public Overrides Function ReadCell(row As Integer, column As Integer, buffer As Single()) As Boolean
+            Dim key = ((row \ _tileSize) << 16) Or (column \ _tileSize)
+            Dim mask As Boolean() = Nothing
+            If Not _maskTiles.TryGetValue(key, mask) Then
+                mask = New Boolean(_tileSize * _tileSize - 1) {}
+                Dim top = row - row Mod _tileSize, left = column - column Mod _tileSize
+                For i = 0 To mask.Length - 1
+                    mask(i) = _isInside(_originX + (left + i Mod _tileSize + 0.5) * _cellWidth, _originY + (top + i \ _tileSize + 0.5) * _cellHeight)
+                Next
+                _maskTiles(key) = mask
+            End If
+            Return mask((row Mod _tileSize) * _tileSize + column Mod _tileSize) AndAlso _source.ReadCell(row, column, buffer)
+        End Function
+
     End Class
 
     ''' <summary>
@@ -242,6 +260,17 @@ Partial Public Module TerrainConstants
 
         Private ReadOnly _raster As RasterFile
 
+        ''' <summary>
+        ''' Reads the raster's pixel at the cell, counted from the start row and column; False
+        ''' outside the raster.
+        ''' </summary>
+        Public Overrides Function ReadCell(row As Integer, column As Integer, buffer As Single()) As Boolean
+            Dim r = _startRow + row, c = _startColumn + column
+            If r < 0 OrElse c < 0 OrElse r >= _raster.Height OrElse c >= _raster.Width Then Return False
+            buffer(0) = _raster.PixelValues(r * _raster.Width + c)
+            Return True
+        End Function
+
     End Class
 
     Partial Public NotInheritable Class GdalRasterSource
@@ -256,6 +285,24 @@ Partial Public Module TerrainConstants
         Private ReadOnly _noData As Single
         Private ReadOnly _hasNoData As Boolean
         Private ReadOnly _invertY As Boolean
+
+        ''' <summary>
+        ''' Reads one pixel of the band, counting rows from the bottom when _invertY is set; False
+        ''' where the pixel holds the no-data value.
+        ''' </summary>
+        Public Overrides Function ReadCell(row As Integer, column As Integer, buffer As Single()) As Boolean
+            Dim r = _startRow + row, c = _startColumn + column
+            If _invertY Then r = _band.YSize - 1 - r
+            _band.ReadRaster(c, r, 1, 1, buffer, 1, 1, 0, 0)
+            Return Not (_hasNoData AndAlso buffer(0) = _noData)
+        End Function
+
+        Public Overrides Sub Dispose()
+            _band?.Dispose()
+            _dataset?.Dispose()
+            _band = Nothing
+            _dataset = Nothing
+        End Sub
 
     End Class
 
