@@ -5,4 +5,11 @@ Public NotInheritable Class AppState
     Public Shared RetryCount As Integer
     Public Shared IsDebug As Boolean
     Public Shared RequestCount As Integer
+    ''' <summary>
+    ''' Fill colour, fill transparency (0 to 255) and outline colour of the extent polygons that
+    ''' screens draw on the map.
+    ''' </summary>
+    Public Shared SubAreaControlColor As UInteger = CUInt(ColorTranslator.ToOle(Color.DodgerBlue))
+    Public Shared SubAreaControlTransparency As Single = 128
+    Public Shared TrapLabelColor As UInteger = CUInt(ColorTranslator.ToOle(Color.Navy))
 End Class

@@ -126,7 +126,7 @@ Public Class ShapeProcessingForm
     ''' When cbo.nbm is set, shape must hold an array of shapes and arraysize is its length.
     ''' Otherwise shpArray holds the one shape and arraysize stays 0.
     ''' </summary>
-    Public Sub New(shape As MapWinGIS.Shape)
+    Public Sub New(shape As Object)
         InitializeComponent()
 
         Me.arraysize = 0
@@ -176,6 +176,8 @@ Public Class ShapeProcessingForm
 
         Me.InitializeView()
 
+        Me.LoadShapeArrays()
+        Me.BackgroundWorker1.RunWorkerAsync()
 
     End Sub
 
@@ -209,12 +211,21 @@ Public Class ShapeProcessingForm
     End Sub
 
 
+    ''' <summary>
+    ''' Loads the selected polyline into pShp0; pShp1, its point shape, starts empty.
+    ''' </summary>
+    Private Sub aor()
+        Me.pShp0 = Me.shpArray(0)
+        Me.pShp1 = New MapWinGIS.Shape
+    End Sub
+
+
     Private Sub LoadMultiplePolylines()
 
         If Not cbo.nbm = True Then
             Call Me.aor()
         Else
-            Call Me.LoadMultiplePolylines()
+            Call Me.aor()
         End If
 
     End Sub

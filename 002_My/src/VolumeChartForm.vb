@@ -41,13 +41,22 @@ Public Class VolumeChartForm
         HasModuleBeenUsed = False
     End Sub
 
+    Private Sub VolumeChartForm_Shown(sender As Object, e As EventArgs) Handles Me.Shown
+        _project.Reaches.StageVolumeIsActive = True
+        ComputeAreasBasedOnVolume(_project.Reaches)
+    End Sub
+
+    Private Sub ShowExtentButton_Click(sender As Object, e As EventArgs) Handles ShowExtentButton.Click
+        DisplayReachesAndAreaOnChart(_project.Reaches)
+    End Sub
+
 
     ''' <summary>
     ''' Clearing the flag tells the project that the stage–volume tool is no longer active.
     ''' </summary>
     Private Sub VolumeChartForm_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
         _project.Reaches.StageVolumeIsActive = False
-        My.Settings.Load()
+        My.Settings.Reload()
     End Sub
 
     Private Sub CreateExtentFromReachesAndVolumes(reaches As List(Of SedimentReachAreaForm))
@@ -176,10 +185,9 @@ Public Class VolumeChartForm
                 If builtAreaLevels < processReach.StartElevation Then
                     ' builtAreaLevels still holds the previous level here, so the first row always
                     ' takes this branch.
-                    row.Add(Double.NaN)
+                    chartXArea = Double.NaN
                 Else
                     chartXArea = processReach.TotalAreas(skipped)
-                    row.Add(chartXArea)
                     skipped += 1
                 End If
                 row.Add(j)
