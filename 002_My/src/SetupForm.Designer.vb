@@ -46,4 +46,13 @@ Partial Class SetupForm
     Friend WithEvents ButtonDownload As Button
     Friend WithEvents Button1 As Button
     Friend WithEvents Button3 As Button
+
+    'NOTE: el Diseñador de Windows Forms necesita el siguiente procedimiento
+    <System.Diagnostics.DebuggerStepThrough()>
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.Name = "SetupForm"
+        Me.Text = "SetupForm"
+    End Sub
 End Class
