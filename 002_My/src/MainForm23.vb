@@ -740,4 +740,9 @@ Partial Public Class MainForm23
     <DllImport("user32.dll")>
     Private Shared Function ShowWindow(p0 As IntPtr, p1 As Integer) As Boolean
     End Function
+
+    Private Sub MainForm23_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        SharedState4.MainWindow = Me
+        Logger._owner = Me
+    End Sub
 End Class
