@@ -1,6 +1,6 @@
 ' Stand-in for System.Windows.Forms.DataVisualization.Charting (Mono's assembly throws NotImplementedException).
 ' A Chart holds chart areas, series (found by name) with their points, legends and titles, and draws
-' its series plainly: lines or dots scaled into the client area.
+' its series plainly: each series' points joined by lines scaled into the client area.
 Imports System.Collections.ObjectModel
 Imports System.Drawing.Drawing2D
 Imports System.Windows.Forms
@@ -8,7 +8,6 @@ Imports System.Windows.Forms
 Namespace System.Windows.Forms.DataVisualization.Charting
     Public Class Chart
         Inherits Global.System.Windows.Forms.Control
-        Implements Global.System.ComponentModel.ISupportInitialize
 
         Private Shared ReadOnly Palette As Color() = {Color.SteelBlue, Color.OrangeRed, Color.ForestGreen, Color.DarkViolet, Color.Goldenrod, Color.Teal}
 
@@ -21,13 +20,6 @@ Namespace System.Windows.Forms.DataVisualization.Charting
             BackColor = Color.White
             DoubleBuffered = True
             ResizeRedraw = True
-        End Sub
-
-        ''' <summary>The designer calls these around its settings; nothing needs to wait for them.</summary>
-        Public Sub BeginInit() Implements Global.System.ComponentModel.ISupportInitialize.BeginInit
-        End Sub
-
-        Public Sub EndInit() Implements Global.System.ComponentModel.ISupportInitialize.EndInit
         End Sub
 
         Private Shared Function IsDrawn(p As DataPoint) As Boolean
@@ -58,16 +50,14 @@ Namespace System.Windows.Forms.DataVisualization.Charting
             g.DrawString(x1.ToString("G4"), Font, Brushes.Black, plot.Right - 40, plot.Bottom + 2)
             For i = 0 To Series.Count - 1
                 Dim s = Series(i)
-                Dim c = If(s.Color.IsEmpty, Palette(i Mod Palette.Length), s.Color)
+                Dim c = Palette(i Mod Palette.Length)
                 Dim pts = s.Points.Where(AddressOf IsDrawn).Select(Function(p) New PointF(
                     plot.Left + CSng((p.XValue - x0) / (x1 - x0) * plot.Width),
                     plot.Bottom - CSng((p.YValues(0) - y0) / (y1 - y0) * plot.Height))).ToArray()
-                Using pen As New Pen(c, Math.Max(1, s.BorderWidth)), brush As New SolidBrush(c)
+                Using pen As New Pen(c), brush As New SolidBrush(c)
                     If s.BorderDashStyle <> ChartDashStyle.NotSet Then pen.DashStyle = CType(s.BorderDashStyle - 1, DashStyle)
-                    If s.ChartType = SeriesChartType.Point OrElse pts.Length = 1 Then
-                        For Each p In pts
-                            g.FillEllipse(brush, p.X - 3, p.Y - 3, 6, 6)
-                        Next
+                    If pts.Length = 1 Then
+                        g.FillEllipse(brush, pts(0).X - 3, pts(0).Y - 3, 6, 6)
                     ElseIf pts.Length > 1 Then
                         g.DrawLines(pen, pts)
                     End If
@@ -121,11 +111,6 @@ Namespace System.Windows.Forms.DataVisualization.Charting
     Public Class Series
         Inherits ChartNamedElement
         Public ReadOnly Property Points As New DataPointCollection(Me)
-        Public Property ChartType As SeriesChartType = SeriesChartType.Line
-        Public Property ChartArea As String = ""
-        Public Property Legend As String = ""
-        Public Property Color As Color = Color.Empty
-        Public Property BorderWidth As Integer = 1
         Public Property BorderDashStyle As ChartDashStyle = ChartDashStyle.Solid
     End Class
 
@@ -138,11 +123,6 @@ Namespace System.Windows.Forms.DataVisualization.Charting
         Friend Sub New(series As Series)
             _series = series
         End Sub
-
-        Public Function AddXY(xValue As Double, yValue As Double) As Integer
-            Add(New DataPoint(xValue, yValue))
-            Return Count - 1
-        End Function
 
         Protected Overrides Sub InsertItem(index As Integer, item As DataPoint)
             MyBase.InsertItem(index, item)
@@ -158,14 +138,6 @@ Namespace System.Windows.Forms.DataVisualization.Charting
     Public Class DataPoint
         Public Property XValue As Double
         Public Property YValues As Double() = {}
-
-        Public Sub New()
-        End Sub
-
-        Public Sub New(xValue As Double, yValue As Double)
-            Me.XValue = xValue
-            YValues = {yValue}
-        End Sub
     End Class
 
     Public Class StripLine
@@ -176,11 +148,6 @@ Namespace System.Windows.Forms.DataVisualization.Charting
 
     Public Class VerticalLineAnnotation
     End Class
-
-    Public Enum SeriesChartType
-        Point
-        Line
-    End Enum
 
     ''' <summary>After NotSet, the members follow System.Drawing.Drawing2D.DashStyle in order.</summary>
     Public Enum ChartDashStyle

@@ -1,11 +1,17 @@
 ' Stand-in for the MapWinGIS ActiveX library (namespace MapWinGIS) and its map control wrapper
 ' AxMapWinGIS.AxMap. A Shapefile keeps its shapes and drawing options in memory; AxMap is a plain
-' control that holds the layers it is given and draws nothing.
+' control that holds the layers it is given, by handle and name, and draws nothing.
 Namespace MapWinGIS
     Public Class Shapefile
         Private ReadOnly _shapes As New List(Of Shape)
 
         Public ReadOnly Property DefaultDrawingOptions As New ShapeDrawingOptions
+
+        ''' <summary>Starts an empty shapefile in memory; no file is written.</summary>
+        Public Function CreateNew(shapefileName As String, shapefileType As ShpfileType) As Boolean
+            _shapes.Clear()
+            Return True
+        End Function
 
         ''' <summary>Adds the shape at the end and returns its index.</summary>
         Public Function EditInsertFeature(shape As Shape) As Integer
@@ -15,24 +21,29 @@ Namespace MapWinGIS
     End Class
 
     Public Class Shape
-        Private ReadOnly _points As New List(Of Point)
+        Private ReadOnly _points As New List(Of Global.MapWinGIS.Point)
 
-        Public ReadOnly Property NumPoints As Integer
+        ''' <summary>Setting it adds blank points at the end or drops the last ones.</summary>
+        Public Property NumPoints As Integer
             Get
                 Return _points.Count
             End Get
+            Set(value As Integer)
+                While _points.Count < value
+                    _points.Add(New Global.MapWinGIS.Point)
+                End While
+                If _points.Count > value Then _points.RemoveRange(value, _points.Count - value)
+            End Set
         End Property
 
-        ''' <summary>Adds a vertex at the end and returns its index.</summary>
-        Public Function AddPoint(x As Double, y As Double) As Integer
-            _points.Add(New Point With {.x = x, .y = y})
-            Return _points.Count - 1
-        End Function
+        Public ReadOnly Property Point(pointIndex As Integer) As Global.MapWinGIS.Point
+            Get
+                Return _points(pointIndex)
+            End Get
+        End Property
     End Class
 
     Public Class Point
-        Public Property x As Double
-        Public Property y As Double
     End Class
 
     ''' <summary>Colours are OLE colours (0x00BBGGRR).</summary>
@@ -90,21 +101,64 @@ End Namespace
 Namespace AxMapWinGIS
     Public Class AxMap
         Inherits Global.System.Windows.Forms.Control
-        Implements Global.System.ComponentModel.ISupportInitialize
 
-        Private ReadOnly _layers As New List(Of Object)
+        Private NotInheritable Class LayerEntry
+            Public Handle As Integer
+            Public Name As String = ""
+            Public Layer As Object
+        End Class
 
-        ''' <summary>Keeps the layer (a Shapefile or Image) and returns its handle.</summary>
+        ''' <summary>The layers by position, bottom first: the last one is on top.</summary>
+        Private ReadOnly _layers As New List(Of LayerEntry)
+        Private _nextHandle As Integer
+
+        Public ReadOnly Property NumLayers As Integer
+            Get
+                Return _layers.Count
+            End Get
+        End Property
+
+        ''' <summary>Puts the layer (a Shapefile or Image) on top and returns its new handle.</summary>
         Public Function AddLayer(layer As Object, visible As Boolean) As Integer
-            _layers.Add(layer)
-            Return _layers.Count - 1
+            _layers.Add(New LayerEntry With {.Handle = _nextHandle, .Layer = layer})
+            _nextHandle += 1
+            Return _nextHandle - 1
         End Function
 
-        ''' <summary>The designer calls these around its settings; nothing needs to wait for them.</summary>
-        Public Sub BeginInit() Implements Global.System.ComponentModel.ISupportInitialize.BeginInit
+        Private Function Entry(layerHandle As Integer) As LayerEntry
+            Return _layers.First(Function(l) l.Handle = layerHandle)
+        End Function
+
+        Public Function get_LayerHandle(layerPosition As Integer) As Integer
+            Return _layers(layerPosition).Handle
+        End Function
+
+        ''' <summary>-1 when no layer has this handle.</summary>
+        Public Function get_LayerPosition(layerHandle As Integer) As Integer
+            Return _layers.FindIndex(Function(l) l.Handle = layerHandle)
+        End Function
+
+        Public Function get_LayerName(layerHandle As Integer) As String
+            Return Entry(layerHandle).Name
+        End Function
+
+        Public Sub set_LayerName(layerHandle As Integer, name As String)
+            Entry(layerHandle).Name = name
         End Sub
 
-        Public Sub EndInit() Implements Global.System.ComponentModel.ISupportInitialize.EndInit
+        ''' <summary>Nothing when the layer is not a shapefile.</summary>
+        Public Function get_Shapefile(layerHandle As Integer) As Global.MapWinGIS.Shapefile
+            Return TryCast(Entry(layerHandle).Layer, Global.MapWinGIS.Shapefile)
+        End Function
+
+        Public Sub MoveLayerTop(initialPosition As Integer)
+            Dim entry = _layers(initialPosition)
+            _layers.RemoveAt(initialPosition)
+            _layers.Add(entry)
+        End Sub
+
+        Public Sub Redraw()
+            Invalidate()
         End Sub
     End Class
 End Namespace

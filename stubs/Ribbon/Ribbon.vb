@@ -6,7 +6,6 @@ Namespace System.Windows.Forms
         Inherits Control
 
         Public ReadOnly Property Tabs As New List(Of RibbonTab)
-        Public ReadOnly Property OrbDropDown As New RibbonOrbDropDown
 
         Private ReadOnly _tabBar As New FlowLayoutPanel With {.Dock = DockStyle.Top, .AutoSize = True}
         Private ReadOnly _itemBar As New FlowLayoutPanel With {.Dock = DockStyle.Fill}
@@ -22,8 +21,6 @@ Namespace System.Windows.Forms
         Protected Overrides Sub OnHandleCreated(e As EventArgs)
             MyBase.OnHandleCreated(e)
             _tabBar.Controls.Clear()
-            Dim orbItems = OrbDropDown.MenuItems.Concat(OrbDropDown.RecentItems).Concat(OrbDropDown.OptionItems).ToList()
-            If orbItems.Count > 0 Then _tabBar.Controls.Add(MakeButton(New RibbonButton With {.Text = "File"}, orbItems))
             For Each rt In Tabs
                 Dim b As New Button With {.Text = rt.Text, .AutoSize = True, .FlatStyle = FlatStyle.Flat}
                 AddHandler b.Click, Sub() ShowTab(rt)
@@ -39,33 +36,27 @@ Namespace System.Windows.Forms
             For Each panel In tab.Panels
                 Dim box As New GroupBox With {.Text = panel.Text, .AutoSize = True, .AutoSizeMode = AutoSizeMode.GrowAndShrink}
                 Dim flow As New FlowLayoutPanel With {.Dock = DockStyle.Fill, .AutoSize = True, .WrapContents = False}
-                AddItems(flow, panel.Items)
+                For Each item In panel.Items
+                    If TypeOf item Is RibbonSeparator Then
+                        flow.Controls.Add(New Label With {.AutoSize = False, .Width = 2, .Height = 40, .BorderStyle = BorderStyle.Fixed3D})
+                    ElseIf TypeOf item Is RibbonButton Then
+                        flow.Controls.Add(MakeButton(DirectCast(item, RibbonButton)))
+                    End If
+                Next
                 box.Controls.Add(flow)
                 _itemBar.Controls.Add(box)
             Next
         End Sub
 
-        Private Sub AddItems(flow As FlowLayoutPanel, items As List(Of RibbonItem))
-            For Each item In items
-                If TypeOf item Is RibbonItemGroup Then
-                    AddItems(flow, DirectCast(item, RibbonItemGroup).Items)
-                ElseIf TypeOf item Is RibbonSeparator Then
-                    flow.Controls.Add(New Label With {.AutoSize = False, .Width = 2, .Height = 40, .BorderStyle = BorderStyle.Fixed3D})
-                Else
-                    flow.Controls.Add(MakeButton(item, DirectCast(item, RibbonButton).DropDownItems))
-                End If
-            Next
-        End Sub
-
         ''' <summary>A button that raises the item's Click, then drops down the item's own items if it has any.</summary>
-        Private Function MakeButton(item As RibbonItem, dropDownItems As List(Of RibbonItem)) As Button
+        Private Function MakeButton(item As RibbonButton) As Button
             Dim b As New Button With {.Text = item.Text, .AutoSize = True}
             AddHandler b.Click,
                 Sub()
                     item.RaiseClick()
-                    If dropDownItems.Count = 0 Then Return
+                    If item.DropDownItems.Count = 0 Then Return
                     Dim menu As New ContextMenuStrip()
-                    For Each sub1 In dropDownItems
+                    For Each sub1 In item.DropDownItems
                         If TypeOf sub1 Is RibbonSeparator Then
                             menu.Items.Add(New ToolStripSeparator())
                         Else
@@ -77,12 +68,6 @@ Namespace System.Windows.Forms
                 End Sub
             Return b
         End Function
-    End Class
-
-    Public Class RibbonOrbDropDown
-        Public ReadOnly Property MenuItems As New List(Of RibbonItem)
-        Public ReadOnly Property RecentItems As New List(Of RibbonItem)
-        Public ReadOnly Property OptionItems As New List(Of RibbonItem)
     End Class
 
     Public Class RibbonTab
@@ -118,7 +103,6 @@ Namespace System.Windows.Forms
 
     Public Class RibbonItemGroup
         Inherits RibbonItem
-        Public ReadOnly Property Items As New List(Of RibbonItem)
     End Class
 
     Public Class RibbonDescriptionMenuItem
