@@ -288,12 +288,12 @@ Partial Public Module TerrainConstants
 
         ''' <summary>
         ''' Reads one pixel of the band, counting rows from the bottom when _invertY is set; False
-        ''' where the pixel holds the no-data value.
+        ''' where the read fails or the pixel holds the no-data value.
         ''' </summary>
         Public Overrides Function ReadCell(row As Integer, column As Integer, buffer As Single()) As Boolean
             Dim r = _startRow + row, c = _startColumn + column
             If _invertY Then r = _band.YSize - 1 - r
-            _band.ReadRaster(c, r, 1, 1, buffer, 1, 1, 0, 0)
+            If _band.ReadRaster(c, r, 1, 1, buffer, 1, 1, 0, 0) <> OSGeo.GDAL.CPLErr.CE_None Then Return False
             Return Not (_hasNoData AndAlso buffer(0) = _noData)
         End Function
 
