@@ -23,10 +23,10 @@ Partial Public NotInheritable Class AnalysisSeries
     End Function
 
     ''' <summary>
-    ''' Runs the analysis with this series' setting.
+    ''' The values are held in the series already, so there is nothing to load.
     ''' </summary>
     Public Overrides Sub Prepare(ByVal token As System.Threading.CancellationToken)
-        _analysis.Run(Nothing, _setting, token)
+        token.ThrowIfCancellationRequested()
     End Sub
 
     Public Overrides Function GetValueAsync(ByVal index As Integer, ByVal token As System.Threading.CancellationToken) As Double
