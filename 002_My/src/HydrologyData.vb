@@ -105,7 +105,7 @@ Public Module HydrologyData
         End Sub
 
         Friend Function BuildModel(value As Double, reportSedimentData As Boolean) As StepState Implements IModelFactory.BuildModel
-            Return New StepState With {.Name = Title, .Value = value, .IsValid = Count > 0, .IsFinal = Not reportSedimentData}
+            Return New StepState With {.Name = Title, .Value = value, .IsValid = Count > 0}
         End Function
 
         Friend Function CreateWorkItem(state As StepState) As WorkItem Implements IModelFactory.CreateWorkItem
@@ -185,7 +185,7 @@ Public Module HydrologyData
         End Sub
 
         Friend Function BuildModel(value As Double, reportSedimentData As Boolean) As StepState Implements IModelFactory.BuildModel
-            Return New StepState With {.Name = Label, .Value = value, .IsValid = Xs IsNot Nothing, .IsFinal = Not reportSedimentData}
+            Return New StepState With {.Name = Label, .Value = value, .IsValid = Xs IsNot Nothing}
         End Function
 
         Friend Function CreateWorkItem(state As StepState) As WorkItem Implements IModelFactory.CreateWorkItem
@@ -471,7 +471,7 @@ Public Module HydrologyData
         End Sub
 
         Friend Function BuildModel(value As Double, reportSedimentData As Boolean) As StepState Implements IModelFactory.BuildModel
-            Return New StepState With {.Name = Title, .Value = value, .IsValid = Particles IsNot Nothing, .IsFinal = Not reportSedimentData}
+            Return New StepState With {.Name = Title, .Value = value, .IsValid = Particles IsNot Nothing}
         End Function
 
         Friend Function CreateWorkItem(state As StepState) As WorkItem Implements IModelFactory.CreateWorkItem

@@ -75,7 +75,7 @@ Module ModelBuilder
         End Sub
 
         Friend Function BuildModel(value As Double, reportSedimentData As Boolean) As HydrologyData.StepState Implements HydrologyData.IModelFactory.BuildModel
-            Return New HydrologyData.StepState With {.Name = _name, .Value = value, .IsValid = xValues IsNot Nothing, .IsFinal = Not reportSedimentData}
+            Return New HydrologyData.StepState With {.Name = _name, .Value = value, .IsValid = xValues IsNot Nothing}
         End Function
 
         ''' <summary>
