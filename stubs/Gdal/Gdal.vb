@@ -1,6 +1,6 @@
-' Stand-in for the GDAL/OGR/OSR bindings (namespaces OSGeo.GDAL, OSGeo.OGR, OSGeo.OSR). There is no
-' GDAL here and nothing in the program opens a dataset, so these hold no native objects: Dispose has
-' nothing to release and a band has no pixels.
+' Stand-in for the GDAL/OGR/OSR bindings (namespaces OSGeo.GDAL, OSGeo.OGR, OSGeo.OSR): the program
+' only declares these types, so they are types only, apart from the few members the raster sources
+' call: Dispose, Band.YSize and Band.ReadRaster. Nothing native stands behind them, so a read fails.
 Namespace OSGeo.GDAL
     Public Class Dataset
         Implements IDisposable
@@ -14,14 +14,18 @@ Namespace OSGeo.GDAL
 
         Public ReadOnly Property YSize As Integer
 
-        ''' <summary>The band has no pixels, so the buffer is left as it is.</summary>
-        Public Sub ReadRaster(xOff As Integer, yOff As Integer, xSize As Integer, ySize As Integer, buffer As Single(),
-                              buf_xSize As Integer, buf_ySize As Integer, pixelSpace As Integer, lineSpace As Integer)
-        End Sub
+        Public Function ReadRaster(xOff As Integer, yOff As Integer, xSize As Integer, ySize As Integer, buffer As Single(), buf_xSize As Integer, buf_ySize As Integer, pixelSpace As Integer, lineSpace As Integer) As CPLErr
+            Return CPLErr.CE_Failure
+        End Function
 
         Public Sub Dispose() Implements IDisposable.Dispose
         End Sub
     End Class
+
+    Public Enum CPLErr
+        CE_None = 0
+        CE_Failure = 3
+    End Enum
 
     Public Enum DataType
         GDT_Unknown
