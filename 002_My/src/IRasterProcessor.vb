@@ -3,4 +3,6 @@
 ''' and controllers hold as their sources.
 ''' </summary>
 Public Interface IRasterProcessor
+    ReadOnly Property ghqm As Single()()
+    ReadOnly Property adiu As ShapeDocument
 End Interface
