@@ -700,7 +700,7 @@ Partial Public Class MainForm23
     ''' position.
     ''' </summary>
     Private Const SW_RESTORE As Integer = 9
-    Private _viewerWindow As ViewerWindow
+    Private _viewerWindow As Object
     ''' <summary>
     ''' MeshSched is not a control but is still WithEvents. Assigning a new MeshMonitor detaches
     ''' every Handles-bound handler from the old instance and attaches it to the new one. Assigning
