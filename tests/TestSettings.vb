@@ -1,0 +1,2 @@
+' Forms under Mono share one X display: the test classes run one after another.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
