@@ -38,7 +38,7 @@ Public NotInheritable Class GridStitcher
 
     Public Const SurfaceFileName As String = "surface.gridtin"
 
-    Private ReadOnly _patches As List(Of SurfaceLayer)
+    Private ReadOnly _patches As List(Of LayerSurface)
     Private ReadOnly _entries As List(Of PatchEntry)
     Private _stitchEntries() As PatchEntry
     Private _fillEntries() As PatchEntry
@@ -65,6 +65,21 @@ Public NotInheritable Class GridStitcher
 
     Private _bandCount As Integer
 
+    ''' <summary>
+    ''' The pixel buffer as one layer. A stitched grid holds no shape document.
+    ''' </summary>
+    Public ReadOnly Property ghqm As Single()() Implements IRasterProcessor.ghqm
+        Get
+            Return {_pixels}
+        End Get
+    End Property
+
+    Public ReadOnly Property adiu As ShapeDocument Implements IRasterProcessor.adiu
+        Get
+            Return Nothing
+        End Get
+    End Property
+
     Private Const MaxKernelSize As Integer = 64
     Public Const ReservedByteHigh As Byte = 254
 
@@ -72,5 +87,20 @@ Public NotInheritable Class GridStitcher
     ''' 255 is Byte.MaxValue; with 254 these are the two highest byte values.
     ''' </summary>
     Public Const ReservedByteMax As Byte = 255
+
+    ''' <summary>
+    ''' Drops the pixel buffer and the patch lists; a second call does nothing.
+    ''' </summary>
+    Public Sub Dispose() Implements IDisposable.Dispose
+        SyncLock _syncRoot
+            If _disposed Then Return
+            _pixels = Nothing
+            _pixelsLoaded = False
+            _patches.Clear()
+            _entries.Clear()
+            _isReady = False
+            _disposed = True
+        End SyncLock
+    End Sub
 
 End Class

@@ -700,7 +700,7 @@ Partial Public Class MainForm23
     ''' position.
     ''' </summary>
     Private Const SW_RESTORE As Integer = 9
-    Private _viewerWindow As ViewerWindow
+    Private _viewerWindow As Object
     ''' <summary>
     ''' MeshSched is not a control but is still WithEvents. Assigning a new MeshMonitor detaches
     ''' every Handles-bound handler from the old instance and attaches it to the new one. Assigning
@@ -740,4 +740,9 @@ Partial Public Class MainForm23
     <DllImport("user32.dll")>
     Private Shared Function ShowWindow(p0 As IntPtr, p1 As Integer) As Boolean
     End Function
+
+    Private Sub MainForm23_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        SharedState4.MainWindow = Me
+        Logger._owner = Me
+    End Sub
 End Class
