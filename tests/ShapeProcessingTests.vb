@@ -3,7 +3,7 @@ Public Class ShapeProcessingTests
     <Fact>
     Public Sub LoadSetsTheOptionsAndTheLoadingBarAndClosingPutsTheProfileWindowBack()
         Dim polyline As New MapWinGIS.Shape
-        polyline.NumPoints = 3
+        polyline.AddPoint(0, 0) : polyline.AddPoint(5, 1) : polyline.AddPoint(9, 4)
         cbo.nbm = False
         cbp.bjj = Nothing
         ansi.bom = False : ansi.bon = True : ansi.boo = False : ansi.bop = True : ansi.bor = 7

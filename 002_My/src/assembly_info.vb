@@ -10,6 +10,7 @@ Imports System.Runtime.InteropServices
 <Assembly: AssemblyCopyright("")>
 <Assembly: AssemblyTrademark("")>
 <Assembly: ComVisible(False)>
+<Assembly: System.Runtime.CompilerServices.InternalsVisibleTo("Tests")>
 
 <Assembly: AssemblyVersion("7.2.1.0")>
 <Assembly: AssemblyFileVersion("7.2.1.0")>

@@ -12,6 +12,15 @@ Namespace MapWinGIS
             _shapes.Add(shape)
             Return _shapes.Count - 1
         End Function
+
+        Public Property ShapefileType As ShpfileType
+
+        ''' <summary>Starts an empty shapefile of this type; an empty file name keeps it in memory.</summary>
+        Public Function CreateNew(shapefileName As String, shapefileType As ShpfileType) As Boolean
+            _shapes.Clear()
+            Me.ShapefileType = shapefileType
+            Return True
+        End Function
     End Class
 
     Public Class Shape
@@ -28,6 +37,12 @@ Namespace MapWinGIS
             _points.Add(New Point With {.x = x, .y = y})
             Return _points.Count - 1
         End Function
+
+        Public ReadOnly Property Point(pointIndex As Integer) As Point
+            Get
+                Return _points(pointIndex)
+            End Get
+        End Property
     End Class
 
     Public Class Point
@@ -93,12 +108,56 @@ Namespace AxMapWinGIS
         Implements Global.System.ComponentModel.ISupportInitialize
 
         Private ReadOnly _layers As New List(Of Object)
+        Private ReadOnly _layerNames As New List(Of String)
+        ''' <summary>Layer handles in drawing order: position 0 is drawn first, the last one on top.</summary>
+        Private ReadOnly _positions As New List(Of Integer)
 
-        ''' <summary>Keeps the layer (a Shapefile or Image) and returns its handle.</summary>
+        ''' <summary>Keeps the layer (a Shapefile or Image) on top and returns its handle.</summary>
         Public Function AddLayer(layer As Object, visible As Boolean) As Integer
             _layers.Add(layer)
+            _layerNames.Add("")
+            _positions.Add(_layers.Count - 1)
             Return _layers.Count - 1
         End Function
+
+        Public ReadOnly Property NumLayers As Integer
+            Get
+                Return _layers.Count
+            End Get
+        End Property
+
+        Public Function get_LayerHandle(layerPosition As Integer) As Integer
+            Return _positions(layerPosition)
+        End Function
+
+        Public Function get_LayerPosition(layerHandle As Integer) As Integer
+            Return _positions.IndexOf(layerHandle)
+        End Function
+
+        Public Function get_LayerName(layerHandle As Integer) As String
+            Return _layerNames(layerHandle)
+        End Function
+
+        Public Sub set_LayerName(layerHandle As Integer, name As String)
+            _layerNames(layerHandle) = name
+        End Sub
+
+        Public Function get_Shapefile(layerHandle As Integer) As MapWinGIS.Shapefile
+            Return TryCast(_layers(layerHandle), MapWinGIS.Shapefile)
+        End Function
+
+        ''' <summary>Moves the layer at this position to the top of the drawing order.</summary>
+        Public Function MoveLayerTop(initialPosition As Integer) As Boolean
+            Dim handle As Integer = _positions(initialPosition)
+            _positions.RemoveAt(initialPosition)
+            _positions.Add(handle)
+            Return True
+        End Function
+
+        ''' <summary>Repaints the control (it draws no layers).</summary>
+        Public Sub Redraw()
+            Invalidate()
+        End Sub
 
         ''' <summary>The designer calls these around its settings; nothing needs to wait for them.</summary>
         Public Sub BeginInit() Implements Global.System.ComponentModel.ISupportInitialize.BeginInit
