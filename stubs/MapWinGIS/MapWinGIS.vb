@@ -1,44 +1,42 @@
 ' Stand-in for the MapWinGIS ActiveX library (namespace MapWinGIS) and its map control wrapper
 ' AxMapWinGIS.AxMap. A Shapefile keeps its shapes and drawing options in memory; AxMap is a plain
-' control that holds the layers it is given and draws nothing.
+' control that holds the layers it is given, by handle and name, and draws nothing.
 Namespace MapWinGIS
     Public Class Shapefile
         Private ReadOnly _shapes As New List(Of Shape)
 
         Public ReadOnly Property DefaultDrawingOptions As New ShapeDrawingOptions
 
+        ''' <summary>Starts an empty shapefile in memory; no file is written.</summary>
+        Public Function CreateNew(shapefileName As String, shapefileType As ShpfileType) As Boolean
+            _shapes.Clear()
+            Return True
+        End Function
+
         ''' <summary>Adds the shape at the end and returns its index.</summary>
         Public Function EditInsertFeature(shape As Shape) As Integer
             _shapes.Add(shape)
             Return _shapes.Count - 1
         End Function
-
-        Public Property ShapefileType As ShpfileType
-
-        ''' <summary>Starts an empty shapefile of this type; an empty file name keeps it in memory.</summary>
-        Public Function CreateNew(shapefileName As String, shapefileType As ShpfileType) As Boolean
-            _shapes.Clear()
-            Me.ShapefileType = shapefileType
-            Return True
-        End Function
     End Class
 
     Public Class Shape
-        Private ReadOnly _points As New List(Of Point)
+        Private ReadOnly _points As New List(Of Global.MapWinGIS.Point)
 
-        Public ReadOnly Property NumPoints As Integer
+        ''' <summary>Setting it adds blank points at the end or drops the last ones.</summary>
+        Public Property NumPoints As Integer
             Get
                 Return _points.Count
             End Get
+            Set(value As Integer)
+                While _points.Count < value
+                    _points.Add(New Global.MapWinGIS.Point)
+                End While
+                If _points.Count > value Then _points.RemoveRange(value, _points.Count - value)
+            End Set
         End Property
 
-        ''' <summary>Adds a vertex at the end and returns its index.</summary>
-        Public Function AddPoint(x As Double, y As Double) As Integer
-            _points.Add(New Point With {.x = x, .y = y})
-            Return _points.Count - 1
-        End Function
-
-        Public ReadOnly Property Point(pointIndex As Integer) As Point
+        Public ReadOnly Property Point(pointIndex As Integer) As Global.MapWinGIS.Point
             Get
                 Return _points(pointIndex)
             End Get
@@ -46,8 +44,6 @@ Namespace MapWinGIS
     End Class
 
     Public Class Point
-        Public Property x As Double
-        Public Property y As Double
     End Class
 
     ''' <summary>Colours are OLE colours (0x00BBGGRR).</summary>
@@ -105,20 +101,16 @@ End Namespace
 Namespace AxMapWinGIS
     Public Class AxMap
         Inherits Global.System.Windows.Forms.Control
-        Implements Global.System.ComponentModel.ISupportInitialize
 
-        Private ReadOnly _layers As New List(Of Object)
-        Private ReadOnly _layerNames As New List(Of String)
-        ''' <summary>Layer handles in drawing order: position 0 is drawn first, the last one on top.</summary>
-        Private ReadOnly _positions As New List(Of Integer)
+        Private NotInheritable Class LayerEntry
+            Public Handle As Integer
+            Public Name As String = ""
+            Public Layer As Object
+        End Class
 
-        ''' <summary>Keeps the layer (a Shapefile or Image) on top and returns its handle.</summary>
-        Public Function AddLayer(layer As Object, visible As Boolean) As Integer
-            _layers.Add(layer)
-            _layerNames.Add("")
-            _positions.Add(_layers.Count - 1)
-            Return _layers.Count - 1
-        End Function
+        ''' <summary>The layers by position, bottom first: the last one is on top.</summary>
+        Private ReadOnly _layers As New List(Of LayerEntry)
+        Private _nextHandle As Integer
 
         Public ReadOnly Property NumLayers As Integer
             Get
@@ -126,44 +118,47 @@ Namespace AxMapWinGIS
             End Get
         End Property
 
-        Public Function get_LayerHandle(layerPosition As Integer) As Integer
-            Return _positions(layerPosition)
+        ''' <summary>Puts the layer (a Shapefile or Image) on top and returns its new handle.</summary>
+        Public Function AddLayer(layer As Object, visible As Boolean) As Integer
+            _layers.Add(New LayerEntry With {.Handle = _nextHandle, .Layer = layer})
+            _nextHandle += 1
+            Return _nextHandle - 1
         End Function
 
+        Private Function Entry(layerHandle As Integer) As LayerEntry
+            Return _layers.First(Function(l) l.Handle = layerHandle)
+        End Function
+
+        Public Function get_LayerHandle(layerPosition As Integer) As Integer
+            Return _layers(layerPosition).Handle
+        End Function
+
+        ''' <summary>-1 when no layer has this handle.</summary>
         Public Function get_LayerPosition(layerHandle As Integer) As Integer
-            Return _positions.IndexOf(layerHandle)
+            Return _layers.FindIndex(Function(l) l.Handle = layerHandle)
         End Function
 
         Public Function get_LayerName(layerHandle As Integer) As String
-            Return _layerNames(layerHandle)
+            Return Entry(layerHandle).Name
         End Function
 
         Public Sub set_LayerName(layerHandle As Integer, name As String)
-            _layerNames(layerHandle) = name
+            Entry(layerHandle).Name = name
         End Sub
 
-        Public Function get_Shapefile(layerHandle As Integer) As MapWinGIS.Shapefile
-            Return TryCast(_layers(layerHandle), MapWinGIS.Shapefile)
+        ''' <summary>Nothing when the layer is not a shapefile.</summary>
+        Public Function get_Shapefile(layerHandle As Integer) As Global.MapWinGIS.Shapefile
+            Return TryCast(Entry(layerHandle).Layer, Global.MapWinGIS.Shapefile)
         End Function
 
-        ''' <summary>Moves the layer at this position to the top of the drawing order.</summary>
-        Public Function MoveLayerTop(initialPosition As Integer) As Boolean
-            Dim handle As Integer = _positions(initialPosition)
-            _positions.RemoveAt(initialPosition)
-            _positions.Add(handle)
-            Return True
-        End Function
+        Public Sub MoveLayerTop(initialPosition As Integer)
+            Dim entry = _layers(initialPosition)
+            _layers.RemoveAt(initialPosition)
+            _layers.Add(entry)
+        End Sub
 
-        ''' <summary>Repaints the control (it draws no layers).</summary>
         Public Sub Redraw()
             Invalidate()
-        End Sub
-
-        ''' <summary>The designer calls these around its settings; nothing needs to wait for them.</summary>
-        Public Sub BeginInit() Implements Global.System.ComponentModel.ISupportInitialize.BeginInit
-        End Sub
-
-        Public Sub EndInit() Implements Global.System.ComponentModel.ISupportInitialize.EndInit
         End Sub
     End Class
 End Namespace
