@@ -6,7 +6,8 @@ Public Class ShapeProcessingTests
         polyline.NumPoints = 3
         cbo.nbm = False
         cbp.bjj = Nothing
-        ansi.bom = False : ansi.bon = True : ansi.boo = False : ansi.bop = True : ansi.bor = 7
+        frmprof.bout.RadioButton2.Checked = True
+        frmprof.bout.NumericUpDownBV.Value = 7
 
         Dim form As New ShapeProcessingForm(polyline)
         form.Show()
@@ -28,6 +29,7 @@ Public Class ShapeProcessingTests
         form.Close()
         Assert.False(frmprof.bout.RadioButton1.Checked)
         Assert.True(frmprof.bout.RadioButton2.Checked)
+        Assert.True(frmprof.bout.RadioButton1.Enabled)
         Assert.True(frmprof.bout.RadioButton2.Enabled)
         Assert.Equal(7D, frmprof.bout.NumericUpDownBV.Value)
     End Sub

@@ -151,6 +151,14 @@ Public Class ShapeProcessingForm
 
     Private Sub mittikopf_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
+        ansi.bol = frmprof.bout.GroupBox3.Visible
+        ansi.bom = frmprof.bout.RadioButton1.Checked
+        ansi.bon = frmprof.bout.RadioButton2.Checked
+        ansi.boo = frmprof.bout.RadioButton1.Enabled
+        ansi.bop = frmprof.bout.RadioButton2.Enabled
+        ansi.boq = frmprof.bout.GroupBox1.Visible
+        ansi.bor = frmprof.bout.NumericUpDownBV.Value
+
         frmprof.bout.GroupBox3.Visible = False
         frmprof.bout.RadioButton1.Checked = True
         frmprof.bout.RadioButton2.Checked = False
