@@ -744,5 +744,34 @@ Partial Public Class MainForm23
     Private Sub MainForm23_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         SharedState4.MainWindow = Me
         Logger._owner = Me
+        My.Globals.MainWindow = Me
+    End Sub
+
+    ''' <summary>
+    ''' The open project; the first screen that needs one starts it.
+    ''' </summary>
+    Private Function CurrentProject() As MeshProject
+        If _meshProjects Is Nothing Then _meshProjects = New List(Of MeshProject) From {New MeshProject()}
+        Return _meshProjects(0)
+    End Function
+
+    Private Sub OpenProjectMenuItem_Click(sender As Object, e As EventArgs) Handles OpenProjectMenuItem.Click
+        Dim setup As New MainForm20()
+        setup.Show()
+    End Sub
+
+    Private Sub CreateDamConfigToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles CreateDamConfigToolStripMenuItem.Click
+        Dim reach As New SedimentReachAreaForm(CurrentProject(), _selectedShape)
+        reach.ShowDialog(Me)
+    End Sub
+
+    Private Sub AreaMenuItem_Click(sender As Object, e As EventArgs) Handles AreaMenuItem.Click
+        Dim volumes As New VolumeChartForm(CurrentProject())
+        volumes.Show()
+    End Sub
+
+    Private Sub SelectedShapesToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SelectedShapesToolStripMenuItem.Click
+        Dim processing As New ShapeProcessingForm(_selectedShape)
+        processing.Show()
     End Sub
 End Class
