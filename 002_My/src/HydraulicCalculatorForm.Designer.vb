@@ -2,7 +2,159 @@
 Partial Class HydraulicCalculatorForm
     Inherits System.Windows.Forms.Form
 
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
     Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.WidthLabel2 = New System.Windows.Forms.Label()
+        Me.ChannelWidthBox2 = New System.Windows.Forms.TextBox()
+        Me.DepthLabel2 = New System.Windows.Forms.Label()
+        Me.MaxDepthBox2 = New System.Windows.Forms.TextBox()
+        Me.ModelGroup2 = New System.Windows.Forms.GroupBox()
+        Me.MethodCombo2 = New System.Windows.Forms.ComboBox()
+        Me.ShowDetailsCheckBox2 = New System.Windows.Forms.CheckBox()
+        Me.CalculateButton2 = New System.Windows.Forms.Button()
+        Me.ResultsGrid2 = New System.Windows.Forms.DataGridView()
+        Me.XValuesColumn2 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.YValuesColumn2 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.CoherenceWorker2 = New System.ComponentModel.BackgroundWorker()
+        Me.ModelGroup2.SuspendLayout()
+        CType(Me.ResultsGrid2, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'WidthLabel2
+        '
+        Me.WidthLabel2.AutoSize = True
+        Me.WidthLabel2.Location = New System.Drawing.Point(12, 15)
+        Me.WidthLabel2.Name = "WidthLabel2"
+        Me.WidthLabel2.Size = New System.Drawing.Size(98, 13)
+        Me.WidthLabel2.TabIndex = 0
+        Me.WidthLabel2.Text = "Channel width (m):"
+        '
+        'ChannelWidthBox2
+        '
+        Me.ChannelWidthBox2.Location = New System.Drawing.Point(120, 12)
+        Me.ChannelWidthBox2.Name = "ChannelWidthBox2"
+        Me.ChannelWidthBox2.Size = New System.Drawing.Size(80, 20)
+        Me.ChannelWidthBox2.TabIndex = 1
+        '
+        'DepthLabel2
+        '
+        Me.DepthLabel2.AutoSize = True
+        Me.DepthLabel2.Location = New System.Drawing.Point(12, 41)
+        Me.DepthLabel2.Name = "DepthLabel2"
+        Me.DepthLabel2.Size = New System.Drawing.Size(85, 13)
+        Me.DepthLabel2.TabIndex = 2
+        Me.DepthLabel2.Text = "Max. depth (m):"
+        '
+        'MaxDepthBox2
+        '
+        Me.MaxDepthBox2.Location = New System.Drawing.Point(120, 38)
+        Me.MaxDepthBox2.Name = "MaxDepthBox2"
+        Me.MaxDepthBox2.Size = New System.Drawing.Size(80, 20)
+        Me.MaxDepthBox2.TabIndex = 3
+        '
+        'ModelGroup2
+        '
+        Me.ModelGroup2.Controls.Add(Me.MethodCombo2)
+        Me.ModelGroup2.Controls.Add(Me.ShowDetailsCheckBox2)
+        Me.ModelGroup2.Location = New System.Drawing.Point(220, 6)
+        Me.ModelGroup2.Name = "ModelGroup2"
+        Me.ModelGroup2.Size = New System.Drawing.Size(240, 72)
+        Me.ModelGroup2.TabIndex = 4
+        Me.ModelGroup2.TabStop = False
+        Me.ModelGroup2.Text = "Model"
+        '
+        'MethodCombo2
+        '
+        Me.MethodCombo2.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.MethodCombo2.FormattingEnabled = True
+        Me.MethodCombo2.Items.AddRange(New Object() {"SKM", "VanRijn", "Raudkivi(1997)", "Zahiri and Ghorbani (2012)"})
+        Me.MethodCombo2.Location = New System.Drawing.Point(8, 18)
+        Me.MethodCombo2.Name = "MethodCombo2"
+        Me.MethodCombo2.Size = New System.Drawing.Size(224, 21)
+        Me.MethodCombo2.TabIndex = 0
+        '
+        'ShowDetailsCheckBox2
+        '
+        Me.ShowDetailsCheckBox2.AutoSize = True
+        Me.ShowDetailsCheckBox2.Location = New System.Drawing.Point(8, 46)
+        Me.ShowDetailsCheckBox2.Name = "ShowDetailsCheckBox2"
+        Me.ShowDetailsCheckBox2.Size = New System.Drawing.Size(86, 17)
+        Me.ShowDetailsCheckBox2.TabIndex = 1
+        Me.ShowDetailsCheckBox2.Text = "Show details"
+        Me.ShowDetailsCheckBox2.UseVisualStyleBackColor = True
+        '
+        'CalculateButton2
+        '
+        Me.CalculateButton2.Location = New System.Drawing.Point(12, 66)
+        Me.CalculateButton2.Name = "CalculateButton2"
+        Me.CalculateButton2.Size = New System.Drawing.Size(188, 23)
+        Me.CalculateButton2.TabIndex = 5
+        Me.CalculateButton2.Text = "Calculate"
+        Me.CalculateButton2.UseVisualStyleBackColor = True
+        '
+        'ResultsGrid2
+        '
+        Me.ResultsGrid2.AllowUserToAddRows = False
+        Me.ResultsGrid2.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+            Or System.Windows.Forms.AnchorStyles.Left) _
+            Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.ResultsGrid2.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.ResultsGrid2.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.XValuesColumn2, Me.YValuesColumn2})
+        Me.ResultsGrid2.Location = New System.Drawing.Point(12, 98)
+        Me.ResultsGrid2.Name = "ResultsGrid2"
+        Me.ResultsGrid2.ReadOnly = True
+        Me.ResultsGrid2.Size = New System.Drawing.Size(448, 300)
+        Me.ResultsGrid2.TabIndex = 6
+        '
+        'XValuesColumn2
+        '
+        Me.XValuesColumn2.HeaderText = "Entry"
+        Me.XValuesColumn2.Name = "XValuesColumn2"
+        Me.XValuesColumn2.Width = 230
+        '
+        'YValuesColumn2
+        '
+        Me.YValuesColumn2.HeaderText = "Value"
+        Me.YValuesColumn2.Name = "YValuesColumn2"
+        Me.YValuesColumn2.Width = 170
+        '
+        'HydraulicCalculatorForm
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(472, 410)
+        Me.Controls.Add(Me.ResultsGrid2)
+        Me.Controls.Add(Me.CalculateButton2)
+        Me.Controls.Add(Me.ModelGroup2)
+        Me.Controls.Add(Me.MaxDepthBox2)
+        Me.Controls.Add(Me.DepthLabel2)
+        Me.Controls.Add(Me.ChannelWidthBox2)
+        Me.Controls.Add(Me.WidthLabel2)
+        Me.Name = "HydraulicCalculatorForm"
+        Me.Text = "Critical velocity of cohesive beds"
+        Me.ModelGroup2.ResumeLayout(False)
+        Me.ModelGroup2.PerformLayout()
+        CType(Me.ResultsGrid2, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+
     Friend WithEvents HeaderLabel2 As Label
     Friend WithEvents BackButton2 As Button
     Friend WithEvents NextButton2 As Button

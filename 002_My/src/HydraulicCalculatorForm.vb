@@ -15,6 +15,22 @@ Partial Public Class HydraulicCalculatorForm
     ''' </summary>
     Dim Current_model As String
 
+    Dim Dbed_Cohesive As Double                                 'Bed grain size of the band (m)
+    Dim R As Double                                             'Hydraulic radius of the channel (m)
+    Dim u_c_value As String                                     'Critical mean velocity, as formatted
+    Dim tao_slope_T5 As Double                                  'Tractive force
+    Dim Iran_Cls_100 As Integer                                 'Pass counter of the 10-200 band
+    Dim Cls_Iran_Prb_300 As Integer                             'Pass counter of the 200-500 band
+
+    ''' <summary>
+    ''' The plotted tractive force: the value each band sets in tao_slope_T5.
+    ''' </summary>
+    Private ReadOnly Property tao_slope_T5_Quite As Double
+        Get
+            Return tao_slope_T5
+        End Get
+    End Property
+
     Public Property PrimaryColor As Color
     Public Property SecondaryColor As Color
 
@@ -558,5 +574,34 @@ Partial Public Class HydraulicCalculatorForm
 
     End Sub
 
+    ''' <summary>
+    ''' Sets Dbed_Cohesive and R for one bed band (0 = 10-200, 1 = 200-500, 2 = 500-1000 µm). The
+    ''' grain size is the one the band's labels name (100, 300 and 1000 µm); R is the hydraulic
+    ''' radius of the rectangular channel given by its width and maximum depth. The first argument
+    ''' is the channel section, 0 (main channel) in every call.
+    ''' </summary>
+    Private Sub Br_Calculation(section As Integer, band As Integer)
+        Dim width As Double = Val(ChannelWidthBox2.Text)
+        Dim depth As Double = Val(MaxDepthBox2.Text)
+        Dbed_Cohesive = {0.0001, 0.0003, 0.001}(band)
+        R = width * depth / (width + 2 * depth)
+    End Sub
+
+    ''' <summary>
+    ''' Adds one labelled entry of the Table 5 results to ResultsGrid2; an empty value leaves a
+    ''' spacer row. Called from CoherenceWorker2's DoWork, so the row is added on the form's thread.
+    ''' </summary>
+    Private Sub Chart_Table5_100_cls(label As String, value As Object)
+        ResultsGrid2.Invoke(Sub() ResultsGrid2.Rows.Add(label, value))
+    End Sub
+
+    Private Sub MethodCombo2_SelectedIndexChanged(sender As Object, e As EventArgs) Handles MethodCombo2.SelectedIndexChanged
+        Current_model = MethodCombo2.Text
+    End Sub
+
+    Private Sub CalculateButton2_Click(sender As Object, e As EventArgs) Handles CalculateButton2.Click
+        Iran_Cls_100 = 1
+        CoherenceWorker2.RunWorkerAsync()
+    End Sub
 
 End Class

@@ -7,9 +7,10 @@ Public Class RiverSelectionForm
     Private rowTotal As Integer
     Private currentIndex As Integer
     Private stepCount As Integer
+    Private calculator As CalEFF
 
     Private Sub Button5_Click(sender As Object, e As EventArgs) Handles LoadButton.Click
-        Dim calculator As CalEFF = New CalEFF()
+        calculator = New CalEFF()
         calculator.DataGridView1 = ResultsGrid
         ResultsGrid.Rows(0).Cells(1).Value = RiverComboBox.Text
         calculator.Button1 = LoadButton
@@ -26,8 +27,8 @@ Public Class RiverSelectionForm
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles SaveButton.Click
         ' CancelAsync only requests a stop; the work ends when it checks CancellationPending.
-        CalEFF.BackgroundWorker1.CancelAsync()
-        CalEFF.BackgroundWorker2.CancelAsync()
+        calculator.BackgroundWorker1.CancelAsync()
+        calculator.BackgroundWorker2.CancelAsync()
     End Sub
 
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles ExportButton.Click
