@@ -600,7 +600,7 @@ Partial Public Class HydraulicCalculatorForm
     End Sub
 
     Private Sub CalculateButton2_Click(sender As Object, e As EventArgs) Handles CalculateButton2.Click
-        Iran_Cls_100 = 1
+        Iran_Cls_100 = 1                                        'the first band plots on the pass at 1
         CoherenceWorker2.RunWorkerAsync()
     End Sub
 
