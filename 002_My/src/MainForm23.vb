@@ -774,4 +774,14 @@ Partial Public Class MainForm23
         Dim processing As New ShapeProcessingForm(_selectedShape)
         processing.Show()
     End Sub
+
+    Private Sub ThresholdShearVelocityToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ThresholdShearVelocityToolStripMenuItem.Click
+        Dim calculator As New HydraulicCalculatorForm()
+        calculator.Show()
+    End Sub
+
+    Private Sub SedimentTransportEvaluationToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SedimentTransportEvaluationToolStripMenuItem.Click
+        Dim rivers As New RiverSelectionForm()
+        rivers.Show()
+    End Sub
 End Class
