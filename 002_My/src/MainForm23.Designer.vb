@@ -99,20 +99,20 @@ Partial Class MainForm23
         Me.FileMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.LayerMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.CalculationsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolsMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.OpenProjectMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.AddLayerToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.SelectLayersToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.SymbologyToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.SendToGroupToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.LabelsMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.SelectedShapesToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.AttributeTableToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ImageMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.TableMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ThresholdShearVelocityToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.SedimentTransportEvaluationToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.BedRoughnessToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.FloodInundationMapToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.OptimizationToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.InfoToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.CreateDamConfigToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.AreaMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.Ribbon1 = New System.Windows.Forms.Ribbon()
         Me.RibbonTab1 = New System.Windows.Forms.RibbonTab()
         Me.SplitContainer1 = New System.Windows.Forms.SplitContainer()
@@ -139,7 +139,7 @@ Partial Class MainForm23
         '
         'MenuStrip1
         '
-        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FileMenuItem, Me.LayerMenuItem, Me.CalculationsToolStripMenuItem, Me.ToolsMenuItem})
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FileMenuItem, Me.LayerMenuItem, Me.CalculationsToolStripMenuItem})
         Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
         Me.MenuStrip1.Name = "MenuStrip1"
         Me.MenuStrip1.Size = New System.Drawing.Size(1184, 24)
@@ -158,7 +158,7 @@ Partial Class MainForm23
         '
         'LayerMenuItem
         '
-        Me.LayerMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.AddLayerToolStripMenuItem, Me.SelectLayersToolStripMenuItem, Me.SymbologyToolStripMenuItem, Me.LabelsMenuItem, Me.SelectedShapesToolStripMenuItem, Me.AttributeTableToolStripMenuItem})
+        Me.LayerMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.AddLayerToolStripMenuItem, Me.SelectLayersToolStripMenuItem, Me.SendToGroupToolStripMenuItem, Me.LabelsMenuItem, Me.SelectedShapesToolStripMenuItem, Me.ImageMenuItem, Me.TableMenuItem})
         Me.LayerMenuItem.Name = "LayerMenuItem"
         Me.LayerMenuItem.Text = "Layer"
         '
@@ -172,10 +172,10 @@ Partial Class MainForm23
         Me.SelectLayersToolStripMenuItem.Name = "SelectLayersToolStripMenuItem"
         Me.SelectLayersToolStripMenuItem.Text = "Select Layers"
         '
-        'SymbologyToolStripMenuItem
+        'SendToGroupToolStripMenuItem
         '
-        Me.SymbologyToolStripMenuItem.Name = "SymbologyToolStripMenuItem"
-        Me.SymbologyToolStripMenuItem.Text = "Symbology"
+        Me.SendToGroupToolStripMenuItem.Name = "SendToGroupToolStripMenuItem"
+        Me.SendToGroupToolStripMenuItem.Text = "Send To Group"
         '
         'LabelsMenuItem
         '
@@ -187,14 +187,19 @@ Partial Class MainForm23
         Me.SelectedShapesToolStripMenuItem.Name = "SelectedShapesToolStripMenuItem"
         Me.SelectedShapesToolStripMenuItem.Text = "Selected Shapes"
         '
-        'AttributeTableToolStripMenuItem
+        'ImageMenuItem
         '
-        Me.AttributeTableToolStripMenuItem.Name = "AttributeTableToolStripMenuItem"
-        Me.AttributeTableToolStripMenuItem.Text = "Attribute Table"
+        Me.ImageMenuItem.Name = "ImageMenuItem"
+        Me.ImageMenuItem.Text = "Image"
+        '
+        'TableMenuItem
+        '
+        Me.TableMenuItem.Name = "TableMenuItem"
+        Me.TableMenuItem.Text = "Table"
         '
         'CalculationsToolStripMenuItem
         '
-        Me.CalculationsToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ThresholdShearVelocityToolStripMenuItem, Me.SedimentTransportEvaluationToolStripMenuItem, Me.BedRoughnessToolStripMenuItem, Me.FloodInundationMapToolStripMenuItem, Me.OptimizationToolStripMenuItem})
+        Me.CalculationsToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ThresholdShearVelocityToolStripMenuItem, Me.SedimentTransportEvaluationToolStripMenuItem, Me.BedRoughnessToolStripMenuItem, Me.OptimizationToolStripMenuItem, Me.CreateDamConfigToolStripMenuItem, Me.AreaMenuItem})
         Me.CalculationsToolStripMenuItem.Name = "CalculationsToolStripMenuItem"
         Me.CalculationsToolStripMenuItem.Text = "Calculations"
         '
@@ -213,26 +218,20 @@ Partial Class MainForm23
         Me.BedRoughnessToolStripMenuItem.Name = "BedRoughnessToolStripMenuItem"
         Me.BedRoughnessToolStripMenuItem.Text = "Bed Roughness"
         '
-        'FloodInundationMapToolStripMenuItem
-        '
-        Me.FloodInundationMapToolStripMenuItem.Name = "FloodInundationMapToolStripMenuItem"
-        Me.FloodInundationMapToolStripMenuItem.Text = "Flood Inundation Map"
-        '
         'OptimizationToolStripMenuItem
         '
         Me.OptimizationToolStripMenuItem.Name = "OptimizationToolStripMenuItem"
         Me.OptimizationToolStripMenuItem.Text = "Optimization"
         '
-        'ToolsMenuItem
+        'CreateDamConfigToolStripMenuItem
         '
-        Me.ToolsMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.InfoToolStripMenuItem})
-        Me.ToolsMenuItem.Name = "ToolsMenuItem"
-        Me.ToolsMenuItem.Text = "Tools"
+        Me.CreateDamConfigToolStripMenuItem.Name = "CreateDamConfigToolStripMenuItem"
+        Me.CreateDamConfigToolStripMenuItem.Text = "Create Dam Config"
         '
-        'InfoToolStripMenuItem
+        'AreaMenuItem
         '
-        Me.InfoToolStripMenuItem.Name = "InfoToolStripMenuItem"
-        Me.InfoToolStripMenuItem.Text = "Info"
+        Me.AreaMenuItem.Name = "AreaMenuItem"
+        Me.AreaMenuItem.Text = "Area"
         '
         'Ribbon1
         '

@@ -784,4 +784,47 @@ Partial Public Class MainForm23
         Dim rivers As New RiverSelectionForm()
         rivers.Show()
     End Sub
+
+    Private Sub BedRoughnessToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles BedRoughnessToolStripMenuItem.Click
+        Dim models As New ModelSelectionForm()
+        models.Show()
+    End Sub
+
+    Private Sub SelectLayersToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SelectLayersToolStripMenuItem.Click
+        Dim settings As New DemSettingsForm()
+        settings.TePr = New ElevationTools.PointLayer()
+        settings.Show()
+    End Sub
+
+    Private Sub SendToGroupToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SendToGroupToolStripMenuItem.Click
+        Using groups As New LayerSelectForm(ToolHelper.Groups)
+            groups.ShowDialog(Me)
+        End Using
+    End Sub
+
+    Private Sub OptimizationToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles OptimizationToolStripMenuItem.Click
+        Dim optimizer As New SedimentTransportForm3()
+        optimizer.Show()
+    End Sub
+
+    Private Sub AddLayerToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles AddLayerToolStripMenuItem.Click
+        Dim addLayer As New AddLayerForm()
+        addLayer.Show()
+    End Sub
+
+    Private Sub LabelsMenuItem_Click(sender As Object, e As EventArgs) Handles LabelsMenuItem.Click
+        Dim style As New LayerStyleForm()
+        style.Show()
+    End Sub
+
+    Private Sub ImageMenuItem_Click(sender As Object, e As EventArgs) Handles ImageMenuItem.Click
+        Dim pictures As New PictureListForm()
+        pictures.Show()
+    End Sub
+
+    Private Sub TableMenuItem_Click(sender As Object, e As EventArgs) Handles TableMenuItem.Click
+        Using editor As New GridEditorForm4()
+            editor.ShowDialog(Me)
+        End Using
+    End Sub
 End Class
