@@ -1,0 +1,14 @@
+Public Class MainWindowTests
+    <Fact>
+    Public Sub MainWindowOpensTheCalculatorFromItsMenuItem()
+        Using main As New MainForm23()
+            main.Show()
+            Assert.Same(main, SharedState4.MainWindow)
+            Assert.Same(main, My.Globals.MainWindow)
+            main.ThresholdShearVelocityToolStripMenuItem.PerformClick()
+            Dim calculator = Application.OpenForms.OfType(Of HydraulicCalculatorForm)().Single()
+            Assert.True(calculator.Visible)
+            calculator.Close()
+        End Using
+    End Sub
+End Class
