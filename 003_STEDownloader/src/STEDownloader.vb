@@ -2,8 +2,8 @@ Imports System.Net
 Imports System.Text
 
 Public Class STEDownloader
-    Private ReadOnly DownloadPageLink As String = "https://ste.vendor.example/download/"
-    Private ReadOnly DownloadLink As String = "https://ste.vendor.example/DownloadNow.php"
+    Private ReadOnly DownloadPageLink As String = My.Settings.DownloadPageLink
+    Private ReadOnly DownloadLink As String = My.Settings.DownloadLink
     Dim STEVersion As String = "Unknown"
     Dim STEReleaseDate As String = "Unknown"
     Dim FileName As String
@@ -30,7 +30,7 @@ Public Class STEDownloader
         If CheckInternetConnection() Then
             FileName = ""
             Dim TempWebClient As New System.Net.WebClient()
-            Dim TempString As String = TempWebClient.DownloadString("https://www.vendor.example/STE.up")
+            Dim TempString As String = TempWebClient.DownloadString(My.Settings.VersionFileLink)
             TempWebClient.Dispose()
             Dim Temp10Strings() As String = TempString.Split(CChar(vbLf))
             If Temp10Strings.Length > 0 Then
@@ -126,7 +126,7 @@ Public Class STEDownloader
         Dim result As Boolean = False
         Try
             Dim wc As New System.Net.WebClient()
-            result = CBool(wc.DownloadString("http://vendor.example/CheckInternet.txt"))
+            result = CBool(wc.DownloadString(My.Settings.CheckInternetLink))
         Catch
         End Try
         Return result
