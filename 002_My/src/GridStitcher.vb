@@ -38,7 +38,7 @@ Public NotInheritable Class GridStitcher
 
     Public Const SurfaceFileName As String = "surface.gridtin"
 
-    Private ReadOnly _patches As List(Of SurfaceLayer)
+    Private ReadOnly _patches As List(Of LayerSurface)
     Private ReadOnly _entries As List(Of PatchEntry)
     Private _stitchEntries() As PatchEntry
     Private _fillEntries() As PatchEntry
@@ -72,5 +72,20 @@ Public NotInheritable Class GridStitcher
     ''' 255 is Byte.MaxValue; with 254 these are the two highest byte values.
     ''' </summary>
     Public Const ReservedByteMax As Byte = 255
+
+    ''' <summary>
+    ''' Drops the pixel buffer and the patch lists; a second call does nothing.
+    ''' </summary>
+    Public Sub Dispose() Implements IDisposable.Dispose
+        SyncLock _syncRoot
+            If _disposed Then Return
+            _pixels = Nothing
+            _pixelsLoaded = False
+            _patches.Clear()
+            _entries.Clear()
+            _isReady = False
+            _disposed = True
+        End SyncLock
+    End Sub
 
 End Class
