@@ -744,5 +744,87 @@ Partial Public Class MainForm23
     Private Sub MainForm23_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         SharedState4.MainWindow = Me
         Logger._owner = Me
+        My.Globals.MainWindow = Me
+    End Sub
+
+    ''' <summary>
+    ''' The open project; the first screen that needs one starts it.
+    ''' </summary>
+    Private Function CurrentProject() As MeshProject
+        If _meshProjects Is Nothing Then _meshProjects = New List(Of MeshProject) From {New MeshProject()}
+        Return _meshProjects(0)
+    End Function
+
+    Private Sub OpenProjectMenuItem_Click(sender As Object, e As EventArgs) Handles OpenProjectMenuItem.Click
+        Dim setup As New MainForm20()
+        setup.Show()
+    End Sub
+
+    Private Sub CreateDamConfigToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles CreateDamConfigToolStripMenuItem.Click
+        Dim reach As New SedimentReachAreaForm(CurrentProject(), _selectedShape)
+        reach.ShowDialog(Me)
+    End Sub
+
+    Private Sub AreaMenuItem_Click(sender As Object, e As EventArgs) Handles AreaMenuItem.Click
+        Dim volumes As New VolumeChartForm(CurrentProject())
+        volumes.Show()
+    End Sub
+
+    Private Sub SelectedShapesToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SelectedShapesToolStripMenuItem.Click
+        Dim processing As New ShapeProcessingForm(_selectedShape)
+        processing.Show()
+    End Sub
+
+    Private Sub ThresholdShearVelocityToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ThresholdShearVelocityToolStripMenuItem.Click
+        Dim calculator As New HydraulicCalculatorForm()
+        calculator.Show()
+    End Sub
+
+    Private Sub SedimentTransportEvaluationToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SedimentTransportEvaluationToolStripMenuItem.Click
+        Dim rivers As New RiverSelectionForm()
+        rivers.Show()
+    End Sub
+
+    Private Sub BedRoughnessToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles BedRoughnessToolStripMenuItem.Click
+        Dim models As New ModelSelectionForm()
+        models.Show()
+    End Sub
+
+    Private Sub SelectLayersToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SelectLayersToolStripMenuItem.Click
+        Dim settings As New DemSettingsForm()
+        settings.TePr = New ElevationTools.PointLayer()
+        settings.Show()
+    End Sub
+
+    Private Sub SendToGroupToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SendToGroupToolStripMenuItem.Click
+        Using groups As New LayerSelectForm(ToolHelper.Groups)
+            groups.ShowDialog(Me)
+        End Using
+    End Sub
+
+    Private Sub OptimizationToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles OptimizationToolStripMenuItem.Click
+        Dim optimizer As New SedimentTransportForm3()
+        optimizer.Show()
+    End Sub
+
+    Private Sub AddLayerToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles AddLayerToolStripMenuItem.Click
+        Dim addLayer As New AddLayerForm()
+        addLayer.Show()
+    End Sub
+
+    Private Sub LabelsMenuItem_Click(sender As Object, e As EventArgs) Handles LabelsMenuItem.Click
+        Dim style As New LayerStyleForm()
+        style.Show()
+    End Sub
+
+    Private Sub ImageMenuItem_Click(sender As Object, e As EventArgs) Handles ImageMenuItem.Click
+        Dim pictures As New PictureListForm()
+        pictures.Show()
+    End Sub
+
+    Private Sub TableMenuItem_Click(sender As Object, e As EventArgs) Handles TableMenuItem.Click
+        Using editor As New GridEditorForm4()
+            editor.ShowDialog(Me)
+        End Using
     End Sub
 End Class
