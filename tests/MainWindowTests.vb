@@ -4,7 +4,7 @@ Public Class MainWindowTests
         Using main As New MainForm23()
             main.Show()
             Assert.Same(main, SharedState4.MainWindow)
-            Assert.Same(main, My.Globals.MainWindow)
+            Assert.Same(main, Global.My.Globals.MainWindow)
             main.ThresholdShearVelocityToolStripMenuItem.PerformClick()
             Dim calculator = Application.OpenForms.OfType(Of HydraulicCalculatorForm)().Single()
             Assert.True(calculator.Visible)
