@@ -340,7 +340,7 @@ Partial Class DemSettingsForm
         Me.ClassGroup.Margin = New System.Windows.Forms.Padding(2)
         Me.ClassGroup.Name = "ClassGroup"
         Me.ClassGroup.Padding = New System.Windows.Forms.Padding(2)
-        Me.MainLayout.SetRowSpan(Me.ClassGroup, 2)
+        Me.MainLayout.SetRowSpan(Me.ClassGroup, 1)
         Me.ClassGroup.Size = New System.Drawing.Size(357, 161)
         Me.ClassGroup.TabIndex = 7
         Me.ClassGroup.TabStop = False
@@ -354,7 +354,7 @@ Partial Class DemSettingsForm
         Me.ElevationGroup.Margin = New System.Windows.Forms.Padding(2)
         Me.ElevationGroup.Name = "ElevationGroup"
         Me.ElevationGroup.Padding = New System.Windows.Forms.Padding(2)
-        Me.MainLayout.SetRowSpan(Me.ElevationGroup, 2)
+        Me.MainLayout.SetRowSpan(Me.ElevationGroup, 1)
         Me.ElevationGroup.Size = New System.Drawing.Size(357, 81)
         Me.ElevationGroup.TabIndex = 6
         Me.ElevationGroup.TabStop = False
@@ -427,7 +427,7 @@ Partial Class DemSettingsForm
         Me.ImageGroup.Margin = New System.Windows.Forms.Padding(2)
         Me.ImageGroup.Name = "ImageGroup"
         Me.ImageGroup.Padding = New System.Windows.Forms.Padding(2)
-        Me.MainLayout.SetRowSpan(Me.ImageGroup, 2)
+        Me.MainLayout.SetRowSpan(Me.ImageGroup, 1)
         Me.ImageGroup.Size = New System.Drawing.Size(357, 65)
         Me.ImageGroup.TabIndex = 5
         Me.ImageGroup.TabStop = False
