@@ -34,7 +34,7 @@ Public Class SmallScreensTests
 
     <Fact>
     Public Sub AddLayerFormListsTheSettingsOfTheProjectsLayers()
-        Dim groups = CType(GetType(AddLayerForm).Assembly.GetType("ToolHelper").GetField("Groups").GetValue(Nothing), List(Of ModelGroup))
+        Dim groups = ToolHelper.Groups
         Dim group As New ModelGroup With {.GroupName = "Rivers"}
         group.Layers.Add(New ShapefileLayer With {.FilePath = IO.Path.Combine("data", "river.shp")})
         groups.Add(group)
