@@ -6,12 +6,17 @@ Public Class SmallScreensTests
     End Function
 
     <Fact>
-    Public Sub PictureListFormStartsLoadingInsteadOfClosing()
+    Public Sub PictureListFormClosesOnceItsWorkerIsDone()
         Using f As New PictureListForm()
             f.Show()
             f.Close()
-            Assert.True(f.Visible)
             Assert.Equal(ProgressBarStyle.Marquee, Find(Of ProgressBar)(f, "FileProgressBar").Style)
+            Dim until As Date = Now.AddSeconds(10)
+            Do Until f.IsDisposed OrElse Now > until
+                Application.DoEvents()
+            Loop
+            Assert.True(f.IsDisposed)
+            Assert.DoesNotContain(f, Application.OpenForms.Cast(Of Form)())
         End Using
     End Sub
 

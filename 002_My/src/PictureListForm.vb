@@ -26,6 +26,13 @@ Public Class PictureListForm
     End Sub
 
     ''' <summary>
+    ''' Ends the form: the close that the closing handler deferred to Worker.
+    ''' </summary>
+    Private Sub Worker_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles Worker.RunWorkerCompleted
+        Dispose()
+    End Sub
+
+    ''' <summary>
     ''' Shows the list as busy while Worker runs.
     ''' </summary>
     Private Sub Loading()
