@@ -65,4 +65,22 @@ Public Class RiverSelectionTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub ReopenedFromItsMenuItemTheFormStillHoldsItsRows()
+        Using main As New MainForm23()
+            main.Show()
+            main.SedimentTransportEvaluationToolStripMenuItem.PerformClick()
+            Using form = Application.OpenForms.OfType(Of RiverSelectionForm)().Single()
+                Dim grid As DataGridView = Part(form, "ResultsGrid")
+                grid.Rows(grid.Rows.Add()).Cells(7).Value = "100"
+                CType(Part(form, "ExportButton"), Button).PerformClick()
+                Assert.False(form.Visible)
+                main.SedimentTransportEvaluationToolStripMenuItem.PerformClick()
+                Assert.Same(form, Application.OpenForms.OfType(Of RiverSelectionForm)().Single())
+                Assert.True(form.Visible)
+                Assert.Equal("100", grid.Rows(0).Cells(7).Value)
+            End Using
+        End Using
+    End Sub
+
 End Class

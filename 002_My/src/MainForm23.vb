@@ -781,8 +781,7 @@ Partial Public Class MainForm23
     End Sub
 
     Private Sub SedimentTransportEvaluationToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SedimentTransportEvaluationToolStripMenuItem.Click
-        Dim rivers As New RiverSelectionForm()
-        rivers.Show()
+        RiverSelectionForm.Show()
     End Sub
 
     Private Sub BedRoughnessToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles BedRoughnessToolStripMenuItem.Click
