@@ -3,7 +3,6 @@ Public Class MainWindowTests
     Public Sub MainWindowOpensTheCalculatorFromItsMenuItem()
         Using main As New MainForm23()
             main.Show()
-            Assert.Same(main, SharedState4.MainWindow)
             Assert.Same(main, Global.My.Globals.MainWindow)
             main.ThresholdShearVelocityToolStripMenuItem.PerformClick()
             Dim calculator = Application.OpenForms.OfType(Of HydraulicCalculatorForm)().Single()

@@ -35,7 +35,7 @@ Public Module Logger
 
     Private _isWriting As Boolean
 
-    Friend _owner As MainForm23
+    Private _owner As MainForm23
 
     Private _logPath As String
 

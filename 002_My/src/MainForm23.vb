@@ -742,8 +742,6 @@ Partial Public Class MainForm23
     End Function
 
     Private Sub MainForm23_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        SharedState4.MainWindow = Me
-        Logger._owner = Me
         My.Globals.MainWindow = Me
     End Sub
 
