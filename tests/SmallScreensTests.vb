@@ -38,23 +38,6 @@ Public Class SmallScreensTests
     End Sub
 
     <Fact>
-    Public Sub AddLayerFormListsTheSettingsOfTheProjectsLayers()
-        Dim groups = ToolHelper.Groups
-        Dim group As New ModelGroup With {.GroupName = "Rivers"}
-        group.Layers.Add(New ShapefileLayer With {.FilePath = IO.Path.Combine("data", "river.shp")})
-        groups.Add(group)
-        Try
-            Using f As New AddLayerForm()
-                Dim listed = Find(Of ComboBox)(f, "ComboAsset").Items.Cast(Of String)().Single()
-                Assert.EndsWith(";" & IO.Path.Combine("data", "river.shp") & ";river", listed)
-                Assert.Equal(14, listed.Split(";"c).Length)
-            End Using
-        Finally
-            groups.Remove(group)
-        End Try
-    End Sub
-
-    <Fact>
     Public Sub LabelStyleEditorInLayerStyleFormRedrawsThePreviewWithTheNewSampleText()
         Using f As New LayerStyleForm()
             f.Show()

@@ -4,19 +4,6 @@ Partial Public Class AddLayerForm
     Public Sub New()
         ' Call the Windows Forms designer–generated code.
         InitializeComponent()
-        _presets = New List(Of WebMapConstants.WebMapSource)
-        _layerSettings = New List(Of LayerSettings)
-        _layerNames = New List(Of String)
-        For Each group As ModelGroup In ToolHelper.Groups
-            For Each layer As ShapefileLayer In group.Layers
-                Dim name As String = IO.Path.GetFileNameWithoutExtension(layer.FilePath)
-                _layerNames.Add(name)
-                _layerSettings.Add(New LayerSettings With {._asset = layer.FilePath, ._name = name})
-            Next
-        Next
-        For Each settings As LayerSettings In _layerSettings
-            ComboAsset.Items.Add(settings._displayName)
-        Next
     End Sub
 
 

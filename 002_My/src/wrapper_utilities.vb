@@ -22,7 +22,7 @@ Public Class ModelGroup
     ''' </summary>
     Public ReadOnly Elements As List(Of ModelElement)
     Public ReadOnly Items As List(Of ProjectNode2)
-    Public ReadOnly Layers As New List(Of ShapefileLayer)
+    Public ReadOnly Layers As List(Of ShapefileLayer)
     Public GroupTreeNode As TreeNode
 End Class
 
