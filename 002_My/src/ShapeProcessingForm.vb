@@ -126,7 +126,7 @@ Public Class ShapeProcessingForm
     ''' When cbo.nbm is set, shape must hold an array of shapes and arraysize is its length.
     ''' Otherwise shpArray holds the one shape and arraysize stays 0.
     ''' </summary>
-    Public Sub New(shape As Object)
+    Public Sub New(shape As MapWinGIS.Shape)
         InitializeComponent()
 
         Me.arraysize = 0
