@@ -1,8 +1,7 @@
 ' Stand-in for System.Windows.Forms.DataVisualization.Charting (Mono's assembly throws NotImplementedException).
-' A Chart holds chart areas, series (found by name) with their points, legends and titles, and draws
-' its series plainly: each series' points joined by lines scaled into the client area.
+' A Chart holds series (found by name) with their points, and draws its series plainly: each series'
+' points joined by lines scaled into the client area.
 Imports System.Collections.ObjectModel
-Imports System.Drawing.Drawing2D
 Imports System.Windows.Forms
 
 Namespace System.Windows.Forms.DataVisualization.Charting
@@ -11,10 +10,7 @@ Namespace System.Windows.Forms.DataVisualization.Charting
 
         Private Shared ReadOnly Palette As Color() = {Color.SteelBlue, Color.OrangeRed, Color.ForestGreen, Color.DarkViolet, Color.Goldenrod, Color.Teal}
 
-        Public ReadOnly Property ChartAreas As New ChartNamedElementCollection(Of ChartArea)(Me)
-        Public ReadOnly Property Series As New ChartNamedElementCollection(Of Series)(Me)
-        Public ReadOnly Property Legends As New ChartNamedElementCollection(Of Legend)(Me)
-        Public ReadOnly Property Titles As New ChartNamedElementCollection(Of Title)(Me)
+        Public ReadOnly Property Series As New SeriesCollection(Me)
 
         Public Sub New()
             BackColor = Color.White
@@ -30,12 +26,7 @@ Namespace System.Windows.Forms.DataVisualization.Charting
         Protected Overrides Sub OnPaint(e As PaintEventArgs)
             MyBase.OnPaint(e)
             Dim g = e.Graphics
-            Dim top As Integer = 4
-            For Each t In Titles
-                g.DrawString(t.Text, Font, Brushes.Black, 4, top)
-                top += Font.Height
-            Next
-            Dim plot As New Rectangle(50, top + 4, Width - 60, Height - top - 28)
+            Dim plot As New Rectangle(50, 8, Width - 60, Height - 32)
             If plot.Width <= 0 OrElse plot.Height <= 0 Then Return
             g.DrawRectangle(Pens.Gray, plot)
             Dim all = Series.SelectMany(Function(s) s.Points).Where(AddressOf IsDrawn).ToList()
@@ -55,26 +46,19 @@ Namespace System.Windows.Forms.DataVisualization.Charting
                     plot.Left + CSng((p.XValue - x0) / (x1 - x0) * plot.Width),
                     plot.Bottom - CSng((p.YValues(0) - y0) / (y1 - y0) * plot.Height))).ToArray()
                 Using pen As New Pen(c), brush As New SolidBrush(c)
-                    If s.BorderDashStyle <> ChartDashStyle.NotSet Then pen.DashStyle = CType(s.BorderDashStyle - 1, DashStyle)
                     If pts.Length = 1 Then
                         g.FillEllipse(brush, pts(0).X - 3, pts(0).Y - 3, 6, 6)
                     ElseIf pts.Length > 1 Then
                         g.DrawLines(pen, pts)
                     End If
-                    If Legends.Count > 0 Then g.DrawString(s.Name, Font, brush, plot.Right - 120, plot.Top + 4 + i * Font.Height)
                 End Using
             Next
         End Sub
     End Class
 
-    Public MustInherit Class ChartNamedElement
-        Public Property Name As String = ""
-        Friend Chart As Chart
-    End Class
-
-    ''' <summary>Elements of a chart, also found by name; adding one redraws the chart.</summary>
-    Public Class ChartNamedElementCollection(Of T As ChartNamedElement)
-        Inherits Collection(Of T)
+    ''' <summary>The series of a chart, also found by name; adding one redraws the chart.</summary>
+    Public Class SeriesCollection
+        Inherits Collection(Of Series)
 
         Private ReadOnly _chart As Chart
 
@@ -82,34 +66,22 @@ Namespace System.Windows.Forms.DataVisualization.Charting
             _chart = chart
         End Sub
 
-        Default Public Overloads ReadOnly Property Item(name As String) As T
+        Default Public Overloads ReadOnly Property Item(name As String) As Series
             Get
                 Return Me.First(Function(e) e.Name = name)
             End Get
         End Property
 
-        Protected Overrides Sub InsertItem(index As Integer, item As T)
+        Protected Overrides Sub InsertItem(index As Integer, item As Series)
             item.Chart = _chart
             MyBase.InsertItem(index, item)
             _chart.Invalidate()
         End Sub
     End Class
 
-    Public Class ChartArea
-        Inherits ChartNamedElement
-    End Class
-
-    Public Class Legend
-        Inherits ChartNamedElement
-    End Class
-
-    Public Class Title
-        Inherits ChartNamedElement
-        Public Property Text As String = ""
-    End Class
-
     Public Class Series
-        Inherits ChartNamedElement
+        Public Property Name As String = ""
+        Friend Chart As Chart
         Public ReadOnly Property Points As New DataPointCollection(Me)
         Public Property BorderDashStyle As ChartDashStyle = ChartDashStyle.Solid
     End Class
@@ -149,14 +121,8 @@ Namespace System.Windows.Forms.DataVisualization.Charting
     Public Class VerticalLineAnnotation
     End Class
 
-    ''' <summary>After NotSet, the members follow System.Drawing.Drawing2D.DashStyle in order.</summary>
     Public Enum ChartDashStyle
-        NotSet
         Solid
-        Dash
-        Dot
-        DashDot
-        DashDotDot
     End Enum
 
     Public Enum MarkerStyle
