@@ -22,7 +22,7 @@ Public Class ChartViewerForm
     ''' to lightest erosion.
     ''' </summary>
     Private ReadOnly categoryNames() As String = {Nothing, "Massive erosion (> 50 t/ha.rok)", "Strong erosion (20–50 t/ha.rok)",
-            "Medium erosion (10–20 t/ha.rok)", "Low erosion (5–10 t/ha.rok)", "Acceptable erosion (2–5 t/ha.rok)", "Minimal erosion (< 2 t/ha.rok"}
+            "Medium erosion (10–20 t/ha.rok)", "Low erosion (5–10 t/ha.rok)", "Acceptable erosion (2–5 t/ha.rok)", "Minimal erosion (< 2 t/ha.rok)"}
 
 #End Region
 
