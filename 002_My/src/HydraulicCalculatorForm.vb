@@ -263,7 +263,7 @@ Partial Public Class HydraulicCalculatorForm
             '=====================NOW TRY TO DRAW DATA============================================
             '=====================================================================================
 
-            ShowDetailsCheckBox2.Checked = True                         'gred check button for allow for user to choose the model type
+            ShowDetailsCheckBox2.Invoke(Sub() ShowDetailsCheckBox2.Checked = True)                         'gred check button for allow for user to choose the model type
             ' Reset to 1 so the loop below makes exactly one pass on every run. This differs from
             ' the first band, whose counter is not reset here.
             Cls_Iran_Prb_300 = 1
@@ -321,7 +321,7 @@ Partial Public Class HydraulicCalculatorForm
             '=====================NOW TRY TO DRAW DATA============================================
             '=====================================================================================
 
-            ShowDetailsCheckBox2.Checked = True                         'gred check button for allow for user to choose the model type
+            ShowDetailsCheckBox2.Invoke(Sub() ShowDetailsCheckBox2.Checked = True)                         'gred check button for allow for user to choose the model type
 
             ' Reset to 1 so this loop, like the SKM one, runs exactly once per call.
             Cls_Iran_Prb_300 = 1
@@ -369,7 +369,7 @@ Partial Public Class HydraulicCalculatorForm
             '=====================NOW TRY TO DRAW DATA============================================
             '=====================================================================================
 
-            ShowDetailsCheckBox2.Checked = True                         'gred check button for allow for user to choose the model type
+            ShowDetailsCheckBox2.Invoke(Sub() ShowDetailsCheckBox2.Checked = True)                         'gred check button for allow for user to choose the model type
 
             ' Three entries here, not four. No calculated tractive value is plotted for this
             ' model, only the velocity between two entries with empty values.
@@ -405,7 +405,7 @@ Partial Public Class HydraulicCalculatorForm
             '=====================NOW TRY TO DRAW DATA============================================
             '=====================================================================================
 
-            ShowDetailsCheckBox2.Checked = True                         'gred check button for allow for user to choose the model type
+            ShowDetailsCheckBox2.Invoke(Sub() ShowDetailsCheckBox2.Checked = True)                         'gred check button for allow for user to choose the model type
 
             ' Same three-entry layout and the same velocity as the Raudkivi(1997) branch, so the
             ' two models give identical plots in this band.
@@ -450,7 +450,7 @@ Partial Public Class HydraulicCalculatorForm
             '=====================================================================================
             '=====================NOW TRY TO DRAW DATA============================================
             '=====================================================================================
-            ShowDetailsCheckBox2.Checked = True                         'gred check button for allow for user to choose the model type
+            ShowDetailsCheckBox2.Invoke(Sub() ShowDetailsCheckBox2.Checked = True)                         'gred check button for allow for user to choose the model type
 
             If (System.Threading.Thread.CurrentThread.CurrentCulture.Name = "fa-IR") Then
                 ' The Persian label names 1 millimetre while the English one names 1000 μm. Both
@@ -487,7 +487,7 @@ Partial Public Class HydraulicCalculatorForm
             '=====================================================================================
             '=====================NOW TRY TO DRAW DATA============================================
             '=====================================================================================
-            ShowDetailsCheckBox2.Checked = True                         'gred check button for allow for user to choose the model type
+            ShowDetailsCheckBox2.Invoke(Sub() ShowDetailsCheckBox2.Checked = True)                         'gred check button for allow for user to choose the model type
 
             If (System.Threading.Thread.CurrentThread.CurrentCulture.Name = "fa-IR") Then
                 Chart_Table5_100_cls("چنگ و 1 میلیمتر", "")
@@ -522,7 +522,7 @@ Partial Public Class HydraulicCalculatorForm
             '=====================================================================================
             '=====================NOW TRY TO DRAW DATA============================================
             '=====================================================================================
-            ShowDetailsCheckBox2.Checked = True                         'gred check button for allow for user to choose the model type
+            ShowDetailsCheckBox2.Invoke(Sub() ShowDetailsCheckBox2.Checked = True)                         'gred check button for allow for user to choose the model type
 
             If (System.Threading.Thread.CurrentThread.CurrentCulture.Name = "fa-IR") Then
                 Chart_Table5_100_cls("چنگ و 1 میلیمتر", "")
@@ -553,7 +553,7 @@ Partial Public Class HydraulicCalculatorForm
             '=====================================================================================
             '=====================NOW TRY TO DRAW DATA============================================
             '=====================================================================================
-            ShowDetailsCheckBox2.Checked = True                         'gred check button for allow for user to choose the model type
+            ShowDetailsCheckBox2.Invoke(Sub() ShowDetailsCheckBox2.Checked = True)                         'gred check button for allow for user to choose the model type
 
             If (System.Threading.Thread.CurrentThread.CurrentCulture.Name = "fa-IR") Then
                 Chart_Table5_100_cls("چنگ و 1 میلیمتر", "")
