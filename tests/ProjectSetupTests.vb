@@ -74,6 +74,12 @@ Public Class ProjectSetupTests
         Assert.Empty(Messages)
         Assert.Equal({"Flow"}, Find(Of ComboBox)("ComboBox8").Items.Cast(Of String)().ToArray())
         Assert.Equal({"b.csi"}, Find(Of ComboBox)("ComboBox6").Items.Cast(Of String)().ToArray())
+
+        ' A project folder nested in another is listed and opened by its path below MAF.
+        AnsweringMessages(Sub() projects.SelectedItem = Path.Combine("Alpha", "Grid"))
+
+        Assert.Empty(Messages)
+        Assert.Equal({"a.csi"}, Find(Of ComboBox)("ComboBox6").Items.Cast(Of String)().ToArray())
     End Sub
 
     <Fact>

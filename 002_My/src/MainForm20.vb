@@ -491,7 +491,7 @@ Partial Public Class MainForm20
         If Dir(MAF_Folder_path, FileAttribute.Directory) <> Nothing Then
 
             Dim paths() As String = Directory.GetDirectories(MAF_Folder_path, "*.*", SearchOption.AllDirectories)
-            Dim fileNames() As String = paths.Select(AddressOf Path.GetFileName).ToArray()
+            Dim fileNames() As String = paths.Select(Function(p) p.Substring(MAF_Folder_path.Length).TrimStart(Path.DirectorySeparatorChar)).ToArray()
 
             For Each FILF_Path As String In fileNames
                 If Mid(FILF_Path, 1) <> "." Then
@@ -543,6 +543,7 @@ Partial Public Class MainForm20
         'All selections
         'Normal cell type
         With Column10
+            .Items.Clear()
             .Items.Add("TSS")
             .Items.Add("TOX")
             .Items.Add("MICRO")
@@ -561,6 +562,7 @@ Partial Public Class MainForm20
 
         'Grab data from Linear Timeseries PE Files
         With Column8
+            .Items.Clear()
             .Items.Add("Off")
             .Items.Add("Linear")
 
@@ -568,6 +570,7 @@ Partial Public Class MainForm20
 
         ' Same constituent list as Column10.
         With Column12
+            .Items.Clear()
             .Items.Add("TSS")
             .Items.Add("TOX")
             .Items.Add("MICRO")
@@ -586,6 +589,7 @@ Partial Public Class MainForm20
 
         'Grab data from Linear Timeseries PE Files
         With Column2
+            .Items.Clear()
             .Items.Add("Off")
             .Items.Add("Linear")
 
