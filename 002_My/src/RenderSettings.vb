@@ -434,12 +434,12 @@ Public Class RenderSettings
     ''' True when the palette is missing, its length is not MaxSamples, or the caption differs from
     ''' DefaultName. Example: 256 colours gives True whatever the caption. 1000 colours with caption
     ''' "STEGIS STYLE 1" gives False. OrElse stops at the first true test, so the caption is read
-    ''' only when the palette has exactly MaxSamples colours. In that case it must not be Nothing,
-    ''' or the Equals call throws.
+    ''' only when the palette has exactly MaxSamples colours. A caption of Nothing counts as
+    ''' differing from DefaultName.
     ''' </summary>
     Public ReadOnly Property IsDefault() As Boolean
         Get
-            Return Palette Is Nothing OrElse Palette.Length <> MaxSamples OrElse Not _caption.Equals(DefaultName, StringComparison.CurrentCultureIgnoreCase)
+            Return Palette Is Nothing OrElse Palette.Length <> MaxSamples OrElse Not String.Equals(_caption, DefaultName, StringComparison.CurrentCultureIgnoreCase)
         End Get
     End Property
 
