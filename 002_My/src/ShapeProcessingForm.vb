@@ -123,7 +123,7 @@ Public Class ShapeProcessingForm
     End Sub
 
     ''' <summary>
-    ''' When cbo.nbm is set, shape must hold an array of shapes and arraysize is its length.
+    ''' When cbo.nbm is set, shpArray holds the shape and arraysize is the array's length.
     ''' Otherwise shpArray holds the one shape and arraysize stays 0.
     ''' </summary>
     Public Sub New(shape As MapWinGIS.Shape)
@@ -136,7 +136,8 @@ Public Class ShapeProcessingForm
 
 
         If cbo.nbm = True Then
-            Me.shpArray = CType(shape, Object)
+            ReDim Me.shpArray(0)
+            Me.shpArray(0) = shape
             Me.arraysize = Me.shpArray.Length
         Else
             Me.arraysize = 0
