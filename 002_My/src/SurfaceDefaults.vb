@@ -60,7 +60,7 @@ Public Module SurfaceDefaults
         Public ReadOnly Property IsLoaded() As Boolean
             Get
                 If MeshModel Is Nothing Then Return False
-                Return False
+                Return True
             End Get
         End Property
 
