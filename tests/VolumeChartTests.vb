@@ -26,7 +26,7 @@ Public Class VolumeChartTests
             ' The label row, then the stages 0 to 0.04 in 0.01 steps.
             Assert.Equal(6, table.Rows.Count)
             Assert.Equal({"Stage", "Area 1", "Area 2", "Total Area", "Water Volume"}, table.Columns.Cast(Of DataColumn).Select(Function(c) c.ColumnName).ToArray())
-            Assert.Equal({"0", "100", "200", "300", "6"}, table.Rows(1).ItemArray.Select(Function(v) CStr(v)).ToArray())
+            Assert.Equal({"0", "100", "200", "300", "3"}, table.Rows(1).ItemArray.Select(Function(v) CStr(v)).ToArray())
             Assert.Equal(0.04, CDbl(table.Rows(5)("Stage")), 9)
             Assert.True(project.Reaches.StageVolumeIsActive)
 
@@ -34,6 +34,18 @@ Public Class VolumeChartTests
             form.ShowExtentButton.PerformClick()
             Assert.True(main.MainPluginContainer.GISLayerExists("Stage–Volume Extent"))
             Assert.Equal(1, main.AxMap1.NumLayers)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AVolumeJustBelowTheLevelCountStillGivesEveryRow()
+        Dim project As New MeshProject
+        AddReach(project, {"0", "0.01", "100"}, {"0.05", "0.01", "100"})
+
+        Using form As New VolumeChartForm(project)
+            form.Show()
+            ' The fourth stage's volume, 2.6, falls just below the three levels stored so far.
+            Assert.Equal(6, CType(form.DataGrid.DataSource, DataTable).Rows.Count)
         End Using
     End Sub
 

@@ -253,18 +253,16 @@ Public Class VolumeChartForm
                     waterVol = (Area_of_polygon * currentVolumeData.VolIncrement) + (elevDifferenceRel * ((currentVolumeData.VolIncrement - Area_of_polygon) / elevDifferenceData) * elevDifferenceRel / 2)
                     aggregateVol += waterVol
 
-                    cumulativeWaterVol += waterVol
-
 
                     chartYNormalArea = totalArea
                     cumulativeWaterVol += aggregateVol
 
                     ' WaterLevels is indexed by the volume rounded to an integer. A volume past
                     ' the end appends one entry; otherwise it overwrites that slot.
-                    If cumulativeWaterVol >= processReach.WaterLevels.Count Then
+                    If CInt(cumulativeWaterVol) >= processReach.WaterLevels.Count Then
                         processReach.WaterLevels.Add(builtAreaLevels)
                     Else
-                        processReach.WaterLevels(cumulativeWaterVol) = builtAreaLevels
+                        processReach.WaterLevels(CInt(cumulativeWaterVol)) = builtAreaLevels
                     End If
                 Else
                     ' When there is no volume increment, the area itself is added and WaterLevels
