@@ -64,26 +64,26 @@ Public Class ShapeProcessingForm
     Dim counter As Integer
 
     ''' <summary>
-    ''' Puts the profile window back into the state saved in ansi before this form opened. The
-    ''' vegetation and muddiness rows are removed through the menu items' click handlers, not edited
-    ''' directly.
+    ''' Puts the profile window back into the state saved in SavedProfileState before this form
+    ''' opened. The vegetation and muddiness rows are removed through the menu items' click handlers,
+    ''' not edited directly.
     ''' </summary>
     Private Sub ShapeProcessingForm_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
         cbo.bje = True
 
-        frmprof.bout.GroupBox3.Visible = ansi.bol
-        frmprof.bout.RadioButton1.Checked = ansi.bom
-        frmprof.bout.RadioButton2.Checked = ansi.bon
-        frmprof.bout.RadioButton1.Enabled = ansi.boo
-        frmprof.bout.RadioButton2.Enabled = ansi.bop
-        frmprof.bout.GroupBox1.Visible = ansi.boq
-        frmprof.bout.NumericUpDownBV.Value = ansi.bor
+        frmprof.bout.GroupBox3.Visible = SavedProfileState.GroupBox3Visible
+        frmprof.bout.RadioButton1.Checked = SavedProfileState.RadioButton1Checked
+        frmprof.bout.RadioButton2.Checked = SavedProfileState.RadioButton2Checked
+        frmprof.bout.RadioButton1.Enabled = SavedProfileState.RadioButton1Enabled
+        frmprof.bout.RadioButton2.Enabled = SavedProfileState.RadioButton2Enabled
+        frmprof.bout.GroupBox1.Visible = SavedProfileState.GroupBox1Visible
+        frmprof.bout.NumericUpDownBV.Value = SavedProfileState.NumericUpDownBVValue
 
-        If ansi.bol = True Then
+        If SavedProfileState.GroupBox3Visible = True Then
             frmprof.bout.RemoveVegetationRowToolStripMenuItem.PerformClick()
         End If
 
-        If ansi.bos = True Then
+        If SavedProfileState.MuddinessRowShown = True Then
             frmprof.bout.RemoveMuddinessRowToolStripMenuItem.PerformClick()
         End If
 
@@ -152,13 +152,13 @@ Public Class ShapeProcessingForm
 
     Private Sub mittikopf_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
-        ansi.bol = frmprof.bout.GroupBox3.Visible
-        ansi.bom = frmprof.bout.RadioButton1.Checked
-        ansi.bon = frmprof.bout.RadioButton2.Checked
-        ansi.boo = frmprof.bout.RadioButton1.Enabled
-        ansi.bop = frmprof.bout.RadioButton2.Enabled
-        ansi.boq = frmprof.bout.GroupBox1.Visible
-        ansi.bor = frmprof.bout.NumericUpDownBV.Value
+        SavedProfileState.GroupBox3Visible = frmprof.bout.GroupBox3.Visible
+        SavedProfileState.RadioButton1Checked = frmprof.bout.RadioButton1.Checked
+        SavedProfileState.RadioButton2Checked = frmprof.bout.RadioButton2.Checked
+        SavedProfileState.RadioButton1Enabled = frmprof.bout.RadioButton1.Enabled
+        SavedProfileState.RadioButton2Enabled = frmprof.bout.RadioButton2.Enabled
+        SavedProfileState.GroupBox1Visible = frmprof.bout.GroupBox1.Visible
+        SavedProfileState.NumericUpDownBVValue = frmprof.bout.NumericUpDownBV.Value
 
         frmprof.bout.GroupBox3.Visible = False
         frmprof.bout.RadioButton1.Checked = True
