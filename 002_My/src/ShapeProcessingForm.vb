@@ -69,27 +69,27 @@ Public Class ShapeProcessingForm
     ''' not edited directly.
     ''' </summary>
     Private Sub ShapeProcessingForm_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
-        cbo.bje = True
+        ShapeProcessingState.ScreenClosed = True
 
-        frmprof.bout.GroupBox3.Visible = SavedProfileState.GroupBox3Visible
-        frmprof.bout.RadioButton1.Checked = SavedProfileState.RadioButton1Checked
-        frmprof.bout.RadioButton2.Checked = SavedProfileState.RadioButton2Checked
-        frmprof.bout.RadioButton1.Enabled = SavedProfileState.RadioButton1Enabled
-        frmprof.bout.RadioButton2.Enabled = SavedProfileState.RadioButton2Enabled
-        frmprof.bout.GroupBox1.Visible = SavedProfileState.GroupBox1Visible
-        frmprof.bout.NumericUpDownBV.Value = SavedProfileState.NumericUpDownBVValue
+        frmprof.Instance.GroupBox3.Visible = SavedProfileState.GroupBox3Visible
+        frmprof.Instance.RadioButton1.Checked = SavedProfileState.RadioButton1Checked
+        frmprof.Instance.RadioButton2.Checked = SavedProfileState.RadioButton2Checked
+        frmprof.Instance.RadioButton1.Enabled = SavedProfileState.RadioButton1Enabled
+        frmprof.Instance.RadioButton2.Enabled = SavedProfileState.RadioButton2Enabled
+        frmprof.Instance.GroupBox1.Visible = SavedProfileState.GroupBox1Visible
+        frmprof.Instance.NumericUpDownBV.Value = SavedProfileState.NumericUpDownBVValue
 
         If SavedProfileState.GroupBox3Visible = True Then
-            frmprof.bout.RemoveVegetationRowToolStripMenuItem.PerformClick()
+            frmprof.Instance.RemoveVegetationRowToolStripMenuItem.PerformClick()
         End If
 
         If SavedProfileState.MuddinessRowShown = True Then
-            frmprof.bout.RemoveMuddinessRowToolStripMenuItem.PerformClick()
+            frmprof.Instance.RemoveMuddinessRowToolStripMenuItem.PerformClick()
         End If
 
         LoadProjectName = Nothing
 
-        cbo.boq = Me.CheckBox2.Checked
+        ShapeProcessingState.CheckBox2Checked = Me.CheckBox2.Checked
 
         cbg.bmz.aeg = ""
 
@@ -98,32 +98,32 @@ Public Class ShapeProcessingForm
     End Sub
 
     Private Sub BackgroundWorker1_DoWork(sender As System.Object, e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker1.DoWork
-        cbo.ajr = Me
-        cbo.nbo = LoadProjectName
+        ShapeProcessingState.OpenScreen = Me
+        ShapeProcessingState.ProjectName = LoadProjectName
         Threading.Thread.Sleep(100)
 
-        cbp.bjj = New Project_Files.frmLoad2("Loading process of the selected shapefiles!")
+        LoadingState.Dialog = New Project_Files.frmLoad2("Loading process of the selected shapefiles!")
         ' The bar counts single steps: every point of both shapes plus four more. Shapes with 10
         ' and 20 points give a maximum of 34.
-        cbp.bjj.CircularProgressBar1.Maximum = Me.pShp0.NumPoints + Me.pShp1.NumPoints + 2 + 2
-        cbp.bjj.CircularProgressBar1.Value = 0
-        cbp.bjj.CircularProgressBar1.Update()
+        LoadingState.Dialog.CircularProgressBar1.Maximum = Me.pShp0.NumPoints + Me.pShp1.NumPoints + 2 + 2
+        LoadingState.Dialog.CircularProgressBar1.Value = 0
+        LoadingState.Dialog.CircularProgressBar1.Update()
         ' ShowDialog is modal, so DoWork does not return while the loading dialog stays open.
-        cbp.bjj.ShowDialog()
+        LoadingState.Dialog.ShowDialog()
     End Sub
 
     Private Sub BackgroundWorker1_ProgressChanged(sender As System.Object, e As System.ComponentModel.ProgressChangedEventArgs) Handles BackgroundWorker1.ProgressChanged
         ' ProgressPercentage holds an absolute step count measured against the maximum set in
         ' DoWork, not a percentage.
-        cbp.bjj.CircularProgressBar1.Value = e.ProgressPercentage
-        cbp.bjj.CircularProgressBar1.Update()
+        LoadingState.Dialog.CircularProgressBar1.Value = e.ProgressPercentage
+        LoadingState.Dialog.CircularProgressBar1.Update()
     End Sub
 
     Private Sub BackgroundWorker1_RunWorkerCompleted(sender As System.Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
     End Sub
 
     ''' <summary>
-    ''' When cbo.nbm is set, shpArray holds the shape and arraysize is the array's length.
+    ''' When ShapeProcessingState.MultipleShapes is set, shpArray holds the shape and arraysize is the array's length.
     ''' Otherwise shpArray holds the one shape and arraysize stays 0.
     ''' </summary>
     Public Sub New(shape As MapWinGIS.Shape)
@@ -135,7 +135,7 @@ Public Class ShapeProcessingForm
         aaz.ab = NumericUpDown3.Value
 
 
-        If cbo.nbm = True Then
+        If ShapeProcessingState.MultipleShapes = True Then
             ReDim Me.shpArray(0)
             Me.shpArray(0) = shape
             Me.arraysize = Me.shpArray.Length
@@ -152,19 +152,19 @@ Public Class ShapeProcessingForm
 
     Private Sub mittikopf_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
-        SavedProfileState.GroupBox3Visible = frmprof.bout.GroupBox3.Visible
-        SavedProfileState.RadioButton1Checked = frmprof.bout.RadioButton1.Checked
-        SavedProfileState.RadioButton2Checked = frmprof.bout.RadioButton2.Checked
-        SavedProfileState.RadioButton1Enabled = frmprof.bout.RadioButton1.Enabled
-        SavedProfileState.RadioButton2Enabled = frmprof.bout.RadioButton2.Enabled
-        SavedProfileState.GroupBox1Visible = frmprof.bout.GroupBox1.Visible
-        SavedProfileState.NumericUpDownBVValue = frmprof.bout.NumericUpDownBV.Value
+        SavedProfileState.GroupBox3Visible = frmprof.Instance.GroupBox3.Visible
+        SavedProfileState.RadioButton1Checked = frmprof.Instance.RadioButton1.Checked
+        SavedProfileState.RadioButton2Checked = frmprof.Instance.RadioButton2.Checked
+        SavedProfileState.RadioButton1Enabled = frmprof.Instance.RadioButton1.Enabled
+        SavedProfileState.RadioButton2Enabled = frmprof.Instance.RadioButton2.Enabled
+        SavedProfileState.GroupBox1Visible = frmprof.Instance.GroupBox1.Visible
+        SavedProfileState.NumericUpDownBVValue = frmprof.Instance.NumericUpDownBV.Value
 
-        frmprof.bout.GroupBox3.Visible = False
-        frmprof.bout.RadioButton1.Checked = True
-        frmprof.bout.RadioButton2.Checked = False
-        frmprof.bout.RadioButton1.Enabled = True
-        frmprof.bout.RadioButton2.Enabled = False
+        frmprof.Instance.GroupBox3.Visible = False
+        frmprof.Instance.RadioButton1.Checked = True
+        frmprof.Instance.RadioButton2.Checked = False
+        frmprof.Instance.RadioButton1.Enabled = True
+        frmprof.Instance.RadioButton2.Enabled = False
 
         Me.CheckBox1.Checked = True
 
@@ -197,11 +197,11 @@ Public Class ShapeProcessingForm
 
 
     ''' <summary>
-    ''' cbo.nbm picks the single-shape or multi-shape loader. PrepareTables runs after either one.
+    ''' ShapeProcessingState.MultipleShapes picks the single-shape or multi-shape loader. PrepareTables runs after either one.
     ''' </summary>
     Private Sub LoadShapeArrays()
 
-        If Not cbo.nbm = True Then
+        If Not ShapeProcessingState.MultipleShapes = True Then
             Call Me.aor()
         Else
             Call Me.LoadMultiplePolylines()
@@ -231,7 +231,7 @@ Public Class ShapeProcessingForm
 
     Private Sub LoadMultiplePolylines()
 
-        If Not cbo.nbm = True Then
+        If Not ShapeProcessingState.MultipleShapes = True Then
             Call Me.aor()
         Else
             Call Me.aor()
