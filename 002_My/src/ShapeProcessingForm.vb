@@ -150,7 +150,7 @@ Public Class ShapeProcessingForm
     End Sub
 
 
-    Private Sub mittikopf_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub ShapeProcessingForm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         SavedProfileState.GroupBox3Visible = frmprof.Instance.GroupBox3.Visible
         SavedProfileState.RadioButton1Checked = frmprof.Instance.RadioButton1.Checked
@@ -202,7 +202,7 @@ Public Class ShapeProcessingForm
     Private Sub LoadShapeArrays()
 
         If Not ShapeProcessingState.MultipleShapes = True Then
-            Call Me.aor()
+            Call Me.LoadSinglePolyline()
         Else
             Call Me.LoadMultiplePolylines()
         End If
@@ -223,7 +223,7 @@ Public Class ShapeProcessingForm
     ''' <summary>
     ''' Loads the selected polyline into pShp0; pShp1, its point shape, starts empty.
     ''' </summary>
-    Private Sub aor()
+    Private Sub LoadSinglePolyline()
         Me.pShp0 = Me.shpArray(0)
         Me.pShp1 = New MapWinGIS.Shape
     End Sub
@@ -232,9 +232,9 @@ Public Class ShapeProcessingForm
     Private Sub LoadMultiplePolylines()
 
         If Not ShapeProcessingState.MultipleShapes = True Then
-            Call Me.aor()
+            Call Me.LoadSinglePolyline()
         Else
-            Call Me.aor()
+            Call Me.LoadSinglePolyline()
         End If
 
     End Sub
