@@ -123,7 +123,8 @@ Public Class ShapeProcessingForm
     End Sub
 
     ''' <summary>
-    ''' When ShapeProcessingState.MultipleShapes is set, shpArray holds the shape and arraysize is the array's length.
+    ''' When ShapeProcessingState.MultipleShapes is set, shpArray holds the shape and arraysize is
+    ''' the array's length.
     ''' Otherwise shpArray holds the one shape and arraysize stays 0.
     ''' </summary>
     Public Sub New(shape As MapWinGIS.Shape)
@@ -197,7 +198,8 @@ Public Class ShapeProcessingForm
 
 
     ''' <summary>
-    ''' ShapeProcessingState.MultipleShapes picks the single-shape or multi-shape loader. PrepareTables runs after either one.
+    ''' ShapeProcessingState.MultipleShapes picks the single-shape or multi-shape loader.
+    ''' PrepareTables runs after either one.
     ''' </summary>
     Private Sub LoadShapeArrays()
 
