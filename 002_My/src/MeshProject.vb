@@ -249,12 +249,12 @@ Partial Public Class MeshProject : Implements IDisposable, IDataSource
     End Property
 
     ''' <summary>
-    ''' AndAlso skips reading gvxj when there is no origin grid, so a missing grid gives False
+    ''' AndAlso skips reading PointCount when there is no origin grid, so a missing grid gives False
     ''' rather than an exception.
     ''' </summary>
     Public ReadOnly Property HasData() As Boolean
         Get
-            Return _originGrid IsNot Nothing AndAlso _originGrid.gvxj <> ShapeDocument.agj
+            Return _originGrid IsNot Nothing AndAlso _originGrid.PointCount <> ShapeDocument.EmptyPointCount
         End Get
     End Property
 

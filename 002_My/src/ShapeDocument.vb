@@ -95,9 +95,9 @@ Public Partial Class ShapeDocument
     Private Const ChecksumSeed As ULong = 1UL
 
     ''' <summary>
-    ''' The point count of a document that holds no points; gvxj is compared with it.
+    ''' The point count of a document that holds no points; PointCount is compared with it.
     ''' </summary>
-    Public Const agj As Integer = 0
+    Public Const EmptyPointCount As Integer = 0
 
 #End Region '"Constants"
 
@@ -122,7 +122,7 @@ Public Partial Class ShapeDocument
     ''' <summary>
     ''' The number of points held: the length of _xs, 0 while it is Nothing.
     ''' </summary>
-    Public ReadOnly Property gvxj As Integer
+    Public ReadOnly Property PointCount As Integer
         Get
             Return If(_xs Is Nothing, 0, _xs.Length)
         End Get
