@@ -3,7 +3,7 @@ Imports System.Threading
 
 ''' <summary>
 ''' Section calculation of RiverSelectionForm. The screen hands it its grid, buttons, count box,
-''' river box, worker and time label, and runs gky on a thread of its own. For every grid row of
+''' river box, worker and time label, and runs Start on a thread of its own. For every grid row of
 ''' the chosen river it computes Area = Width * Depth and Volume = Area * Length.
 ''' </summary>
 Public Class CalEFF
@@ -30,7 +30,7 @@ Public Class CalEFF
     ''' Starts both workers on the grid's thread, so that their progress and completion come back
     ''' on it and reach the controls there.
     ''' </summary>
-    Public Sub gky()
+    Public Sub Start()
         DataGridView1.Invoke(Sub()
                                  Button1.Enabled = False
                                  Button2.Enabled = True

@@ -21,7 +21,7 @@ Public Class RiverSelectionForm
         calculator.BackgroundWorker1 = Worker
         calculator.Label_time = CountLabel
         ' The calculation runs on its own thread, so this click returns at once.
-        Dim calculationThread As Thread = New Thread(AddressOf calculator.gky)
+        Dim calculationThread As Thread = New Thread(AddressOf calculator.Start)
         calculationThread.Start()
     End Sub
 
