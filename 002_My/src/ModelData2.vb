@@ -119,7 +119,7 @@ Public Module ModelData2
         Public Colors As Color()
         Public ReadOnly Property Statistics() As SurfaceDefaults.SurfaceKind
             Get
-                Return Options.adnp
+                Return Options.Kind
             End Get
         End Property
 
@@ -135,7 +135,7 @@ Public Module ModelData2
             Get
                 ' Nothing when ActiveProcessor.adiu is Nothing; ActiveProcessor itself must be
                 ' set, since an interface member is read on it.
-                Return If(ActiveProcessor.adiu IsNot Nothing, ActiveProcessor.adiu.adgr, Nothing)
+                Return If(ActiveProcessor.adiu IsNot Nothing, ActiveProcessor.adiu.FileName, Nothing)
             End Get
         End Property
 

@@ -132,12 +132,6 @@ Public Partial Class ShapeDocument
 
     Public Property adiu As ShapeDocument
 
-    Public ReadOnly Property adgr As String
-        Get
-            Return FileName
-        End Get
-    End Property
-
     ''' <summary>
     ''' The top of the document's elevations (_maxZ) when surface is True, else the bottom (_minZ).
     ''' </summary>

@@ -132,12 +132,6 @@ Public Module SurfaceDefaults
         Public Depth, Radius As Double
         Public IsClipped As Boolean
 
-        Public ReadOnly Property adnp As SurfaceKind
-            Get
-                Return Kind
-            End Get
-        End Property
-
     End Class
 
     Public Structure ColorRamp
