@@ -49,4 +49,30 @@ Public Class VolumeChartTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub EachAreaGoesUnderItsOwnReachAtItsOwnStage()
+        Dim project As New MeshProject
+        AddReach(project, {"0", "0.01", "100"}, {"0.02", "0.01", "120"}, {"0.04", "0.01", "160"})
+        ' The same reach listed twice keeps one column.
+        project.Reaches.Add(project.Reaches(0))
+        Using form As New VolumeChartForm(project)
+            form.Show()
+            Dim table = CType(form.DataGrid.DataSource, DataTable)
+            Assert.Equal("100", CStr(table.Rows(1)("Area 1")))
+            Assert.Equal("120", CStr(table.Rows(3)("Area 1")))
+        End Using
+
+        ' The first reach starts higher, so the lowest stages belong to the second reach alone.
+        project = New MeshProject
+        AddReach(project, {"0.02", "0.01", "100"}, {"0.05", "0.01", "100"})
+        AddReach(project, {"0", "0.01", "200"}, {"0.05", "0.01", "200"})
+        Using form As New VolumeChartForm(project)
+            form.Show()
+            Dim table = CType(form.DataGrid.DataSource, DataTable)
+            Assert.True(table.Rows(1).IsNull("Area 1"))
+            Assert.Equal("200", CStr(table.Rows(1)("Area 2")))
+            Assert.Equal("200", CStr(table.Rows(1)("Total Area")))
+        End Using
+    End Sub
+
 End Class

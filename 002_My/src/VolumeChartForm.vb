@@ -125,7 +125,7 @@ Public Class VolumeChartForm
                 Continue For
             End If
 
-            reachesMap.Add(area.Name, 1)
+            reachesMap.Add(area.Name, reachesMap.Count + 1)
             dt.Columns.Add(New DataColumn("Area " & area.ID))
             rowT.Add(area.ID)
         Next
@@ -178,7 +178,7 @@ Public Class VolumeChartForm
             ' The loop runs in 0.01 steps up to just below the next depth. For example, 2.00 to
             ' 2.05 gives about five levels, and floating-point steps can change that count by one.
             For j = currentDepth To nextVolumeData.DepthoffNormalPool - increment Step increment
-                Dim row As New List(Of Object)
+                Dim row As New List(Of Object)(New Object(reachesMap.Count) {})
 
 
                 'Set NaN so that it doesn't mess up graph
@@ -190,7 +190,7 @@ Public Class VolumeChartForm
                     chartXArea = processReach.TotalAreas(skipped)
                     skipped += 1
                 End If
-                row.Add(j)
+                row(0) = j
 
                 'aggregateVol is set to 0 at the end of this nestled loop
                 builtAreaLevels = j
@@ -201,16 +201,17 @@ Public Class VolumeChartForm
                 'Find if building area is withing any polys
                 For k = 0 To reaches.Count - 1
                     Dim reach As SedimentReachAreaForm = reaches(k)
-                    ' Only reaches whose elevation range contains j add a cell, so row length
-                    ' varies by level.
+                    ' Only reaches whose elevation range contains j fill their cell; the others
+                    ' stay empty.
                     If j >= reach.MinElevation And j <= reach.MaxElevation Then
 
                         'Second if checks if water intersects reach
-                        If reach.TotalAreas.Count >= builtAreaLevels Then
-                            ' The index counts back from the end of TotalAreas and is rounded from
-                            ' a Double. If the check fails, currentArea keeps the value from the
-                            ' previous level.
-                            currentArea = reach.TotalAreas(reach.TotalAreas.Count - 1 - builtAreaLevels - i)
+                        Dim areaIndex As Integer = CInt((builtAreaLevels - reach.MinElevation) / increment)
+                        If reach.TotalAreas.Count > areaIndex Then
+                            ' TotalAreas holds one area per step up from the reach's lowest stage.
+                            ' If the check fails, currentArea keeps the value from the previous
+                            ' level.
+                            currentArea = reach.TotalAreas(areaIndex)
 
                         End If
 
@@ -220,7 +221,7 @@ Public Class VolumeChartForm
                             Area_of_polygon = Area_of_polygon + currentArea
                         End If
 
-                        row.Add(currentArea)
+                        row(reachesMap(reach.Name)) = currentArea
 
                     End If
 
