@@ -431,15 +431,15 @@ Public Class RenderSettings
     End Property
 
     ''' <summary>
-    ''' True when the palette is missing, its length is not MaxSamples, or the caption differs from
-    ''' DefaultName. Example: 256 colours gives True whatever the caption. 1000 colours with caption
-    ''' "STEGIS STYLE 1" gives False. OrElse stops at the first true test, so the caption is read
+    ''' False when the palette is missing, its length is not MaxSamples, or the caption differs from
+    ''' DefaultName. Example: 256 colours gives False whatever the caption. 1000 colours with caption
+    ''' "STEGIS STYLE 1" gives True. OrElse stops at the first true test, so the caption is read
     ''' only when the palette has exactly MaxSamples colours. A caption of Nothing counts as
     ''' differing from DefaultName.
     ''' </summary>
     Public ReadOnly Property IsDefault() As Boolean
         Get
-            Return Palette Is Nothing OrElse Palette.Length <> MaxSamples OrElse Not String.Equals(_caption, DefaultName, StringComparison.CurrentCultureIgnoreCase)
+            Return Not (Palette Is Nothing OrElse Palette.Length <> MaxSamples OrElse Not String.Equals(_caption, DefaultName, StringComparison.CurrentCultureIgnoreCase))
         End Get
     End Property
 
