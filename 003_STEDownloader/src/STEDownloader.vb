@@ -108,6 +108,7 @@ Public Class STEDownloader
         If (e.Cancelled = True) Then
             MsgBox("Operation Canceled.", MsgBoxStyle.Critical)
         ElseIf (e.Error IsNot Nothing) Then
+            MsgBox(e.Error.Message, MsgBoxStyle.Critical)
         Else
             If (MyDownloader.FDW_Err) Or Not My.Computer.FileSystem.FileExists(FileName) Then
                 If MyDownloader.FDW_Err Then
